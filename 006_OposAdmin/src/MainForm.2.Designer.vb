@@ -1,0 +1,45 @@
+Partial Class MainForm
+	Inherits System.Windows.Forms.Form
+	Public WithEvents lblInfoDeviceName As System.Windows.Forms.Label
+	Public WithEvents lblInfoDeviceDescription As System.Windows.Forms.Label
+	Public WithEvents lblInfoSOVersion As System.Windows.Forms.Label
+	Public WithEvents lblInfoSODescription As System.Windows.Forms.Label
+	Public WithEvents lblInfoCOVersion As System.Windows.Forms.Label
+	Public WithEvents lblInfoCODescription As System.Windows.Forms.Label
+	Public WithEvents uxGrboxOption_4 As System.Windows.Forms.GroupBox
+	Public WithEvents lblLogLevel As System.Windows.Forms.Label
+	Public WithEvents LineBottom As System.Windows.Forms.Label
+	Public WithEvents LineTop As System.Windows.Forms.Label
+	Public WithEvents Label As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents fraDetailedDeviceSpecific As Microsoft.VisualBasic.Compatibility.VB6.PanelArray
+	Public WithEvents fraExistingDeviceInfo As Microsoft.VisualBasic.Compatibility.VB6.PanelArray
+	Public WithEvents fraNewDeviceType As Microsoft.VisualBasic.Compatibility.VB6.PanelArray
+	Public WithEvents fraOption As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents lstDetailedDeviceName As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents lstExistingDeviceName As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents lstExistingScaleDisplay As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents lstExistingScaleWeightUnit As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents lstInfoDeviceName As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents lstNewScaleDisplay As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents lstNewScaleWeightUnit As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents lstSimpleDeviceName As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents mnuGlobalConfig As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuSep4 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuFileNew As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuFileOpen As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuSep3 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuFileWizard As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuSep2 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuFileQuit As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuTestSimple As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuTestDetailed As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuTestInfo As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuTest As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuHelpContents As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuHelpIndex As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuSep1 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuHelpAbout As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents uxMainMenu As System.Windows.Forms.MenuStrip
+End Class

@@ -1,0 +1,122 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class TmGradientButton
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.uxToolTip = New System.Windows.Forms.ToolTip(Me.components)
+        Me.uxGradPanel = New OposAdmin.TmGradientPanel
+        Me.TmColorWithAlpha1 = New OposAdmin.TmColorWithAlpha
+        Me.TmColorWithAlpha2 = New OposAdmin.TmColorWithAlpha
+        Me.TmColorWithAlpha3 = New OposAdmin.TmColorWithAlpha
+        Me.SuspendLayout()
+        '
+        'uxToolTip
+        '
+        Me.uxToolTip.AutoPopDelay = 5000
+        Me.uxToolTip.InitialDelay = 300
+        Me.uxToolTip.ReshowDelay = 100
+        Me.uxToolTip.ShowAlways = True
+        Me.uxToolTip.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
+        Me.uxToolTip.ToolTipTitle = " Info"
+        '
+        'uxGradPanel
+        '
+        Me.uxGradPanel.BackColor = System.Drawing.Color.Transparent
+        Me.uxGradPanel.Border = True
+        Me.uxGradPanel.BorderColor = System.Drawing.Color.Black
+        Me.uxGradPanel.Colors.Add(Me.TmColorWithAlpha1)
+        Me.uxGradPanel.Colors.Add(Me.TmColorWithAlpha2)
+        Me.uxGradPanel.Colors.Add(Me.TmColorWithAlpha3)
+        Me.uxGradPanel.ContentPadding = New System.Windows.Forms.Padding(2)
+        Me.uxGradPanel.CornerRadius = 8
+        Me.uxGradPanel.Corners = OposAdmin.Corner.All
+        Me.uxGradPanel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.uxGradPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.uxGradPanel.Gradient = True
+        Me.uxGradPanel.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.uxGradPanel.GradientOffset = 1.0!
+        Me.uxGradPanel.GradientSize = New System.Drawing.Size(0, 0)
+        Me.uxGradPanel.GradientWrapMode = System.Drawing.Drawing2D.WrapMode.Tile
+        Me.uxGradPanel.Grayscale = False
+        Me.uxGradPanel.Image = Nothing
+        Me.uxGradPanel.ImageAlpha = 75
+        Me.uxGradPanel.ImagePadding = New System.Windows.Forms.Padding(5)
+        Me.uxGradPanel.ImagePosition = OposAdmin.ImagePosition.Center
+        Me.uxGradPanel.ImageScale = True
+        Me.uxGradPanel.ImageSize = New System.Drawing.Size(48, 48)
+        Me.uxGradPanel.Location = New System.Drawing.Point(0, 0)
+        Me.uxGradPanel.Name = "uxGradPanel"
+        Me.uxGradPanel.Rounded = True
+        Me.uxGradPanel.Size = New System.Drawing.Size(168, 57)
+        Me.uxGradPanel.TabIndex = 0
+        Me.uxGradPanel.TextAlignment = OposAdmin.TextPosition.Center
+        Me.uxGradPanel.TextData.AutoSize = True
+        Me.uxGradPanel.TextData.BackColor = System.Drawing.Color.Transparent
+        Me.uxGradPanel.TextData.Font = New System.Drawing.Font("Verdana", 8.75!)
+        Me.uxGradPanel.TextData.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.uxGradPanel.TextData.Location = New System.Drawing.Point(128, 22)
+        Me.uxGradPanel.TextData.Name = "lblText"
+        Me.uxGradPanel.TextData.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.uxGradPanel.TextData.Size = New System.Drawing.Size(33, 14)
+        Me.uxGradPanel.TextData.TabIndex = 0
+        Me.uxGradPanel.TextData.Text = "Title"
+        Me.uxGradPanel.TextData.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.uxGradPanel.TextData.Visible = False
+        Me.uxGradPanel.TextFont = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
+        Me.uxGradPanel.TextForeColor = System.Drawing.Color.Black
+        Me.uxGradPanel.TextPadding = New System.Windows.Forms.Padding(5)
+        Me.uxGradPanel.TextShow = False
+        '
+        'TmColorWithAlpha1
+        '
+        Me.TmColorWithAlpha1.Alpha = 255
+        Me.TmColorWithAlpha1.Color = System.Drawing.Color.White
+        Me.TmColorWithAlpha1.Parent = Me.uxGradPanel
+        '
+        'TmColorWithAlpha2
+        '
+        Me.TmColorWithAlpha2.Alpha = 255
+        Me.TmColorWithAlpha2.Color = System.Drawing.Color.DarkGray
+        Me.TmColorWithAlpha2.Parent = Me.uxGradPanel
+        '
+        'TmColorWithAlpha3
+        '
+        Me.TmColorWithAlpha3.Alpha = 255
+        Me.TmColorWithAlpha3.Color = System.Drawing.Color.White
+        Me.TmColorWithAlpha3.Parent = Me.uxGradPanel
+        '
+        'TmGradientButton
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.uxGradPanel)
+        Me.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Name = "TmGradientButton"
+        Me.Size = New System.Drawing.Size(168, 57)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents uxGradPanel As OposAdmin.TmGradientPanel
+    Friend WithEvents TmColorWithAlpha1 As OposAdmin.TmColorWithAlpha
+    Friend WithEvents TmColorWithAlpha2 As OposAdmin.TmColorWithAlpha
+    Friend WithEvents TmColorWithAlpha3 As OposAdmin.TmColorWithAlpha
+    Friend WithEvents uxToolTip As System.Windows.Forms.ToolTip
+
+End Class
