@@ -3,9 +3,10 @@ using System.ComponentModel;
 using System.Runtime.InteropServices;
 using System.Security.Permissions;
 using System.Windows.Forms;
-using OposScanner_1_8_Lib;
+using OposScanner_1_9_Lib;
+using AxHost = OposStandIns.AxHost;
 
-namespace AxOposScanner_1_8_Lib
+namespace AxOposScanner_1_9_Lib
 {
     /// <summary>
     /// Windows Forms host for the scanner ActiveX control. Each property and method forwards to the

@@ -1,9 +1,9 @@
 using System.Windows.Forms;
 using System.Runtime.InteropServices;
 
-using OposScale_1_8_Lib;
+using OposScale_1_9_Lib;
  
-namespace AxOposScale_1_8_Lib
+namespace AxOposScale_1_9_Lib
 {
   /// <summary>
   /// Multicasts the default interface events for the ActiveX 'parent'

@@ -311,7 +311,7 @@ Partial Friend Class MainForm
     End Sub
     Private Sub mnuUserGuide_Click(sender As System.Object, e As System.EventArgs) Handles mnuUserGuide.Click
         Try
-            Process.Start(Application.StartupPath + ".\OPOS.Administrator.User.Guide.pdf")
+            Process.Start(Application.StartupPath + "\OPOS.Administrator.User.Guide.pdf")
         Catch ex As Exception
             MsgBox("Could not Open User Manaul OPOS.Administrator.User.Guide.doc", 0, "File Open Error")
         End Try

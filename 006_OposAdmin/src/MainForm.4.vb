@@ -118,7 +118,7 @@ Partial Friend Class MainForm
 			colScaleSetup.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\\" & strScaleName
 			' Only the default value of the service key is compared. A single fixed service name
 			' turns on the zero weight notice.
-			If colScaleSetup.GetValue("") = "Metrologic.Opos.Scale" Then
+			If colScaleSetup.GetValue("") = "Nordaria.Opos.Scale" Then
 				ZWRChecked = True
 			Else
 				ZWRChecked = False
@@ -498,7 +498,7 @@ Partial Friend Class MainForm
 		End If
 	End Sub
 	
-	Private Sub DetailScale_ErrorEvent(ByVal eventSender As System.Object, ByVal eventArgs As AxOposScale_1_9_Lib._IOPOSScaleEvents_ErrorEventEvent)
+	Private Sub DetailScale_ErrorEvent(ByVal eventSender As System.Object, ByVal eventArgs As AxOposScale_1_9_Lib._IOPOSScaleEvents_ErrorEventEvent) Handles DetailScale.ErrorEvent
 		lblDetailedResultCode.Text = MakeResultCodeCaption(eventArgs.resultCode)
 		lblDetailedWeightData.Text = "Timed Out (1000 milliseconds)"
 	End Sub

@@ -21,7 +21,7 @@ Public Class TmGradientButton
     Private mcMouseCursor As Cursor
     Private pdContent As Padding
     Private bUseWaitCursor As Boolean
-    Private bEnabled As Boolean
+    Private bEnabled As Boolean = True
 
     Private clrBoarderColor As Color
     Private clrGradientTopColor As Color
@@ -44,6 +44,12 @@ Public Class TmGradientButton
     ''' </summary>
     Private OriginalForeColor As Color
     Private OriginalBorderColor As Color
+    ''' <summary>
+    ''' True from an enabled MouseEnter to the next MouseLeave. The control can get its own enter and
+    ''' leave besides those passed on from the panel (Mono raises both, and a disabled panel passes
+    ''' none on), so only the first enter saves the colours and only a leave after it restores them.
+    ''' </summary>
+    Private bHighlighted As Boolean
 
     Private ImageRegion As Rectangle
     Private TextRegion As Rectangle
@@ -524,7 +530,7 @@ Public Class TmGradientButton
 
 #Region "Mouse"
 
-    Private Sub Me_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Me_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If Me.Enabled Then
             ' Faded text for the pressed state (alpha 85 of 255, about one third).
             TextForeColor = Color.FromArgb(85, OriginalForeColor)
@@ -539,7 +545,7 @@ Public Class TmGradientButton
         End If
     End Sub
 
-    Private Sub Me_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Me_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If Me.Enabled Then
             ' The pointer is still over the button after release, so the hover highlight is
             ' restored rather than the saved colours.
@@ -560,8 +566,10 @@ Public Class TmGradientButton
         End If
     End Sub
 
-    Private Sub Me_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Me_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles Me.MouseEnter
+        If bHighlighted Then Exit Sub
         If Me.Enabled Then
+            bHighlighted = True
             ' Save the current colours before highlighting, so MouseLeave can restore them. This
             ' runs only when enabled, so a disabled enter keeps the earlier saved values.
             OriginalForeColor = TextForeColor
@@ -583,11 +591,14 @@ Public Class TmGradientButton
         End If
     End Sub
 
-    Private Sub Me_MouseLeave(ByVal sender As Object, ByVal e As EventArgs)
-        ' Restores unconditionally, so text and border return to the last saved colours even if
-        ' the button was disabled while hovered.
-        TextForeColor = OriginalForeColor
-        BoarderColor = OriginalBorderColor
+    Private Sub Me_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles Me.MouseLeave
+        ' Restores after a highlighting enter, so text and border return to the saved colours even
+        ' if the button was disabled while hovered.
+        If bHighlighted Then
+            TextForeColor = OriginalForeColor
+            BoarderColor = OriginalBorderColor
+        End If
+        bHighlighted = False
         ImageScaleSize = (New System.Drawing.Size(90, 90))
 
         If Me.UseWaitCursor Then
@@ -597,7 +608,7 @@ Public Class TmGradientButton
         End If
     End Sub
 
-    Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If Me.Enabled Then
             MouseCursor = Cursors.Hand
         Else
@@ -648,6 +659,14 @@ Public Class TmGradientButton
             Me.OnMouseUp(e)
             Me.OnClick(e)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' While the panel is disabled the pointer input reaches the control itself, whose own clicks
+    ''' would raise Click; a disabled button raises none.
+    ''' </summary>
+    Protected Overrides Sub OnClick(ByVal e As EventArgs)
+        If Me.Enabled Then MyBase.OnClick(e)
     End Sub
 
 #End Region

@@ -1,0 +1,165 @@
+Option Strict Off
+Option Explicit On
+
+''' <summary>
+''' Dual-cable scale device, served by the service object "OPOS.A702.SCALE.SO" and stored under
+''' the Scale key of the retail device service, one subkey per device name, as CScale2 is. Only
+''' serial port, display and weight unit are read and written here. It cannot be programmed.
+''' </summary>
+Class CAveryScale
+	Implements _CDevice
+	Implements _CGenericScale
+	
+	Private Const SerialPortKey As String = "Serial Port"
+	Private Const DisplayKey As String = "Display"
+	Private Const WeightUnitKey As String = "WeightUnit"
+	
+	Private m_strName As String
+	
+	Private m_intSerialPort As Short
+	Private m_intLogLevel As Short
+	Private m_intDisplay As Short
+	Private m_blnInUse As Boolean
+	Private m_VendorEnforcement As Short
+	Private m_intWeightUnit As Short
+	
+	Private ReadOnly Property _CDevice_ConfigurationType() As ConfigTypes Implements _CDevice.ConfigurationType
+		Get
+			_CDevice_ConfigurationType = modConstants.ConfigTypes.ConfigUnknown
+		End Get
+	End Property
+	
+	Private ReadOnly Property _CDevice_DeviceType() As DeviceTypes Implements _CDevice.DeviceType
+		Get
+			_CDevice_DeviceType = modConstants.DeviceTypes.DeviceTypeScale
+		End Get
+	End Property
+	
+	Private Property _CDevice_DeviceName() As String Implements _CDevice.DeviceName
+		Get
+			_CDevice_DeviceName = m_strName
+		End Get
+		Set(ByVal Value As String)
+			m_strName = Value
+		End Set
+	End Property
+	
+	Private Property _CDevice_InUse() As Boolean Implements _CDevice.InUse
+		Get
+			_CDevice_InUse = m_blnInUse
+		End Get
+		Set(ByVal Value As Boolean)
+			m_blnInUse = Value
+		End Set
+	End Property
+	
+	Private Property _CGenericScale_LoggingLevel() As Short Implements _CGenericScale.LoggingLevel
+		Get
+			_CGenericScale_LoggingLevel = m_intLogLevel
+		End Get
+		Set(ByVal Value As Short)
+			m_intLogLevel = Value
+		End Set
+	End Property
+	
+	Private Property _CGenericScale_VendorEnforcement() As Short Implements _CGenericScale.VendorEnforcement
+		Get
+			_CGenericScale_VendorEnforcement = m_VendorEnforcement
+		End Get
+		Set(ByVal Value As Short)
+			m_VendorEnforcement = Value
+		End Set
+	End Property
+	
+	''' <summary>
+	''' The Modify tab selects scale type item ScaleType - 1, so 2 selects "Dual-Cable".
+	''' </summary>
+	Private ReadOnly Property _CGenericScale_ScaleType() As Short Implements _CGenericScale.ScaleType
+		Get
+			_CGenericScale_ScaleType = 2
+		End Get
+	End Property
+	
+	Private Property _CGenericScale_SerialPort() As Short Implements _CGenericScale.SerialPort
+		Get
+			_CGenericScale_SerialPort = m_intSerialPort
+		End Get
+		Set(ByVal Value As Short)
+			m_intSerialPort = Value
+		End Set
+	End Property
+	
+	Private Property _CGenericScale_Display() As Short Implements _CGenericScale.Display
+		Get
+			_CGenericScale_Display = m_intDisplay
+		End Get
+		Set(ByVal Value As Short)
+			m_intDisplay = Value
+		End Set
+	End Property
+	
+	Private Property _CGenericScale_WeightUnit() As Short Implements _CGenericScale.WeightUnit
+		Get
+			_CGenericScale_WeightUnit = m_intWeightUnit
+		End Get
+		Set(ByVal Value As Short)
+			m_intWeightUnit = Value
+		End Set
+	End Property
+	
+	Private Function _CDevice_LoadDevice() As Boolean Implements _CDevice.LoadDevice
+		
+		
+		Dim obj As New CommonPOSCode.CRegistry
+		
+		
+		obj.AutoCreate = False 'don't attempt to create this key
+		obj.root = -2147483646 '(HKEY_LOCAL_MACHINE)
+		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
+		
+		' Prefixing "0" turns a missing or empty value into 0, which for the port means no serial
+		' port.
+		m_intSerialPort = CShort("0" & obj.GetValue(SerialPortKey))
+		
+		m_intDisplay = CShort("0" & obj.GetValue(DisplayKey))
+		
+		m_intWeightUnit = CShort("0" & obj.GetValue(WeightUnitKey))
+		obj = Nothing
+		
+	End Function
+	
+	Private Function _CDevice_SaveDevice(ByVal blnUpdate As Boolean) As Boolean Implements _CDevice.SaveDevice
+		
+		
+		Dim obj As New CommonPOSCode.CRegistry
+		
+		obj.root = -2147483646 '(HKEY_LOCAL_MACHINE)
+		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
+		
+		' In update mode the whole key is removed first, so values no longer written do not
+		' survive. This also clears the values of a single-cable profile of the same name.
+		If (blnUpdate) And ((obj.ValueCount > 0) Or (obj.SubKeyCount > 0)) Then
+			'kill it if update data mode:
+			obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\"
+			obj.DeleteKey((m_strName))
+			obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
+		End If
+		
+		' The default value names the service object; LoadScales and the simple test tell this
+		' class apart by it.
+		obj.SetValue("", "OPOS.A702.SCALE.SO")
+		obj.SetValue("Description", "Dual-Cable Scale Device Instance, created " & Today)
+		
+		obj.SetValue(DisplayKey, CStr(m_intDisplay))
+		
+		obj.SetValue(WeightUnitKey, CStr(m_intWeightUnit))
+		
+		' Port 0 means no serial port, and the Serial Port value is then omitted.
+		If m_intSerialPort > 0 Then
+			obj.SetValue(SerialPortKey, CStr(m_intSerialPort))
+		End If
+		
+		obj = Nothing
+		
+	End Function
+End Class
