@@ -36,7 +36,7 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
         /// and the other characters of the format are shown as they are: 1012003 with "&amp;&amp;&amp;.&amp;&amp;&amp;.&amp;&amp;&amp;"
         /// gives 1.012.003. Other formats are those of Strings.Format.
         /// </summary>
-        public static string Format(object expression, string style = "")
+        public static string Format(object expression, string style)
         {
             if (style.IndexOf('&') < 0)
             {
