@@ -498,8 +498,13 @@ Public Class TmGradientPanel
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A disabled panel draws its text faded, at half the colour's opacity.
+    ''' </summary>
     Private Sub RenderText(ByVal Gfx As Graphics, ByVal rcArea As Rectangle)
-        Using sf As StringFormat = TextFormat(), br As New SolidBrush(clrTextForeColor)
+        Dim clrText As Color = clrTextForeColor
+        If Not Me.Enabled Then clrText = Color.FromArgb(clrText.A \ 2, clrText)
+        Using sf As StringFormat = TextFormat(), br As New SolidBrush(clrText)
             Gfx.DrawString(strText, fntText, br, Place(rcArea, MeasureText(Gfx), eTextPosition), sf)
         End Using
     End Sub

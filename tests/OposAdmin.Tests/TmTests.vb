@@ -1,0 +1,211 @@
+Imports System.ComponentModel
+Imports System.Drawing
+Imports System.Drawing.Design
+Imports System.Windows.Forms.Design
+Imports OposAdmin
+
+Public Class TmTests
+    Private Const WM_LBUTTONDOWN As Integer = &H201
+    Private Const WM_LBUTTONUP As Integer = &H202
+
+    <Fact>
+    Public Sub GradientButtonPressInvertsTheStopsAndReleaseRestoresThemAndClicks()
+        FreshRegistry()
+        Using f As New Form, b As New TmGradientButton
+            b.GradientTopColor = Color.White
+            b.GradientMiddleColor = Color.DarkGray
+            b.GradientBottomColor = Color.LightGray
+            Dim clicks As Integer = 0
+            AddHandler b.Click, Sub() clicks += 1
+            f.Controls.Add(b)
+            f.Show()
+            Pump(100)
+            Send(b.uxGradPanel, WM_LBUTTONDOWN)
+            Assert.Equal({Color.LightGray, Color.DarkGray, Color.White}, StopsOf(b.uxGradPanel))
+            Assert.True(b.uxGradPanel.Grayscale)
+            Send(b.uxGradPanel, WM_LBUTTONUP)
+            Assert.Equal({Color.White, Color.DarkGray, Color.LightGray}, StopsOf(b.uxGradPanel))
+            Assert.False(b.uxGradPanel.Grayscale)
+            Assert.Equal(1, clicks)
+            ' A symmetric gradient moves its middle colour to the edges instead.
+            b.GradientBottomColor = Color.White
+            Send(b.uxGradPanel, WM_LBUTTONDOWN)
+            Assert.Equal({Color.DarkGray, Color.White, Color.DarkGray}, StopsOf(b.uxGradPanel))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GradientButtonHighlightsOnEnterAndRestoresOnLeaveAfterADoubleEnter()
+        FreshRegistry()
+        Using f As New Form, b As New TmGradientButton
+            b.TextForeColor = Color.Black
+            b.BoarderColor = Color.Gray
+            b.HighlightColor = Color.Blue
+            f.Controls.Add(b)
+            f.Show()
+            Pump(100)
+            ' Mono raises the enter on the panel (passed on to the button) and on the button itself.
+            Raise(b.uxGradPanel, "OnMouseEnter")
+            Raise(b, "OnMouseEnter")
+            Assert.Equal(Color.Blue, b.uxGradPanel.TextForeColor)
+            Assert.Equal(Color.Blue, b.uxGradPanel.BorderColor)
+            Raise(b.uxGradPanel, "OnMouseLeave")
+            Assert.Equal(Color.Black, b.uxGradPanel.TextForeColor)
+            Assert.Equal(Color.Gray, b.uxGradPanel.BorderColor)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DisabledGradientButtonLooksDisabledAndRaisesNoClickUntilEnabled()
+        FreshRegistry()
+        Using f As New Form, b As New TmGradientButton
+            b.GradientTopColor = Color.White
+            b.GradientMiddleColor = Color.DarkGray
+            b.GradientBottomColor = Color.LightGray
+            Dim clicks As Integer = 0
+            AddHandler b.Click, Sub() clicks += 1
+            f.Controls.Add(b)
+            f.Show()
+            Pump(100)
+            b.Enabled = False
+            Assert.False(b.uxGradPanel.Enabled)
+            Assert.True(b.uxGradPanel.Grayscale)
+            Assert.Equal(50, b.uxGradPanel.ImageAlpha)
+            ' A disabled panel passes no input on; the clicks reach the button itself.
+            Send(b, WM_LBUTTONDOWN)
+            Send(b, WM_LBUTTONUP)
+            Assert.Equal(0, clicks)
+            Assert.Equal(Color.White, b.uxGradPanel.Colors(0).Color)
+            b.Enabled = True
+            Assert.False(b.uxGradPanel.Grayscale)
+            Send(b.uxGradPanel, WM_LBUTTONDOWN)
+            Send(b.uxGradPanel, WM_LBUTTONUP)
+            Assert.Equal(1, clicks)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TransButtonRaisesClickFromItsInnerButtonAndShowsThePressedColours()
+        FreshRegistry()
+        Using f As New Form, b As New TmTransButton
+            Dim clicks As Integer = 0
+            AddHandler b.Click, Sub() clicks += 1
+            f.Controls.Add(b)
+            f.Show()
+            Pump(100)
+            Send(b.uxBaseButton, WM_LBUTTONDOWN)
+            Assert.Equal(Color.White, b.BorderColor)
+            Assert.Equal(Color.LightGray, b.Colors(1).Color)
+            Send(b.uxBaseButton, WM_LBUTTONUP)
+            Assert.Equal(SystemColors.ActiveBorder, b.BorderColor)
+            Assert.Equal(1, clicks)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GradientPanelPaintsItsStopsFromTopToBottom()
+        FreshRegistry()
+        Using p As New TmGradientPanel With {.Size = New Size(40, 100)}
+            For Each c As Color In {Color.Red, Color.Lime, Color.Blue}
+                p.Colors.Add(New TmColorWithAlpha With {.Color = c, .Parent = p})
+            Next
+            Using bmp As New Bitmap(40, 100)
+                p.DrawToBitmap(bmp, New Rectangle(0, 0, 40, 100))
+                Dim top As Color = bmp.GetPixel(20, 1), middle As Color = bmp.GetPixel(20, 50), bottom As Color = bmp.GetPixel(20, 98)
+                Assert.True(top.R > 200 AndAlso top.G < 30 AndAlso top.B < 30, top.ToString())
+                Assert.True(middle.G > 200 AndAlso middle.R < 30 AndAlso middle.B < 30, middle.ToString())
+                Assert.True(bottom.B > 200 AndAlso bottom.R < 30 AndAlso bottom.G < 30, bottom.ToString())
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ToolTipTextEditorKeepsTheNewTextOnOkAndTheOldOnCancel()
+        FreshRegistry()
+        Using b As New TmGradientButton
+            b.ToolTipText = "old"
+            Dim pd As PropertyDescriptor = TypeDescriptor.GetProperties(b)("ToolTipText")
+            Dim editor As UITypeEditor = CType(pd.GetEditor(GetType(UITypeEditor)), UITypeEditor)
+            Dim ctx As New EditorContext With {.Instance = b, .PropertyDescriptor = pd}
+            Assert.Equal(UITypeEditorEditStyle.Modal, editor.GetEditStyle(ctx))
+            Dim value As Object = AnsweringTextForm("new", False, Function() editor.EditValue(ctx, ctx, b.ToolTipText))
+            Assert.Equal("old", value)
+            value = AnsweringTextForm("new", True, Function() editor.EditValue(ctx, ctx, b.ToolTipText))
+            pd.SetValue(b, value)
+            Assert.Equal("new", b.ToolTipText)
+        End Using
+    End Sub
+
+    Private Shared Function StopsOf(ByVal p As TmGradientPanel) As Color()
+        Return Enumerable.Range(0, p.Colors.Count).Select(Function(i) p.Colors(i).Color).ToArray()
+    End Function
+
+    ''' <summary>Passes a mouse-button message at the control's middle through its window procedure, as a click does.</summary>
+    Private Shared Sub Send(ByVal c As Control, ByVal msg As Integer)
+        Dim xy As Integer = (c.Height \ 2) << 16 Or (c.Width \ 2)
+        Dim m As Message = Message.Create(c.Handle, msg, New IntPtr(If(msg = WM_LBUTTONDOWN, 1, 0)), New IntPtr(xy))
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {m})
+        Pump(20)
+    End Sub
+
+    Private Shared Sub Raise(ByVal c As Control, ByVal onEvent As String)
+        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Runs an edit and answers the text form it shows: types the text, then OK or Cancel.</summary>
+    Private Shared Function AnsweringTextForm(ByVal text As String, ByVal ok As Boolean, ByVal edit As Func(Of Object)) As Object
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms
+                                   Dim tf As TmPropertyTextForm = TryCast(d, TmPropertyTextForm)
+                                   If tf IsNot Nothing AndAlso tf.Visible Then
+                                       tf.txtInput.Text = text
+                                       If ok Then tf._bntOK.PerformClick() Else tf._bntCancel.PerformClick()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            Return edit()
+        Finally
+            t.Dispose()
+        End Try
+    End Function
+
+    ''' <summary>What a PropertyGrid gives an editor: the property's context and the dialog service.</summary>
+    Private Class EditorContext
+        Implements ITypeDescriptorContext, IWindowsFormsEditorService
+
+        Public Property Instance As Object Implements ITypeDescriptorContext.Instance
+        Public Property PropertyDescriptor As PropertyDescriptor Implements ITypeDescriptorContext.PropertyDescriptor
+
+        Public ReadOnly Property Container As IContainer Implements ITypeDescriptorContext.Container
+            Get
+                Return Nothing
+            End Get
+        End Property
+
+        Public Function GetService(ByVal serviceType As Type) As Object Implements IServiceProvider.GetService
+            If serviceType Is GetType(IWindowsFormsEditorService) Then Return Me
+            Return Nothing
+        End Function
+
+        Public Function ShowDialog(ByVal dialog As Form) As DialogResult Implements IWindowsFormsEditorService.ShowDialog
+            Return dialog.ShowDialog()
+        End Function
+
+        Public Sub DropDownControl(ByVal control As Control) Implements IWindowsFormsEditorService.DropDownControl
+        End Sub
+
+        Public Sub CloseDropDown() Implements IWindowsFormsEditorService.CloseDropDown
+        End Sub
+
+        Public Function OnComponentChanging() As Boolean Implements ITypeDescriptorContext.OnComponentChanging
+            Return True
+        End Function
+
+        Public Sub OnComponentChanged() Implements ITypeDescriptorContext.OnComponentChanged
+        End Sub
+    End Class
+End Class
