@@ -63,6 +63,16 @@ Friend Module Ui
         OposAdmin.My.MyProject.Forms.MainForm = Nothing
     End Sub
 
+    ''' <summary>Clicks a control as the pointer does, through its OnClick.</summary>
+    Public Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Finds the open window of the given type.</summary>
+    Public Function OpenForm(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
     ''' <summary>Pumps messages until the condition holds or the time runs out; returns the condition.</summary>
     Public Function Pump(ByVal ms As Integer, Optional ByVal until As Func(Of Boolean) = Nothing) As Boolean
         Dim stopAt As Date = Now.AddMilliseconds(ms)
