@@ -125,7 +125,7 @@ Partial Class ProgramForm
         Me.Label2.ForeColor = System.Drawing.Color.Red
         Me.Label2.Location = New System.Drawing.Point(22, 9)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(197, 18)
+        Me.Label2.Size = New System.Drawing.Size(197, 19)
         Me.Label2.TabIndex = 0
         Me.Label2.Text = "Configuration Failure"
         '
