@@ -23,4 +23,22 @@ Public Class HelpTests
         End Try
         Assert.Equal("About OPOS Administrator|Version 2.0.0.0|Copyright © OposAdmin developers|Creates, edits, tests and programs OPOS scanner and scale profiles.", seen)
     End Sub
+
+    <Fact>
+    Public Sub ContentsOpensTheHelpFileInTheViewer()
+        FreshRegistry()
+        Dim seen As String = DeviceFile("viewer.args")
+        Dim viewer As String = DeviceFile("viewer.sh")
+        IO.File.WriteAllText(viewer, "#!/bin/sh" & vbLf & "echo ""$@"" > """ & seen & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & viewer).WaitForExit()
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", viewer)
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            f.mnuHelpContents.PerformClick()
+            Assert.True(Pump(3000, Function() IO.File.Exists(seen)))
+            Assert.Equal("./OposAdmin.chm", IO.File.ReadAllText(seen).Trim())
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
 End Class

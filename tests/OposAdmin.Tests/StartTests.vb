@@ -25,4 +25,26 @@ Public Class StartTests
         Assert.Equal("4", Registry.CurrentUser.OpenSubKey(AdminKey).GetValue("SelectedTab").ToString())
         Assert.Equal("600", Registry.CurrentUser.OpenSubKey(AdminKey).GetValue("Left").ToString())
     End Sub
+
+    <Fact>
+    Public Sub FileAndTestMenusSwitchTabsAndQuitCloses()
+        FreshRegistry()
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            f.mnuTestSimple.PerformClick()
+            Assert.Equal(2, f.uxTabControl.SelectedIndex)
+            f.mnuTestDetailed.PerformClick()
+            Assert.Equal(3, f.uxTabControl.SelectedIndex)
+            f.mnuTestInfo.PerformClick()
+            Assert.Equal(4, f.uxTabControl.SelectedIndex)
+            f.mnuFileOpen.PerformClick()
+            Assert.Equal(1, f.uxTabControl.SelectedIndex)
+            f.mnuFileNew.PerformClick()
+            Assert.Equal(0, f.uxTabControl.SelectedIndex)
+            f.mnuFileQuit.PerformClick()
+            Assert.True(Pump(500, Function() f.IsDisposed))
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
 End Class
