@@ -334,6 +334,8 @@ Partial Friend Class MainForm
 
     Private Sub lstLogLevel_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstLogLevel.SelectedIndexChanged
 
+        ' Nothing is written while Load fills the list, so the stored level survives to be shown.
+        If Not bLoadedForm Then Exit Sub
         ' Reverses the +1 used when loading, so selecting index 0 writes -1 and index 3 writes 2.
         UpdateLogLevel(lstLogLevel.SelectedIndex - 1)
 
@@ -417,7 +419,7 @@ Partial Friend Class MainForm
         SimpleScan.DataEventEnabled = True
         ' Devices are keyed by kind plus device name, so "Scanner" & "Dev1" gives "ScannerDev1".
         ' This key must match the one used when colDevices was filled.
-        With colDevices.Item("Scanner" & lstSimpleDeviceName(0).Text)
+        With CType(colDevices.Item("Scanner" & lstSimpleDeviceName(0).Text), _CDevice)
             .InUse = True
             bDeviceInUse = True
         End With
@@ -545,7 +547,7 @@ SimpleScanBegin_Err:
         SimpleScale.DataEventEnabled = True
         SimpleScale.ReadWeight(0, -1)
 
-        With colDevices("Scale" & lstSimpleDeviceName(1).Text)
+        With CType(colDevices("Scale" & lstSimpleDeviceName(1).Text), _CDevice)
             .InUse = True
             bDeviceInUse = True
         End With

@@ -1,0 +1,265 @@
+Imports Microsoft.Win32
+
+''' <summary>New Profile, Modify Profile, Global Configuration and log level, driven as the user drives them.</summary>
+Public Class ProfileTests
+    ''' <summary>Raises Click the way a mouse click on the control does (a disabled button raises none).</summary>
+    Private Shared Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Pump(100)
+    End Sub
+
+    ''' <summary>
+    ''' Runs an action that shows a modal dialog of type T; when the dialog shows, act is run on it
+    ''' and the dialog is closed if act left it open. An exception in act is thrown afterwards.
+    ''' </summary>
+    Private Shared Sub OnDialog(Of T As Form)(ByVal act As Action(Of T), ByVal action As Action)
+        Dim failure As Exception = Nothing
+        Dim seen As Boolean = False
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms
+                                    If TypeOf f Is T AndAlso f.Visible Then
+                                        tm.Stop()
+                                        seen = True
+                                        Try
+                                            act(DirectCast(f, T))
+                                        Catch ex As Exception
+                                            failure = ex
+                                        End Try
+                                        If f.Visible Then f.Close()
+                                        Exit For
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+        Try
+            action()
+        Finally
+            tm.Stop()
+            tm.Dispose()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception("in dialog", failure)
+        Assert.True(seen, GetType(T).Name & " did not open")
+    End Sub
+
+    Private Shared Function Names(ByVal c As ComboBox) As String()
+        Return c.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray()
+    End Function
+
+    Private Shared Sub AssertListed(ByVal f As OposAdmin.MainForm, ByVal type As Integer, ByVal name As String, ByVal listed As Boolean)
+        For Each c As ComboBox In {f.lstExistingDeviceName(type), f.lstSimpleDeviceName(type), f.lstDetailedDeviceName(type), f.lstInfoDeviceName(type)}
+            Assert.Equal(listed, Names(c).Contains(name))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub NewScannerSerialAndUsbAreSavedAndListed()
+        FreshRegistry()
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            f.txtNewDeviceName.Text = "front"
+            f.lstNewComPort.SelectedIndex = 2
+            Answering(DialogResult.No, Sub() Click(f.btnSaveNewProfile))
+            Assert.Contains("OPOS Profile Created: Device profile created successfully.", Answered)
+            Assert.Equal("Nordaria.Opos.Scanner", ReadValue(ScannerKey & "front", ""))
+            Assert.Equal("3", ReadValue(ScannerKey & "front", "Serial Port"))
+            Assert.Equal("1", ReadValue(ScannerKey & "front", "Scanner Version"))
+            Assert.Equal("Focus/1690", ReadValue(ScannerKey & "front", "Model"))
+            Assert.Equal("0", ReadValue(ScannerKey & "front", "ScaleType"))
+            Assert.Equal("MetroSO.dll", ReadValue(ScannerKey & "front", "Service"))
+            AssertListed(f, 0, "front", True)
+
+            f.txtNewDeviceName.Text = "back"
+            f.lstNewInterface.SelectedIndex = 2
+            Answering(DialogResult.OK, Sub() Click(f.btnSaveNewProfile))
+            Assert.Equal("3", ReadValue(ScannerKey & "back", "Scanner Version"))
+            Assert.Null(ReadValue(ScannerKey & "back", "Serial Port"))
+            AssertListed(f, 0, "back", True)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ScannerWithScaleSavesScaleOnCreateOnly()
+        FreshRegistry()
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            For Each create As Boolean In {True, False}
+                Dim name As String = If(create, "front", "back")
+                f.txtNewDeviceName.Text = name
+                f.lstNewModelNumber.SelectedIndex = 1
+                f.lstNewScale.SelectedIndex = 1
+                f.lstNewScaleWeightUnit(0).SelectedIndex = 1
+                Answering(DialogResult.No, Sub() OnDialog(Of OposAdmin.ConfigScaleForm)(
+                    Sub(d)
+                        Assert.Equal(name, d.txtScaleName.Text)
+                        Assert.Equal(1, d.lstWeightUnit.SelectedIndex)
+                        Click(If(create, d.btnCreate, d.btnCancel))
+                    End Sub, Sub() Click(f.btnSaveNewProfile)))
+                Assert.Equal("1", ReadValue(ScannerKey & name, "ScaleType"))
+            Next
+            Assert.Equal("Nordaria.Opos.Scale", ReadValue(ScaleKey & "front", ""))
+            Assert.Equal("1", ReadValue(ScaleKey & "front", "WeightUnit"))
+            AssertListed(f, 1, "front", True)
+            Assert.Null(Registry.LocalMachine.OpenSubKey(ScaleKey & "back"))
+            AssertListed(f, 1, "back", False)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NewScalesOfBothTypesAreSaved()
+        FreshRegistry()
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            f.lstNewDeviceType.SelectedIndex = 1
+            f.txtNewDeviceName.Text = "single"
+            f.lstNewComPort.SelectedIndex = 1
+            Answering(DialogResult.OK, Sub() Click(f.btnSaveNewProfile))
+            Assert.Equal("Nordaria.Opos.Scale", ReadValue(ScaleKey & "single", ""))
+            Assert.Equal("2", ReadValue(ScaleKey & "single", "Serial Port"))
+
+            f.lstNewDeviceType.SelectedIndex = 1
+            f.txtNewDeviceName.Text = "dual"
+            f.lstNewScaleType.SelectedIndex = 1
+            f.lstNewScaleWeightUnit(1).SelectedIndex = 1
+            Answering(DialogResult.OK, Sub() Click(f.btnSaveNewProfile))
+            Assert.Equal("OPOS.A702.SCALE.SO", ReadValue(ScaleKey & "dual", ""))
+            Assert.Equal("1", ReadValue(ScaleKey & "dual", "WeightUnit"))
+            AssertListed(f, 1, "single", True)
+            AssertListed(f, 1, "dual", True)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExistingNameAsksBlankNameCannotBeSavedClearResets()
+        FreshRegistry()
+        WriteProfile(ScannerKey & "front", "", "Nordaria.Opos.Scanner", "Model", "Cubit/6520")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            f.txtNewDeviceName.Text = "   "
+            Assert.False(f.btnSaveNewProfile.Enabled)
+            f.txtNewDeviceName.Text = "front"
+            Assert.True(f.btnSaveNewProfile.Enabled)
+            Answering(DialogResult.No, Sub() Click(f.btnSaveNewProfile))
+            Assert.Contains(Answered, Function(a) a.StartsWith("Overwrite Settings?"))
+            Assert.Equal("Cubit/6520", ReadValue(ScannerKey & "front", "Model"))
+
+            f.lstNewInterface.SelectedIndex = 2
+            f.lstNewModelNumber.SelectedIndex = 3
+            Click(f.btnClearProfile)
+            Assert.Equal("", f.txtNewDeviceName.Text)
+            Assert.Equal(0, f.lstNewInterface.SelectedIndex)
+            Assert.Equal(0, f.lstNewModelNumber.SelectedIndex)
+            Assert.Equal("COM1", f.lstNewComPort.Text)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ModifyShowsSavesAndDeletesProfiles()
+        FreshRegistry()
+        WriteProfile(ScannerKey & "front", "", "Nordaria.Opos.Scanner", "Model", "Stratos 20xx/21xx/23xx", "Serial Port", "3",
+                     "Scanner Version", "0", "ScaleType", "1", "WeightUnit", "1", "Display", "1", "Allow Control Characters", "1")
+        WriteProfile(ScannerKey & "old", "", "Nordaria.OPOS.Scanner.Serial", "ModelNumber", "MS3480", "SerialPort", "COM2")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            Dim list As ComboBox = f.lstExistingDeviceName(0)
+            list.SelectedIndex = Array.IndexOf(Names(list), "front")
+            Pump(100)
+            Assert.Equal("Stratos 20xx/21xx/23xx", f.lstExistingModelNumber.Text)
+            Assert.Equal(0, f.lstExistingInterface.SelectedIndex)
+            Assert.Equal("COM3", f.lstExistingComPort.Text)
+            Assert.Equal(1, f.lstExistingScale.SelectedIndex)
+            Assert.Equal(1, f.lstExistingScaleWeightUnit(0).SelectedIndex)
+            Assert.Equal(1, f.lstExistingScaleDisplay(0).SelectedIndex)
+            Assert.True(f.ChkCtrlCharMenuItem.Checked)
+
+            list.SelectedIndex = Array.IndexOf(Names(list), "old")
+            Pump(100)
+            Assert.Equal("Quantum/3480", f.lstExistingModelNumber.Text)
+            Assert.Equal("COM2", f.lstExistingComPort.Text)
+            f.lstExistingComPort.SelectedIndex = 4
+            Answering(DialogResult.OK, Sub() Click(f.btnExistingSave))
+            Assert.Equal("COM5", ReadValue(ScannerKey & "old", "SerialPort"))
+            Assert.Equal("MS3480", ReadValue(ScannerKey & "old", "ModelNumber"))
+
+            Answering(DialogResult.Yes, Sub() Click(f.btnExistingDelete))
+            Assert.Contains(Answered, Function(a) a.StartsWith("Delete OPOS Profile?"))
+            Assert.Null(Registry.LocalMachine.OpenSubKey(ScannerKey & "old"))
+            AssertListed(f, 0, "old", False)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ProfileInUseIsNotDeleted()
+        FreshRegistry()
+        WriteProfile(ScannerKey & "front", "", "Nordaria.Opos.Scanner", "Model", "Focus/1690", "Serial Port", "1", "Scanner Version", "1")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            Answering(DialogResult.OK, Sub() Click(f.btnStartSimpleScanner))
+            Assert.True(f.btnStopSimpleScanner.Enabled)
+            Answering(DialogResult.Yes, Sub() Click(f.btnExistingDelete))
+            Assert.Contains(Answered, Function(a) a.StartsWith("OPOS Delete Error"))
+            Assert.NotNull(Registry.LocalMachine.OpenSubKey(ScannerKey & "front"))
+            AssertListed(f, 0, "front", True)
+            Click(f.btnStopSimpleScanner)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GlobalConfigurationShowsAndWritesEachOption()
+        FreshRegistry()
+        WriteProfile(ServiceInfoKey, "VendorEnforcement", "0", "MX009Handling", "1", "ZeroWeightReject", "1", "RMMEnabled", "0", "DisableOnClose", "1")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            OnDialog(Of OposAdmin.GlobalConfigForm)(
+                Sub(d)
+                    Assert.True(d.optAllowAll.Checked)
+                    Assert.True(d.optEnableMX009Handling.Checked)
+                    Assert.True(d.optZeroWeightNo.Checked)
+                    Assert.True(d.optDisableRMM.Checked)
+                    Assert.True(d.optDisableOnClose.Checked)
+                    d.optNordariaOnly.Checked = True
+                    d.optDisableMX009Handling.Checked = True
+                    d.optZeroWeightYes.Checked = True
+                    d.optAutoRMM.Checked = True
+                    Assert.Equal("1", ReadValue(ServiceInfoKey, "VendorEnforcement"))
+                    Assert.Equal("0", ReadValue(ServiceInfoKey, "MX009Handling"))
+                    Assert.Equal("0", ReadValue(ServiceInfoKey, "ZeroWeightReject"))
+                    Assert.Equal("", ReadValue(ServiceInfoKey, "RMMEnabled"))
+                    Answering(DialogResult.No, Sub() d.optEnableOnClose.Checked = True)
+                    Assert.True(d.optDisableOnClose.Checked)
+                    Assert.Equal("1", ReadValue(ServiceInfoKey, "DisableOnClose"))
+                    Answering(DialogResult.Yes, Sub() d.optEnableOnClose.Checked = True)
+                    Assert.Equal("0", ReadValue(ServiceInfoKey, "DisableOnClose"))
+                End Sub, Sub() f.mnuGlobalConfig.PerformClick())
+            Assert.Equal(2, Answered.Count)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LogLevelShowsStoredValueAndWritesIndexLessOne()
+        FreshRegistry()
+        WriteProfile(ServiceInfoKey, "LogVerbosity", "2")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            Assert.Equal(3, f.lstLogLevel.SelectedIndex)
+            f.lstLogLevel.SelectedIndex = 5
+            Assert.Equal("4", ReadValue(ServiceInfoKey, "LogVerbosity"))
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+End Class
