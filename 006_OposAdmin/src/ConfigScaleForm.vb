@@ -29,8 +29,9 @@ Friend Class ConfigScaleForm
     End Sub
 
     Private Sub CancelProfile()
-        ' Hide rather than Close keeps the form and ScaleInfo usable by the caller.
-        Me.Hide()
+        ' A dialog result hides the form and ends ShowDialog rather than closing it, so the form
+        ' and ScaleInfo stay usable by the caller (a plain Hide leaves the owner disabled on Mono).
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
 
     End Sub
 
@@ -64,7 +65,7 @@ Friend Class ConfigScaleForm
         ScaleInfo.WeightUnit = CShort(lstWeightUnit.SelectedIndex)
         ScaleInfo.Display = CShort(lstDisplay.SelectedIndex)
 
-        Me.Hide()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
     End Sub
 

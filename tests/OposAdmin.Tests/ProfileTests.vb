@@ -99,6 +99,7 @@ Public Class ProfileTests
                     End Sub, Sub() Click(f.btnSaveNewProfile)))
                 Assert.Equal("1", ReadValue(ScannerKey & name, "ScaleType"))
             Next
+            Assert.True(f.Enabled)
             Assert.Equal("Nordaria.Opos.Scale", ReadValue(ScaleKey & "front", ""))
             Assert.Equal("1", ReadValue(ScaleKey & "front", "WeightUnit"))
             AssertListed(f, 1, "front", True)
