@@ -338,6 +338,8 @@ Partial Friend Class MainForm
 		Dim index As Short = lstDetailedDeviceName.GetIndex(eventSender)
 		Dim DevObj As _CDevice
 		
+		' Mono raises this with -1 while the selected name is being removed; nothing is looked up then.
+		If lstDetailedDeviceName(index).SelectedIndex < 0 Then Exit Sub
 		If lstDetailedDeviceType.SelectedIndex = 0 Then
 			' An empty scanner list exits before InUse or the labels are touched.
 			If lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Items.Count <> 0 Then

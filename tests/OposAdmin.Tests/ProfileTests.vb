@@ -190,6 +190,9 @@ Public Class ProfileTests
             Assert.Equal("COM5", ReadValue(ScannerKey & "old", "SerialPort"))
             Assert.Equal("MS3480", ReadValue(ScannerKey & "old", "ModelNumber"))
 
+            For Each other As ComboBox In {f.lstSimpleDeviceName(0), f.lstDetailedDeviceName(0), f.lstInfoDeviceName(0)}
+                other.SelectedIndex = Array.IndexOf(Names(other), "old")
+            Next
             Answering(DialogResult.Yes, Sub() Click(f.btnExistingDelete))
             Assert.Contains(Answered, Function(a) a.StartsWith("Delete OPOS Profile?"))
             Assert.Null(Registry.LocalMachine.OpenSubKey(ScannerKey & "old"))
