@@ -45,6 +45,7 @@ Partial Friend Class MainForm
 			End If
 		Else
 			ScanObj = colDevices.Item("Scale" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
+			m_blnDetailScaleActive = True
 			DetailScale.Open(lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
 			lblDetailedResultCode.Text = MakeOpenResultCaption(DetailScale.OpenResult)
 			lblDetailedState.Text = MakeStateCaption(DetailScale.CtlState)
@@ -206,6 +207,7 @@ Partial Friend Class MainForm
 			tmrDetailedPollScanner.Enabled = False
 		Else
 			ScanObj = colDevices.Item("Scale" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
+			m_blnDetailScaleActive = False
 			DetailScale.Close()
 			lblDetailedResultCode.Text = MakeResultCodeCaption(DetailScale.ResultCode)
 			lblDetailedState.Text = MakeStateCaption(DetailScale.CtlState)

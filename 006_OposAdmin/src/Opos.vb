@@ -12,7 +12,7 @@ Module Opos
 	Public Const OPOS_SUCCESS As Integer = 0
 	
 	' StatusNotify values
-	Public Const OPOS_SN_DISABLED As Integer = 0
-	Public Const OPOS_SN_ENABLED As Integer = 1
+	Public Const OPOS_SN_DISABLED As Integer = 1
+	Public Const OPOS_SN_ENABLED As Integer = 2
 	
 End Module

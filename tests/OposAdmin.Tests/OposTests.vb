@@ -1,0 +1,317 @@
+Imports Microsoft.Win32
+
+''' <summary>Presses the program's buttons and works its dialogs as a user does.</summary>
+Friend Module OposUi
+    ''' <summary>A click as the gradient buttons raise it (their panel's MouseUp calls OnClick).</summary>
+    Public Sub Press(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Runs an action that shows a dialog of type T, works that dialog once, then closes it if still open.</summary>
+    Public Sub InDialog(Of T As Form)(ByVal work As Action(Of T), ByVal action As Action)
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms
+                                     If TypeOf f Is T AndAlso f.Visible Then
+                                         tmr.Stop()
+                                         work(DirectCast(f, T))
+                                         If f.Visible Then f.Close()
+                                         Exit For
+                                     End If
+                                 Next
+                             End Sub
+        tmr.Start()
+        Try
+            action()
+        Finally
+            tmr.Stop()
+            tmr.Dispose()
+        End Try
+    End Sub
+
+    Public Sub Scan(ByVal profile As String, ByVal label As String)
+        IO.File.AppendAllText(DeviceFile(profile & ".scan"), label & vbLf)
+    End Sub
+
+    Public Sub Weigh(ByVal profile As String, ByVal weight As String)
+        IO.File.WriteAllText(DeviceFile(profile & ".weight"), weight)
+    End Sub
+
+    ''' <summary>Selects the profile in the Detailed Test lists and opens, claims and enables it.</summary>
+    Public Sub DetailedStart(ByVal f As OposAdmin.MainForm, ByVal type As Integer, ByVal name As String)
+        f.lstDetailedDeviceType.SelectedIndex = type
+        f.lstDetailedDeviceName(type).SelectedItem = name
+        Press(f.btnDetailedOpen)
+        Press(f.btnDetailedClaim)
+        Press(f.btnDetailedEnable)
+    End Sub
+End Module
+
+Public Class SimpleTestTests
+    <Fact>
+    Public Sub ScannerShowsEachLabelWithItsTypeUntilEnd()
+        FreshRegistry()
+        WriteProfile(ScannerKey & "front", "", "Nordaria.Opos.Scanner", "Model", "Focus/1690")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            f.lstSimpleDeviceName(0).SelectedItem = "front"
+            Answering(DialogResult.OK, Sub() Press(f.btnStartSimpleScanner))
+            Assert.Empty(Answered)
+            Scan("front", "012345678905")
+            Assert.True(Pump(2000, Function() f.lblSimpleDataType.Text = "UPC-A (101)"))
+            Assert.Equal("012345678905", f.lblSimpleScanData.Text)
+            Scan("front", "ABC-123")
+            Assert.True(Pump(2000, Function() f.lblSimpleScanData.Text = "ABC-123"))
+            Assert.Equal("Code 128 (110)", f.lblSimpleDataType.Text)
+            Press(f.btnStopSimpleScanner)
+            Assert.Equal("", f.lblSimpleScanData.Text)
+            Scan("front", "4006381333931")
+            Assert.False(Pump(500, Function() f.lblSimpleScanData.Text <> ""))
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ScaleFollowsTheWeightUntilEndAndAveryIsRefused()
+        FreshRegistry()
+        WriteProfile(ScaleKey & "deli", "", "Nordaria.Opos.Scale", "WeightUnit", "0")
+        WriteProfile(ScaleKey & "avery", "", "OPOS.A702.SCALE.SO")
+        Weigh("deli", "1250")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            f.lstSimpleDeviceName(1).SelectedItem = "deli"
+            Answering(DialogResult.OK, Sub() Press(f.btnStartSimpleScale))
+            Assert.Empty(Answered)
+            Assert.True(Pump(2000, Function() f.lblSimpleScaleWeight.Text = "1.25 lb"))
+            Weigh("deli", "2500")
+            Assert.True(Pump(2000, Function() f.lblSimpleScaleWeight.Text = "2.50 lb"))
+            Press(f.btnStopSimpleScale)
+            Assert.Equal("", f.lblSimpleScaleWeight.Text)
+            Weigh("deli", "3000")
+            Assert.False(Pump(500, Function() f.lblSimpleScaleWeight.Text <> ""))
+
+            f.lstSimpleDeviceName(1).SelectedItem = "avery"
+            Answering(DialogResult.OK, Sub() Press(f.btnStartSimpleScale))
+            Assert.Contains("OPOS Notification: The Avery Scale Driver", Answered.Single())
+            Assert.Equal("", f.lblSimpleScaleWeight.Text)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    ''' <summary>Closing the window ends running tests (simple and detailed), so the devices are free for the next run.</summary>
+    <Fact>
+    Public Sub ClosingEndsRunningTests()
+        FreshRegistry()
+        WriteProfile(ScannerKey & "till", "", "Nordaria.Opos.Scanner", "Model", "Focus/1690")
+        WriteProfile(ScaleKey & "tillscale", "", "Nordaria.Opos.Scale")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        f.lstSimpleDeviceName(0).SelectedItem = "till"
+        Answering(DialogResult.OK, Sub() Press(f.btnStartSimpleScanner))
+        f.lstDetailedDeviceType.SelectedIndex = 1
+        Press(f.btnDetailedOpen)
+        Press(f.btnDetailedClaim)
+        CloseMain(f)
+        f = OpenMain()
+        Try
+            For Each type As Integer In {0, 1}
+                f.lstDetailedDeviceType.SelectedIndex = type
+                Press(f.btnDetailedOpen)
+                Press(f.btnDetailedClaim)
+                Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
+                Press(f.btnDetailedClose)
+            Next
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+End Class
+
+Public Class DetailedTestTests
+    <Fact>
+    Public Sub ScannerAndScaleShowResultsStatesDataAndWeight()
+        FreshRegistry()
+        WriteProfile(ScannerKey & "front", "", "Nordaria.Opos.Scanner", "Model", "Focus/1690")
+        WriteProfile(ScaleKey & "back", "", "Nordaria.Opos.Scale", "WeightUnit", "1")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            f.lstDetailedDeviceName(0).SelectedItem = "front"
+            Press(f.btnDetailedOpen)
+            Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
+            Assert.Equal("Idle (2)", f.lblDetailedState.Text)
+            Press(f.btnDetailedEnable)
+            Assert.Equal("Not Claimed (103)", f.lblDetailedResultCode.Text)
+            Press(f.btnDetailedClaim)
+            Press(f.btnDetailedEnable)
+            Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
+            Press(f.chkDetailedDecodeData)
+            Scan("front", "012345678905")
+            Scan("front", "12345670")
+            Assert.True(Pump(2000, Function() f.lblDetailedScanDataCount.Text = "2"))
+            Press(f.chkDetailedDataEvent)
+            Assert.True(Pump(1000, Function() f.lblDetailedScanDataLabel.Text = "012345678905"))
+            Assert.Equal("UPC-A (101)", f.lblDetailedScanDataType.Text)
+            Assert.Equal("48 49 50 51 52 53 54 55 56 57 48 53", f.lblDetailedScanDataASCII.Text)
+            Assert.False(f.chkDetailedDataEvent.Checked)
+            Assert.True(Pump(1000, Function() f.lblDetailedScanDataCount.Text = "1"))
+            Press(f.btnDetailedClearInput)
+            Assert.True(Pump(1000, Function() f.lblDetailedScanDataCount.Text = "0"))
+            Press(f.btnDetailedDisable)
+            Press(f.btnDetailedRelease)
+            Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
+            Press(f.btnDetailedClose)
+            Assert.Equal("Closed (1)", f.lblDetailedState.Text)
+
+            Weigh("back", "1250")
+            DetailedStart(f, 1, "back")
+            Assert.Equal("15.000", f.lblDetailedMaxWeight.Text)
+            Press(f.btnDetailedScaleWeight)
+            Assert.Equal("1.250 kg", f.lblDetailedWeightData.Text)
+            Press(f.btnDetailedZeroScale)
+            Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
+            Weigh("back", "1500")
+            Press(f.btnDetailedScaleWeight)
+            Assert.Equal("0.250 kg", f.lblDetailedWeightData.Text)
+            Press(f.btnDetailedClose)
+            Assert.Equal("Closed (1)", f.lblDetailedState.Text)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    ''' <summary>Frozen events wait until thawed; Always re-arms data events; Auto Disable stops reading after a label.</summary>
+    <Fact>
+    Public Sub ScannerEventRules()
+        FreshRegistry()
+        WriteProfile(ScannerKey & "front", "", "Nordaria.Opos.Scanner", "Model", "Focus/1690")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            DetailedStart(f, 0, "front")
+            Press(f.chkDetailedFreezeEvents)
+            Press(f.chkDetailedDataEventAlways)
+            Assert.True(f.chkDetailedDataEvent.Checked)
+            Scan("front", "111")
+            Scan("front", "222")
+            Assert.True(Pump(2000, Function() f.lblDetailedScanDataCount.Text = "2"))
+            Assert.Equal("", f.lblDetailedScanData.Text)
+            Press(f.chkDetailedFreezeEvents)
+            Assert.True(Pump(1000, Function() f.lblDetailedScanData.Text = "222"))
+            Assert.True(Pump(1000, Function() f.lblDetailedScanDataCount.Text = "0"))
+
+            Press(f.chkDetailedAutoDisable)
+            Scan("front", "333")
+            Assert.True(Pump(2000, Function() f.lblDetailedScanData.Text = "333"))
+            Scan("front", "444")
+            Assert.False(Pump(500, Function() f.lblDetailedScanData.Text = "444"))
+            Press(f.btnDetailedEnable)
+            Scan("front", "555")
+            Assert.True(Pump(2000, Function() f.lblDetailedScanData.Text = "555"))
+            Press(f.btnDetailedClose)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    ''' <summary>An async read answers at once; its weight comes as a DataEvent, a timeout as an ErrorEvent.</summary>
+    <Fact>
+    Public Sub ScaleAsyncReadAndStatusNotify()
+        FreshRegistry()
+        WriteProfile(ScaleKey & "back", "", "Nordaria.Opos.Scale", "WeightUnit", "0")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            DetailedStart(f, 1, "back")
+            Press(f.chkDetailedAsyncScale)
+            Press(f.btnDetailedScaleWeight)
+            Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
+            Assert.True(Pump(3000, Function() f.lblDetailedResultCode.Text = "Timeout (112)"))
+            Assert.Equal("Timed Out (1000 milliseconds)", f.lblDetailedWeightData.Text)
+            Press(f.btnDetailedScaleWeight)
+            Weigh("back", "750")
+            Assert.True(Pump(2000, Function() f.lblDetailedWeightData.Text = "0.75 lb"))
+
+            Press(f.btnDetailedDisable)
+            Press(f.chkDetailedStatusNotify)
+            Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
+            Press(f.btnDetailedEnable)
+            Weigh("back", "4000")
+            Assert.True(Pump(2000, Function() f.lblDetailedWeightData.Text = "4.00 lb"))
+            Press(f.chkDetailedStatusNotify)
+            Assert.Equal("Illegal (106)", f.lblDetailedResultCode.Text)
+            Assert.True(f.chkDetailedStatusNotify.Checked)
+            Press(f.btnDetailedClose)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StatisticsAndDirectIODialogs()
+        FreshRegistry()
+        WriteProfile(ScannerKey & "stats", "", "Nordaria.Opos.Scanner", "Model", "Focus/1690")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            DetailedStart(f, 0, "stats")
+            Press(f.chkDetailedDataEvent)
+            Scan("stats", "012345678905")
+            Assert.True(Pump(2000, Function() f.lblDetailedScanData.Text <> ""))
+            Dim stats As String = Nothing, code As String = Nothing
+            InDialog(Of OposAdmin.RetrieveStatisticsForm)(Sub(d)
+                                                              Press(d.btnRetrieveStatistics)
+                                                              stats = d.txtStats.Text
+                                                              code = d.lblRetrieveStatsResultCode.Text
+                                                          End Sub, Sub() Press(f.btnDetailedRetrieveStatistics))
+            Assert.Contains(vbCrLf & "   <Equipment>", stats)
+            Assert.Contains(vbCrLf & "      <ModelName>Focus/1690 (stats)</ModelName>", stats)
+            Assert.Contains("<Name>GoodScanCount</Name>" & vbCrLf & "   <Value>1</Value>", stats)
+            Assert.Equal("Success (0)", code)
+
+            f.lblDetailedResultCode.Text = ""
+            InDialog(Of OposAdmin.DirectIOForm)(Sub(d)
+                                                    d.txtEventNumber.Text = "5"
+                                                    d.txtData.Text = "7"
+                                                    d.txtString.Text = "abc"
+                                                    Press(d.btnSend)
+                                                End Sub, Sub() Press(f.btnDetailedDirectIO))
+            Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
+            Press(f.btnDetailedClose)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+End Class
+
+Public Class DeviceInformationTests
+    <Fact>
+    Public Sub UpdateInfoShowsVersionsOrWhyNot()
+        FreshRegistry()
+        WriteProfile(ScannerKey & "front", "", "Nordaria.Opos.Scanner", "Model", "Focus/1690", "Description", "Front lane", "Version", "1.12.3")
+        WriteProfile(ScaleKey & "gone", "", "Nordaria.Opos.Scale")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            f.lstInfoDeviceType.SelectedIndex = 0
+            Press(f.btnUpdateInfo)
+            Assert.Equal("Focus/1690 (front)", f.lblInfoDeviceName.Text)
+            Assert.Equal("Front lane", f.lblInfoDeviceDescription.Text)
+            Assert.Equal("1.012.003", f.lblInfoSOVersion.Text)
+            Assert.Equal("Nordaria.Opos.Scanner stand-in reading front.scan", f.lblInfoSODescription.Text)
+            Assert.Equal("1.009.000", f.lblInfoCOVersion.Text)
+            Assert.Equal("OPOS Scanner Control Object stand-in", f.lblInfoCODescription.Text)
+
+            Registry.LocalMachine.DeleteSubKeyTree(ScaleKey & "gone")
+            f.lstInfoDeviceType.SelectedIndex = 1
+            Press(f.btnUpdateInfo)
+            Assert.Equal("Unable to open device (109)", f.lblInfoDeviceName.Text)
+
+            f.lstSimpleDeviceName(0).SelectedItem = "front"
+            Answering(DialogResult.OK, Sub() Press(f.btnStartSimpleScanner))
+            f.lstInfoDeviceType.SelectedIndex = 0
+            Answering(DialogResult.OK, Sub() Press(f.btnUpdateInfo))
+            Assert.StartsWith("OPOS Notification: In order to update information about device", Answered.Single())
+            Assert.Equal("", f.lblInfoDeviceName.Text)
+            Press(f.btnStopSimpleScanner)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+End Class
