@@ -4,21 +4,13 @@ Public Class HelpTests
         FreshRegistry()
         Dim f As OposAdmin.MainForm = OpenMain()
         Dim seen As String = Nothing
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                   Dim about As OposAdmin.AboutForm = TryCast(d, OposAdmin.AboutForm)
-                                   If about IsNot Nothing AndAlso about.Visible AndAlso seen Is Nothing Then
-                                       seen = about.Text & "|" & about.lblVersion.Text & "|" & about.lblCopyright.Text & "|" & about.lblDescription.Text
-                                       about.cmdOK.PerformClick()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
         Try
-            f.mnuHelpAbout.PerformClick()
+            OnDialog(Of OposAdmin.AboutForm)(Sub(about)
+                                                 seen = about.Text & "|" & about.lblVersion.Text & "|" & about.lblCopyright.Text & "|" & about.lblDescription.Text
+                                                 about.cmdOK.PerformClick()
+                                                 Assert.False(about.Visible)
+                                             End Sub, Sub() f.mnuHelpAbout.PerformClick())
         Finally
-            t.Dispose()
             CloseMain(f)
         End Try
         Assert.Equal("About OPOS Administrator|Version 2.0.0.0|Copyright © OposAdmin developers|Creates, edits, tests and programs OPOS scanner and scale profiles.", seen)

@@ -2,33 +2,6 @@ Imports Microsoft.Win32
 
 ''' <summary>Presses the program's buttons and works its dialogs as a user does.</summary>
 Friend Module OposUi
-    ''' <summary>A click as the gradient buttons raise it (their panel's MouseUp calls OnClick).</summary>
-    Public Sub Press(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Runs an action that shows a dialog of type T, works that dialog once, then closes it if still open.</summary>
-    Public Sub InDialog(Of T As Form)(ByVal work As Action(Of T), ByVal action As Action)
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 For Each f As Form In Application.OpenForms
-                                     If TypeOf f Is T AndAlso f.Visible Then
-                                         tmr.Stop()
-                                         work(DirectCast(f, T))
-                                         If f.Visible Then f.Close()
-                                         Exit For
-                                     End If
-                                 Next
-                             End Sub
-        tmr.Start()
-        Try
-            action()
-        Finally
-            tmr.Stop()
-            tmr.Dispose()
-        End Try
-    End Sub
-
     Public Sub Scan(ByVal profile As String, ByVal label As String)
         IO.File.AppendAllText(DeviceFile(profile & ".scan"), label & vbLf)
     End Sub
@@ -41,9 +14,9 @@ Friend Module OposUi
     Public Sub DetailedStart(ByVal f As OposAdmin.MainForm, ByVal type As Integer, ByVal name As String)
         f.lstDetailedDeviceType.SelectedIndex = type
         f.lstDetailedDeviceName(type).SelectedItem = name
-        Press(f.btnDetailedOpen)
-        Press(f.btnDetailedClaim)
-        Press(f.btnDetailedEnable)
+        Click(f.btnDetailedOpen)
+        Click(f.btnDetailedClaim)
+        Click(f.btnDetailedEnable)
     End Sub
 End Module
 
@@ -55,7 +28,7 @@ Public Class SimpleTestTests
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
             f.lstSimpleDeviceName(0).SelectedItem = "front"
-            Answering(DialogResult.OK, Sub() Press(f.btnStartSimpleScanner))
+            Answering(DialogResult.OK, Sub() Click(f.btnStartSimpleScanner))
             Assert.Empty(Answered)
             Scan("front", "012345678905")
             Assert.True(Pump(2000, Function() f.lblSimpleDataType.Text = "UPC-A (101)"))
@@ -63,7 +36,7 @@ Public Class SimpleTestTests
             Scan("front", "ABC-123")
             Assert.True(Pump(2000, Function() f.lblSimpleScanData.Text = "ABC-123"))
             Assert.Equal("Code 128 (110)", f.lblSimpleDataType.Text)
-            Press(f.btnStopSimpleScanner)
+            Click(f.btnStopSimpleScanner)
             Assert.Equal("", f.lblSimpleScanData.Text)
             Scan("front", "4006381333931")
             Assert.False(Pump(500, Function() f.lblSimpleScanData.Text <> ""))
@@ -81,18 +54,18 @@ Public Class SimpleTestTests
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
             f.lstSimpleDeviceName(1).SelectedItem = "deli"
-            Answering(DialogResult.OK, Sub() Press(f.btnStartSimpleScale))
+            Answering(DialogResult.OK, Sub() Click(f.btnStartSimpleScale))
             Assert.Empty(Answered)
             Assert.True(Pump(2000, Function() f.lblSimpleScaleWeight.Text = "1.25 lb"))
             Weigh("deli", "2500")
             Assert.True(Pump(2000, Function() f.lblSimpleScaleWeight.Text = "2.50 lb"))
-            Press(f.btnStopSimpleScale)
+            Click(f.btnStopSimpleScale)
             Assert.Equal("", f.lblSimpleScaleWeight.Text)
             Weigh("deli", "3000")
             Assert.False(Pump(500, Function() f.lblSimpleScaleWeight.Text <> ""))
 
             f.lstSimpleDeviceName(1).SelectedItem = "avery"
-            Answering(DialogResult.OK, Sub() Press(f.btnStartSimpleScale))
+            Answering(DialogResult.OK, Sub() Click(f.btnStartSimpleScale))
             Assert.Contains("OPOS Notification: The Avery Scale Driver", Answered.Single())
             Assert.Equal("", f.lblSimpleScaleWeight.Text)
         Finally
@@ -108,19 +81,19 @@ Public Class SimpleTestTests
         WriteProfile(ScaleKey & "tillscale", "", "Nordaria.Opos.Scale")
         Dim f As OposAdmin.MainForm = OpenMain()
         f.lstSimpleDeviceName(0).SelectedItem = "till"
-        Answering(DialogResult.OK, Sub() Press(f.btnStartSimpleScanner))
+        Answering(DialogResult.OK, Sub() Click(f.btnStartSimpleScanner))
         f.lstDetailedDeviceType.SelectedIndex = 1
-        Press(f.btnDetailedOpen)
-        Press(f.btnDetailedClaim)
+        Click(f.btnDetailedOpen)
+        Click(f.btnDetailedClaim)
         CloseMain(f)
         f = OpenMain()
         Try
             For Each type As Integer In {0, 1}
                 f.lstDetailedDeviceType.SelectedIndex = type
-                Press(f.btnDetailedOpen)
-                Press(f.btnDetailedClaim)
+                Click(f.btnDetailedOpen)
+                Click(f.btnDetailedClaim)
                 Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
-                Press(f.btnDetailedClose)
+                Click(f.btnDetailedClose)
             Next
         Finally
             CloseMain(f)
@@ -137,43 +110,43 @@ Public Class DetailedTestTests
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
             f.lstDetailedDeviceName(0).SelectedItem = "front"
-            Press(f.btnDetailedOpen)
+            Click(f.btnDetailedOpen)
             Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
             Assert.Equal("Idle (2)", f.lblDetailedState.Text)
-            Press(f.btnDetailedEnable)
+            Click(f.btnDetailedEnable)
             Assert.Equal("Not Claimed (103)", f.lblDetailedResultCode.Text)
-            Press(f.btnDetailedClaim)
-            Press(f.btnDetailedEnable)
+            Click(f.btnDetailedClaim)
+            Click(f.btnDetailedEnable)
             Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
-            Press(f.chkDetailedDecodeData)
+            Click(f.chkDetailedDecodeData)
             Scan("front", "012345678905")
             Scan("front", "12345670")
             Assert.True(Pump(2000, Function() f.lblDetailedScanDataCount.Text = "2"))
-            Press(f.chkDetailedDataEvent)
+            Click(f.chkDetailedDataEvent)
             Assert.True(Pump(1000, Function() f.lblDetailedScanDataLabel.Text = "012345678905"))
             Assert.Equal("UPC-A (101)", f.lblDetailedScanDataType.Text)
             Assert.Equal("48 49 50 51 52 53 54 55 56 57 48 53", f.lblDetailedScanDataASCII.Text)
             Assert.False(f.chkDetailedDataEvent.Checked)
             Assert.True(Pump(1000, Function() f.lblDetailedScanDataCount.Text = "1"))
-            Press(f.btnDetailedClearInput)
+            Click(f.btnDetailedClearInput)
             Assert.True(Pump(1000, Function() f.lblDetailedScanDataCount.Text = "0"))
-            Press(f.btnDetailedDisable)
-            Press(f.btnDetailedRelease)
+            Click(f.btnDetailedDisable)
+            Click(f.btnDetailedRelease)
             Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
-            Press(f.btnDetailedClose)
+            Click(f.btnDetailedClose)
             Assert.Equal("Closed (1)", f.lblDetailedState.Text)
 
             Weigh("back", "1250")
             DetailedStart(f, 1, "back")
             Assert.Equal("15.000", f.lblDetailedMaxWeight.Text)
-            Press(f.btnDetailedScaleWeight)
+            Click(f.btnDetailedScaleWeight)
             Assert.Equal("1.250 kg", f.lblDetailedWeightData.Text)
-            Press(f.btnDetailedZeroScale)
+            Click(f.btnDetailedZeroScale)
             Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
             Weigh("back", "1500")
-            Press(f.btnDetailedScaleWeight)
+            Click(f.btnDetailedScaleWeight)
             Assert.Equal("0.250 kg", f.lblDetailedWeightData.Text)
-            Press(f.btnDetailedClose)
+            Click(f.btnDetailedClose)
             Assert.Equal("Closed (1)", f.lblDetailedState.Text)
         Finally
             CloseMain(f)
@@ -188,26 +161,26 @@ Public Class DetailedTestTests
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
             DetailedStart(f, 0, "front")
-            Press(f.chkDetailedFreezeEvents)
-            Press(f.chkDetailedDataEventAlways)
+            Click(f.chkDetailedFreezeEvents)
+            Click(f.chkDetailedDataEventAlways)
             Assert.True(f.chkDetailedDataEvent.Checked)
             Scan("front", "111")
             Scan("front", "222")
             Assert.True(Pump(2000, Function() f.lblDetailedScanDataCount.Text = "2"))
             Assert.Equal("", f.lblDetailedScanData.Text)
-            Press(f.chkDetailedFreezeEvents)
+            Click(f.chkDetailedFreezeEvents)
             Assert.True(Pump(1000, Function() f.lblDetailedScanData.Text = "222"))
             Assert.True(Pump(1000, Function() f.lblDetailedScanDataCount.Text = "0"))
 
-            Press(f.chkDetailedAutoDisable)
+            Click(f.chkDetailedAutoDisable)
             Scan("front", "333")
             Assert.True(Pump(2000, Function() f.lblDetailedScanData.Text = "333"))
             Scan("front", "444")
             Assert.False(Pump(500, Function() f.lblDetailedScanData.Text = "444"))
-            Press(f.btnDetailedEnable)
+            Click(f.btnDetailedEnable)
             Scan("front", "555")
             Assert.True(Pump(2000, Function() f.lblDetailedScanData.Text = "555"))
-            Press(f.btnDetailedClose)
+            Click(f.btnDetailedClose)
         Finally
             CloseMain(f)
         End Try
@@ -221,25 +194,25 @@ Public Class DetailedTestTests
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
             DetailedStart(f, 1, "back")
-            Press(f.chkDetailedAsyncScale)
-            Press(f.btnDetailedScaleWeight)
+            Click(f.chkDetailedAsyncScale)
+            Click(f.btnDetailedScaleWeight)
             Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
             Assert.True(Pump(3000, Function() f.lblDetailedResultCode.Text = "Timeout (112)"))
             Assert.Equal("Timed Out (1000 milliseconds)", f.lblDetailedWeightData.Text)
-            Press(f.btnDetailedScaleWeight)
+            Click(f.btnDetailedScaleWeight)
             Weigh("back", "750")
             Assert.True(Pump(2000, Function() f.lblDetailedWeightData.Text = "0.75 lb"))
 
-            Press(f.btnDetailedDisable)
-            Press(f.chkDetailedStatusNotify)
+            Click(f.btnDetailedDisable)
+            Click(f.chkDetailedStatusNotify)
             Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
-            Press(f.btnDetailedEnable)
+            Click(f.btnDetailedEnable)
             Weigh("back", "4000")
             Assert.True(Pump(2000, Function() f.lblDetailedWeightData.Text = "4.00 lb"))
-            Press(f.chkDetailedStatusNotify)
+            Click(f.chkDetailedStatusNotify)
             Assert.Equal("Illegal (106)", f.lblDetailedResultCode.Text)
             Assert.True(f.chkDetailedStatusNotify.Checked)
-            Press(f.btnDetailedClose)
+            Click(f.btnDetailedClose)
         Finally
             CloseMain(f)
         End Try
@@ -252,29 +225,29 @@ Public Class DetailedTestTests
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
             DetailedStart(f, 0, "stats")
-            Press(f.chkDetailedDataEvent)
+            Click(f.chkDetailedDataEvent)
             Scan("stats", "012345678905")
             Assert.True(Pump(2000, Function() f.lblDetailedScanData.Text <> ""))
             Dim stats As String = Nothing, code As String = Nothing
-            InDialog(Of OposAdmin.RetrieveStatisticsForm)(Sub(d)
-                                                              Press(d.btnRetrieveStatistics)
+            OnDialog(Of OposAdmin.RetrieveStatisticsForm)(Sub(d)
+                                                              Click(d.btnRetrieveStatistics)
                                                               stats = d.txtStats.Text
                                                               code = d.lblRetrieveStatsResultCode.Text
-                                                          End Sub, Sub() Press(f.btnDetailedRetrieveStatistics))
+                                                          End Sub, Sub() Click(f.btnDetailedRetrieveStatistics))
             Assert.Contains(vbCrLf & "   <Equipment>", stats)
             Assert.Contains(vbCrLf & "      <ModelName>Focus/1690 (stats)</ModelName>", stats)
             Assert.Contains("<Name>GoodScanCount</Name>" & vbCrLf & "   <Value>1</Value>", stats)
             Assert.Equal("Success (0)", code)
 
             f.lblDetailedResultCode.Text = ""
-            InDialog(Of OposAdmin.DirectIOForm)(Sub(d)
+            OnDialog(Of OposAdmin.DirectIOForm)(Sub(d)
                                                     d.txtEventNumber.Text = "5"
                                                     d.txtData.Text = "7"
                                                     d.txtString.Text = "abc"
-                                                    Press(d.btnSend)
-                                                End Sub, Sub() Press(f.btnDetailedDirectIO))
+                                                    Click(d.btnSend)
+                                                End Sub, Sub() Click(f.btnDetailedDirectIO))
             Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
-            Press(f.btnDetailedClose)
+            Click(f.btnDetailedClose)
         Finally
             CloseMain(f)
         End Try
@@ -290,7 +263,7 @@ Public Class DeviceInformationTests
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
             f.lstInfoDeviceType.SelectedIndex = 0
-            Press(f.btnUpdateInfo)
+            Click(f.btnUpdateInfo)
             Assert.Equal("Focus/1690 (front)", f.lblInfoDeviceName.Text)
             Assert.Equal("Front lane", f.lblInfoDeviceDescription.Text)
             Assert.Equal("1.012.003", f.lblInfoSOVersion.Text)
@@ -300,16 +273,16 @@ Public Class DeviceInformationTests
 
             Registry.LocalMachine.DeleteSubKeyTree(ScaleKey & "gone")
             f.lstInfoDeviceType.SelectedIndex = 1
-            Press(f.btnUpdateInfo)
+            Click(f.btnUpdateInfo)
             Assert.Equal("Unable to open device (109)", f.lblInfoDeviceName.Text)
 
             f.lstSimpleDeviceName(0).SelectedItem = "front"
-            Answering(DialogResult.OK, Sub() Press(f.btnStartSimpleScanner))
+            Answering(DialogResult.OK, Sub() Click(f.btnStartSimpleScanner))
             f.lstInfoDeviceType.SelectedIndex = 0
-            Answering(DialogResult.OK, Sub() Press(f.btnUpdateInfo))
+            Answering(DialogResult.OK, Sub() Click(f.btnUpdateInfo))
             Assert.StartsWith("OPOS Notification: In order to update information about device", Answered.Single())
             Assert.Equal("", f.lblInfoDeviceName.Text)
-            Press(f.btnStopSimpleScanner)
+            Click(f.btnStopSimpleScanner)
         Finally
             CloseMain(f)
         End Try

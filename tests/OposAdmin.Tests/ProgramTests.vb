@@ -1,9 +1,4 @@
 Public Class ProgramTests
-    ''' <summary>Raises Click the way a mouse click on the control does (a disabled button raises none).</summary>
-    Private Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>The configuration map the scanner on the port returns: hex byte pairs, then the 6-character software number.</summary>
     Private Shared Function Map() As Byte()
         Return Enumerable.Range(0, 1542).Select(Function(i) CByte((i * 7 + 3) Mod 256)).ToArray()

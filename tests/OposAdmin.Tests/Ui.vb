@@ -66,6 +66,41 @@ Friend Module Ui
     ''' <summary>Clicks a control as the pointer does, through its OnClick.</summary>
     Public Sub Click(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Pump(100)
+    End Sub
+
+    ''' <summary>
+    ''' Runs an action that shows a modal dialog of type T; when the dialog shows, act is run on it
+    ''' and the dialog is closed if act left it open. An exception in act is thrown afterwards.
+    ''' </summary>
+    Public Sub OnDialog(Of T As Form)(ByVal act As Action(Of T), ByVal action As Action)
+        Dim failure As Exception = Nothing
+        Dim seen As Boolean = False
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms
+                                    If TypeOf f Is T AndAlso f.Visible Then
+                                        tm.Stop()
+                                        seen = True
+                                        Try
+                                            act(DirectCast(f, T))
+                                        Catch ex As Exception
+                                            failure = ex
+                                        End Try
+                                        If f.Visible Then f.Close()
+                                        Exit For
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+        Try
+            action()
+        Finally
+            tm.Stop()
+            tm.Dispose()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception("in dialog", failure)
+        Assert.True(seen, GetType(T).Name & " did not open")
     End Sub
 
     ''' <summary>Finds the open window of the given type.</summary>
