@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-''' <summary>Presses the program's buttons and works its dialogs as a user does.</summary>
+''' <summary>Feeds the device stand-ins and opens devices on the Detailed Test tab.</summary>
 Friend Module OposUi
     Public Sub Scan(ByVal profile As String, ByVal label As String)
         IO.File.AppendAllText(DeviceFile(profile & ".scan"), label & vbLf)
