@@ -8,8 +8,8 @@ Imports System.Collections.Generic
 Friend Module Ui
     Public Const ScannerKey As String = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\"
     Public Const ScaleKey As String = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\"
-    Public Const AdminKey As String = "Software\Honeywell Scanning and Mobility\MetrOPOS 2"
-    Public Const ServiceInfoKey As String = "SOFTWARE\OLEForRetail\ServiceInfo\Honeywell Scanning and Mobility"
+    Public Const AdminKey As String = OposAdmin.OposTools.OposRegistry.RegPathOposAdmin
+    Public Const ServiceInfoKey As String = OposAdmin.OposTools.OposRegistry.RegPathRootServiceInfo
 
     ''' <summary>Message boxes answered so far: caption and text.</summary>
     Public ReadOnly Answered As New List(Of String)
@@ -17,7 +17,7 @@ Friend Module Ui
     ''' <summary>Empties the registry the program uses and the stand-in folder; the wizard stays off unless asked.</summary>
     Public Sub FreshRegistry(Optional ByVal wizard As Boolean = False)
         For Each root As RegistryKey In {Registry.LocalMachine, Registry.CurrentUser}
-            For Each name As String In {"SOFTWARE\OLEForRetail", "Software\Honeywell Scanning and Mobility"}
+            For Each name As String In {"SOFTWARE\OLEForRetail", AdminKey}
                 Try
                     root.DeleteSubKeyTree(name)
                 Catch ex As ArgumentException
