@@ -34,14 +34,10 @@ namespace Microsoft.VisualBasic.Compatibility.VB6
         /// VB6 Format. With '&amp;' character placeholders the text fills them from the right, one
         /// character each; placeholders left over show nothing, extra characters go to the first one,
         /// and the other characters of the format are shown as they are: 1012003 with "&amp;&amp;&amp;.&amp;&amp;&amp;.&amp;&amp;&amp;"
-        /// gives 1.012.003. Other formats are those of Strings.Format.
+        /// gives 1.012.003.
         /// </summary>
         public static string Format(object expression, string style)
         {
-            if (style.IndexOf('&') < 0)
-            {
-                return Strings.Format(expression, style);
-            }
             string text = Conversions.ToString(expression);
             int first = style.IndexOf('&');
             int next = text.Length;

@@ -3,9 +3,8 @@
 //
 // Use: a wrapper derives from OposStandIns.AxHost (one line `using AxHost = OposStandIns.AxHost;`)
 // and passes its class id to the constructor. The public class of this assembly whose [Guid] equals
-// that class id is the control object: it is created (Activator) at EndInit, or at handle creation
-// or the first GetOcx() if EndInit never ran; then AttachInterfaces() and CreateSink() are called,
-// as AxHost calls them. Dispose calls DetachSink(). The host control itself is invisible at run
+// that class id is the control object: it is created (Activator) at EndInit; then AttachInterfaces()
+// and CreateSink() are called, as AxHost calls them. Dispose calls DetachSink(). The host control itself is invisible at run
 // time. ConnectionPointCookie advises a sink on the object's IConnectionPointContainer
 // (see StandInEvents for the object side).
 using System;
@@ -43,14 +42,7 @@ namespace OposStandIns
 
         protected object GetOcx()
         {
-            CreateOcx();
             return ocx;
-        }
-
-        protected override void OnHandleCreated(EventArgs e)
-        {
-            CreateOcx();
-            base.OnHandleCreated(e);
         }
 
         private void CreateOcx()

@@ -43,9 +43,6 @@ namespace OposStandIns
             poll.Tick += (sender, e) => Poll();
         }
 
-        /// <summary>The open profile's name, null while closed.</summary>
-        protected string ProfileName => name;
-
         /// <summary>A value of the profile key read at Open, or null.</summary>
         protected string Profile(string valueName)
         {

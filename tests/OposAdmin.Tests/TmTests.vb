@@ -128,9 +128,16 @@ Public Class TmTests
             Dim editor As UITypeEditor = CType(pd.GetEditor(GetType(UITypeEditor)), UITypeEditor)
             Dim ctx As New EditorContext With {.Instance = b, .PropertyDescriptor = pd}
             Assert.Equal(UITypeEditorEditStyle.Modal, editor.GetEditStyle(ctx))
-            Dim value As Object = AnsweringTextForm("new", False, Function() editor.EditValue(ctx, ctx, b.ToolTipText))
+            Dim value As Object = Nothing
+            OnDialog(Of TmPropertyTextForm)(Sub(tf)
+                                                tf.txtInput.Text = "new"
+                                                tf._bntCancel.PerformClick()
+                                            End Sub, Sub() value = editor.EditValue(ctx, ctx, b.ToolTipText))
             Assert.Equal("old", value)
-            value = AnsweringTextForm("new", True, Function() editor.EditValue(ctx, ctx, b.ToolTipText))
+            OnDialog(Of TmPropertyTextForm)(Sub(tf)
+                                                tf.txtInput.Text = "new"
+                                                tf._bntOK.PerformClick()
+                                            End Sub, Sub() value = editor.EditValue(ctx, ctx, b.ToolTipText))
             pd.SetValue(b, value)
             Assert.Equal("new", b.ToolTipText)
         End Using
@@ -151,27 +158,6 @@ Public Class TmTests
     Private Shared Sub Raise(ByVal c As Control, ByVal onEvent As String)
         GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
-
-    ''' <summary>Runs an edit and answers the text form it shows: types the text, then OK or Cancel.</summary>
-    Private Shared Function AnsweringTextForm(ByVal text As String, ByVal ok As Boolean, ByVal edit As Func(Of Object)) As Object
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms
-                                   Dim tf As TmPropertyTextForm = TryCast(d, TmPropertyTextForm)
-                                   If tf IsNot Nothing AndAlso tf.Visible Then
-                                       tf.txtInput.Text = text
-                                       If ok Then tf._bntOK.PerformClick() Else tf._bntCancel.PerformClick()
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            Return edit()
-        Finally
-            t.Dispose()
-        End Try
-    End Function
 
     ''' <summary>What a PropertyGrid gives an editor: the property's context and the dialog service.</summary>
     Private Class EditorContext
