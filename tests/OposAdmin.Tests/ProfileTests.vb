@@ -13,7 +13,7 @@ Public Class ProfileTests
     End Sub
 
     <Fact>
-    Public Sub NewScannerSerialAndUsbAreSavedAndListed()
+    Public Sub NewSerialScannerIsSavedAndListed()
         FreshRegistry()
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
@@ -28,13 +28,6 @@ Public Class ProfileTests
             Assert.Equal("0", ReadValue(ScannerKey & "front", "ScaleType"))
             Assert.Equal("MetroSO.dll", ReadValue(ScannerKey & "front", "Service"))
             AssertListed(f, 0, "front", True)
-
-            f.txtNewDeviceName.Text = "back"
-            f.lstNewInterface.SelectedIndex = 2
-            Answering(DialogResult.OK, Sub() Click(f.btnSaveNewProfile))
-            Assert.Equal("3", ReadValue(ScannerKey & "back", "Scanner Version"))
-            Assert.Null(ReadValue(ScannerKey & "back", "Serial Port"))
-            AssertListed(f, 0, "back", True)
         Finally
             CloseMain(f)
         End Try

@@ -134,6 +134,8 @@ Public Class ProgramTests
             Assert.Contains(Answered, Function(a) a.StartsWith("OPOS Information: If not already configured") AndAlso a.Contains("POS USB driver"))
             Assert.Null(Dialog())
             Assert.Equal(Hex(Map(), " ") & "400312", IO.File.ReadAllText(DeviceFile("COM3.cfg")))
+            Assert.Equal("3", ReadValue(ScannerKey & "front", "Scanner Version"))
+            Assert.Null(ReadValue(ScannerKey & "front", "Serial Port"))
         Finally
             Done(f)
         End Try
