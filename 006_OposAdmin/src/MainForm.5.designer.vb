@@ -568,7 +568,7 @@ Partial Class MainForm
         Me._fraExistingDeviceInfo_0.Controls.Add(Me._Label_57)
         Me._fraExistingDeviceInfo_0.Controls.Add(Me._Label_56)
         Me._fraExistingDeviceInfo_0.Controls.Add(Me._Label_9)
-        Me._fraExistingDeviceInfo_0.Controls.Add(Me._fraExistingDeviceInfo_1)
+        Me.uxGrboxOption_1.Controls.Add(Me._fraExistingDeviceInfo_1)
         Me._fraExistingDeviceInfo_0.Cursor = System.Windows.Forms.Cursors.Default
         Me._fraExistingDeviceInfo_0.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._fraExistingDeviceInfo_0.ForeColor = System.Drawing.SystemColors.ControlText
@@ -628,7 +628,7 @@ Partial Class MainForm
         Me._fraExistingDeviceInfo_1.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._fraExistingDeviceInfo_1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.fraExistingDeviceInfo.SetIndex(Me._fraExistingDeviceInfo_1, CType(1, Short))
-        Me._fraExistingDeviceInfo_1.Location = New System.Drawing.Point(0, 0)
+        Me._fraExistingDeviceInfo_1.Location = New System.Drawing.Point(8, 148)
         Me._fraExistingDeviceInfo_1.Name = "_fraExistingDeviceInfo_1"
         Me._fraExistingDeviceInfo_1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._fraExistingDeviceInfo_1.Size = New System.Drawing.Size(316, 136)

@@ -25,7 +25,7 @@ Partial Friend Class MainForm
             MsgBox("In order to update information about device, " & vbNewLine & "you need to close all running tests and then " & vbNewLine & "press this button again. " & vbNewLine, MsgBoxStyle.Exclamation, "OPOS Notification")
         Else
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
-            ' DeviceIndex is the control-array index of the info list last changed: 0 reads the
+            ' DeviceIndex is the device type shown on the tab: 0 reads the
             ' scanner, 1 the scale, and any other value leaves the labels reset.
             Select Case DeviceIndex
                 Case 0
@@ -66,9 +66,9 @@ Partial Friend Class MainForm
 
 	Private Sub lstInfoDeviceName_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstInfoDeviceName.SelectedIndexChanged
 		ResetDeviceInfoLabels()
-		' GetIndex gives the array index of the combo that raised the event. It matches the device
-		' type because LoadDeviceLists fills each combo by DeviceType.
-		DeviceIndex = lstInfoDeviceName.GetIndex(eventSender)
+		' The shown device type is taken, not the combo that raised the event: deleting or adding a
+		' profile also changes the hidden combo of the other type.
+		DeviceIndex = lstInfoDeviceType.SelectedIndex
 	End Sub
 
     Private Function GetNewDeviceSettings() As _CDevice

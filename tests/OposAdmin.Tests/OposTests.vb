@@ -263,6 +263,8 @@ Public Class DeviceInformationTests
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
             f.lstInfoDeviceType.SelectedIndex = 0
+            ' Deleting or adding a scale profile moves the hidden scale list; the shown scanner is still read.
+            f.lstInfoDeviceName(1).SelectedIndex = 0
             Click(f.btnUpdateInfo)
             Assert.Equal("Focus/1690 (front)", f.lblInfoDeviceName.Text)
             Assert.Equal("Front lane", f.lblInfoDeviceDescription.Text)

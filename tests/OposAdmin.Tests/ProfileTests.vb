@@ -121,8 +121,16 @@ Public Class ProfileTests
         WriteProfile(ScannerKey & "front", "", "Nordaria.Opos.Scanner", "Model", "Stratos 20xx/21xx/23xx", "Serial Port", "3",
                      "Scanner Version", "0", "ScaleType", "1", "WeightUnit", "1", "Display", "1", "Allow Control Characters", "1")
         WriteProfile(ScannerKey & "old", "", "Nordaria.OPOS.Scanner.Serial", "ModelNumber", "MS3480", "SerialPort", "COM2")
+        WriteProfile(ScaleKey & "deli", "", "Nordaria.Opos.Scale", "WeightUnit", "1")
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
+            f.uxTabControl.SelectedIndex = 1
+            f.lstExistingDeviceType.SelectedIndex = 1
+            Pump(100)
+            Assert.True(f.lstExistingScaleWeightUnit(1).Visible)
+            Assert.Equal(1, f.lstExistingScaleWeightUnit(1).SelectedIndex)
+            f.lstExistingDeviceType.SelectedIndex = 0
+
             Dim list As ComboBox = f.lstExistingDeviceName(0)
             list.SelectedIndex = Array.IndexOf(Names(list), "front")
             Pump(100)
