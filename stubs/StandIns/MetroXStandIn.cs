@@ -3,7 +3,9 @@
 // $OPOS_STANDIN_DIR (default: the program's folder) is the configuration memory of the scanner on
 // port n (ComPort): GetSettings returns the file's text in ScannerConfig (hex byte pairs, then the
 // 6-character software number); no file: no scanner on that port, and GetSettings and SendSettings
-// return false. SendSettings stores ScannerConfig, exactly as it was given, in that file. Failures
+// return false. SendSettings programs the scanner as it would be: the hex byte pairs in
+// ScannerConfig that follow the command prefixes ("!@#3," and "APM") replace the memory's bytes,
+// and the software number stays, so a later GetSettings reads the programmed memory. Failures
 // are told by those results, which is how callers see them; errToss, whose error object nobody
 // reads, is not raised, but its connection point is there for the wrapper's sink.
 using System;
@@ -48,7 +50,11 @@ namespace OposStandIns
         public bool SendSettings()
         {
             if (!File.Exists(ConfigFile)) return false;
-            File.WriteAllText(ConfigFile, ScannerConfig);
+            string memory = File.ReadAllText(ConfigFile);
+            string bytes = ScannerConfig;
+            foreach (string prefix in new[] { "!@#3,", "APM" })
+                if (bytes.StartsWith(prefix)) bytes = bytes.Substring(prefix.Length);
+            File.WriteAllText(ConfigFile, bytes + memory.Substring(memory.Length - 6));
             return true;
         }
 

@@ -43,7 +43,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub ProgramReadsChangesAndSendsTheConfiguration()
+    Public Sub ProgramReadsChangesAndSendsTheConfigurationTwice()
         FreshRegistry()
         Scanner(3, "400312")
         Dim f As OposAdmin.MainForm = OpenMain()
@@ -64,7 +64,16 @@ Public Class ProgramTests
             b(248) = b(248) Or CByte(8)
             b(409) = (b(409) Or CByte(16)) And CByte(&HF8)
             b(410) = b(410) Or CByte(1)
-            Assert.Equal("APM" & Hex(b, ""), IO.File.ReadAllText(DeviceFile("COM3.cfg")))
+            Assert.Equal("APM" & Hex(b, ""), Dialog().MetroX.ScannerConfig)
+            Assert.Equal(Hex(b, "") & "400312", IO.File.ReadAllText(DeviceFile("COM3.cfg")))
+            CloseDialog()
+
+            ' The programmed scanner keeps its memory format and software number, so it can be programmed again.
+            f.ChkCtrlCharMenuItem.Checked = False
+            Click(f.btnNewProgram)
+            Assert.True(Dialog().fraSuccess.Visible)
+            b(277) = 0
+            Assert.Equal(Hex(b, "") & "400312", IO.File.ReadAllText(DeviceFile("COM3.cfg")))
             CloseDialog()
         Finally
             Done(f)
@@ -113,7 +122,7 @@ Public Class ProgramTests
             Click(f.btnExistingProgram)
             Assert.True((Now - started).TotalMilliseconds >= 5000)
             Assert.True(Dialog().fraSuccess.Visible)
-            Assert.Matches("^[0-9A-F]{3084}$", IO.File.ReadAllText(DeviceFile("COM3.cfg")))
+            Assert.Matches("^[0-9A-F]{3084}$", Dialog().MetroX.ScannerConfig)
             Assert.True(f.btnExistingProgram.Enabled)
             CloseDialog()
         Finally
@@ -153,7 +162,7 @@ Public Class ProgramTests
                 NewScanner(f, c(0))
                 Click(f.btnNewProgram)
                 Assert.Equal(c(2) IsNot Nothing, Dialog().fraSuccess.Visible)
-                Dim sent As String = IO.File.ReadAllText(DeviceFile("COM3.cfg"))
+                Dim sent As String = Dialog().MetroX.ScannerConfig
                 If c(2) IsNot Nothing Then Assert.Equal(c(2), sent.Substring(0, sent.Length - 3084))
                 CloseDialog()
             Next
