@@ -857,14 +857,10 @@ AddError2:
                 ResetNewFrame()
             End If
         Else
-            ' For a new profile, the name is added to all four name lists and to colDevices so
-            ' that every tab shows the same profiles.
+            ' For a new profile, AddDevice adds the name to all four name lists and to colDevices so
+            ' that every tab shows the same profiles, and chooses it on each list that was empty.
             DeviceSettings.SaveDevice(False)
-            lstExistingDeviceName(DeviceType).Items.Add(DeviceSettings.DeviceName)
-            lstSimpleDeviceName(DeviceType).Items.Add(DeviceSettings.DeviceName)
-            lstDetailedDeviceName(DeviceType).Items.Add(DeviceSettings.DeviceName)
-            lstInfoDeviceName(DeviceType).Items.Add(DeviceSettings.DeviceName)
-            colDevices.Add(DeviceSettings, DeviceName)
+            AddDevice(DeviceSettings)
             bShowCreated = True
             ' Index 0 of lstNewScale means no scale, so only a scanner with an attached scale
             ' opens the scale dialog.

@@ -165,9 +165,9 @@ Private Sub RemoveComboItem(ByRef CB As System.Windows.Forms.ComboBox, ByRef Rem
 	
 	Dim Index As Short
 	
-	' FindString matches the first item that starts with the text, ignoring case, and returns -1
-	' when none does. RemoveAt(-1) then throws.
-	Index = CB.FindString(Remove)
+	' FindStringExact matches the first item whose whole text is the text, ignoring case, and
+	' returns -1 when none does. RemoveAt(-1) then throws.
+	Index = CB.FindStringExact(Remove)
 	CB.Items.RemoveAt(Index)
 	' When the last item is removed, the combo is left with no selection.
 	If CB.Items.Count > 0 Then CB.SelectedIndex = 0

@@ -28,6 +28,13 @@ Public Class ProfileTests
             Assert.Equal("0", ReadValue(ScannerKey & "front", "ScaleType"))
             Assert.Equal("MetroSO.dll", ReadValue(ScannerKey & "front", "Service"))
             AssertListed(f, 0, "front", True)
+
+            ' The first profile is chosen on every tab, so it can be opened and read without choosing it.
+            Click(f.btnDetailedOpen)
+            Assert.Equal("Success (0)", f.lblDetailedResultCode.Text)
+            Click(f.btnDetailedClose)
+            Click(f.btnUpdateInfo)
+            Assert.Equal("Focus/1690 (front)", f.lblInfoDeviceName.Text)
         Finally
             CloseMain(f)
         End Try
@@ -158,6 +165,25 @@ Public Class ProfileTests
             Assert.Contains(Answered, Function(a) a.StartsWith("Delete OPOS Profile?"))
             Assert.Null(Registry.LocalMachine.OpenSubKey(ScannerKey & "old"))
             AssertListed(f, 0, "old", False)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeletingANameTakesOnlyThatNameOffTheLists()
+        FreshRegistry()
+        WriteProfile(ScannerKey & "front1", "", "Nordaria.Opos.Scanner", "Model", "Focus/1690")
+        Dim f As OposAdmin.MainForm = OpenMain()
+        Try
+            f.txtNewDeviceName.Text = "front"
+            Answering(DialogResult.No, Sub() Click(f.btnSaveNewProfile))
+            f.uxTabControl.SelectedIndex = 1
+            f.lstExistingDeviceName(0).SelectedItem = "front"
+            Answering(DialogResult.Yes, Sub() Click(f.btnExistingDelete))
+            Assert.Null(Registry.LocalMachine.OpenSubKey(ScannerKey & "front"))
+            AssertListed(f, 0, "front", False)
+            AssertListed(f, 0, "front1", True)
         Finally
             CloseMain(f)
         End Try
