@@ -58,7 +58,7 @@ Class CScanner1
 					_CDevice_ConfigurationType = modConstants.ConfigTypes.ConfigOld512
 				Case "Orbit/7120"
 					_CDevice_ConfigurationType = modConstants.ConfigTypes.ConfigOld512
-				Case "Orbit/7180"
+				Case "OrbitCG/7180"
 					_CDevice_ConfigurationType = modConstants.ConfigTypes.ConfigOld512
 				Case "Argus/7220"
 					_CDevice_ConfigurationType = modConstants.ConfigTypes.ConfigOld512
@@ -323,6 +323,13 @@ Class CScanner1
 		str = StripComment(obj.GetValue(LogVerbosityKey))
 		' An empty value keeps the current level rather than resetting it.
 		If str <> "" Then m_intLogLevel = CShort(str)
+		' A missing value reads as 0.
+		m_VendorEnforcement = CShort("0" & obj.GetValue(VendorEnforcementKey))
+		m_MX009Handling = CShort("0" & obj.GetValue(MX009HandlingKey))
+		m_intSScaleType = CShort("0" & obj.GetValue(SScaleTypeKey))
+		m_intSWeightUnit = CShort("0" & obj.GetValue(SWeightUnitKey))
+		m_intSDisplay = CShort("0" & obj.GetValue(SDisplayKey))
+		m_intCtrlChar = CShort("0" & obj.GetValue(AllowCtrlCharsKey))
 		
 		On Error GoTo ErrorLoadingScann3
 		str = StripComment(obj.GetValue(SerialPortKey))
@@ -378,6 +385,12 @@ ErrorLoadingScann3:
 		' Stored as "COM" plus the number. Load strips exactly three characters, so both formats
 		' must change together.
 		obj.SetValue(SerialPortKey, "COM" & CStr(m_intSerialPort))
+		obj.SetValue(VendorEnforcementKey, CStr(m_VendorEnforcement))
+		obj.SetValue(MX009HandlingKey, CStr(m_MX009Handling))
+		obj.SetValue(SScaleTypeKey, CStr(m_intSScaleType))
+		obj.SetValue(SWeightUnitKey, CStr(m_intSWeightUnit))
+		obj.SetValue(SDisplayKey, CStr(m_intSDisplay))
+		obj.SetValue(AllowCtrlCharsKey, CStr(m_intCtrlChar))
 		
 		obj.SetValue("Service", "MTLGScan.dll")
 		

@@ -277,6 +277,9 @@ Friend Class CScanner2
 		m_intSWeightUnit = CShort("0" & objRegistry.GetValue(SWeightUnitKey))
 		m_intSDisplay = CShort("0" & objRegistry.GetValue(SDisplayKey))
 		m_intCtrlChar = CShort("0" & objRegistry.GetValue(AllowCtrlCharsKey))
+		m_intLogLevel = CShort("0" & objRegistry.GetValue(LogVerbosityKey))
+		m_VendorEnforcement = CShort("0" & objRegistry.GetValue(VendorEnforcementKey))
+		m_MX009Handling = CShort("0" & objRegistry.GetValue(MX009HandlingKey))
 		objRegistry = Nothing
 	End Function
 	
@@ -315,6 +318,9 @@ Friend Class CScanner2
 		objRegistry.SetValue(SWeightUnitKey, CStr(m_intSWeightUnit))
 		objRegistry.SetValue(SDisplayKey, CStr(m_intSDisplay))
 		objRegistry.SetValue(AllowCtrlCharsKey, CStr(m_intCtrlChar))
+		objRegistry.SetValue(LogVerbosityKey, CStr(m_intLogLevel))
+		objRegistry.SetValue(VendorEnforcementKey, CStr(m_VendorEnforcement))
+		objRegistry.SetValue(MX009HandlingKey, CStr(m_MX009Handling))
 		
 		objRegistry = Nothing
 	End Function

@@ -11,10 +11,12 @@ Friend Class DirectIOForm
 		Dim EventNumber, Data As Integer
 		Dim pString As String
 		
-		' CInt throws on text outside the Integer range or on pasted non-digits, since the key
-		' filter only blocks typed characters.
-		EventNumber = CInt(txtEventNumber.Text)
-		Data = CInt(txtData.Text)
+		' The key filter only blocks typed characters, so pasted non-digits or a number outside
+		' the Integer range are reported and nothing is sent.
+		If Not (Integer.TryParse(txtEventNumber.Text, EventNumber) And Integer.TryParse(txtData.Text, Data)) Then
+			MsgBox("Event Number and pData must be whole numbers up to " & Integer.MaxValue & ".", MsgBoxStyle.Exclamation, "Direct IO")
+			Exit Sub
+		End If
 		pString = txtString.Text
 		
         ' Any other device type sends nothing, yet the form still closes.

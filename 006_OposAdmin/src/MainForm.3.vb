@@ -59,8 +59,10 @@ Partial Friend Class MainForm
                 .key = "Software\Honeywell Scanning and Mobility\MetrOPOS 2"
                 ' Position is stored in twips and converted back to pixels on load, so both sides
                 ' must use the same conversion.
-                .SetValue("Left", OposTools.OposManager.PixelsToTwips(Me.Left))
-                .SetValue("Top", OposTools.OposManager.PixelsToTwips(Me.Top))
+                ' A minimized or maximized window keeps its normal position in RestoreBounds.
+                Dim Position As Rectangle = If(Me.WindowState = FormWindowState.Normal, Me.Bounds, Me.RestoreBounds)
+                .SetValue("Left", OposTools.OposManager.PixelsToTwips(Position.Left))
+                .SetValue("Top", OposTools.OposManager.PixelsToTwips(Position.Top))
                 .SetValue("SelectedTab", uxTabControl.SelectedIndex)
             End With
             oReg = Nothing

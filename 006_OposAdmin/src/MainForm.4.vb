@@ -6,6 +6,9 @@ Partial Friend Class MainForm
 	
 	' Detailed Tab
 	
+	' The profile the Detailed tab last opened, so that choosing another name releases it.
+	Private m_DetailedDevice As _CDevice
+	
 	Private Sub DetailedOpen()
 		Dim ScanObj As _CDevice
 		
@@ -42,6 +45,7 @@ Partial Friend Class MainForm
 			If DetailScan.OpenResult = 0 Then
 				ScanObj.InUse = True
 				bDeviceInUse = True
+				m_DetailedDevice = ScanObj
 			End If
 		Else
 			ScanObj = colDevices.Item("Scale" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
@@ -56,6 +60,7 @@ Partial Friend Class MainForm
 			If DetailScale.OpenResult = 0 Then
 				ScanObj.InUse = True
 				bDeviceInUse = True
+				m_DetailedDevice = ScanObj
 			End If
 		End If
 		' The reset reaches the device through the AutoDisable handler, for whichever type is
@@ -116,7 +121,7 @@ Partial Friend Class MainForm
 			colScaleSetup = New CommonPOSCode.CRegistry
 			colScaleSetup.AutoCreate = False
 			colScaleSetup.root = &H80000002
-			colScaleSetup.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\\" & strScaleName
+			colScaleSetup.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & strScaleName
 			' Only the default value of the service key is compared. A single fixed service name
 			' turns on the zero weight notice.
 			If colScaleSetup.GetValue("") = "Nordaria.Opos.Scale" Then
@@ -360,6 +365,8 @@ Partial Friend Class MainForm
 			DevObj = colDevices.Item("Scale" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
 			If Not (DetailScale.CtlState = OPOS_S_CLOSED) Then DetailScale.Close()
 		End If
+		' The device closed above is the one opened, not the newly chosen name.
+		If m_DetailedDevice IsNot Nothing AndAlso m_DetailedDevice.DeviceType = DevObj.DeviceType Then DevObj = m_DetailedDevice
 		DevObj.InUse = False
 		lblDetailedResultCode.Text = ""
 		lblDetailedState.Text = MakeStateCaption(OPOS_S_CLOSED)
@@ -546,14 +553,14 @@ Partial Friend Class MainForm
 		
 		If lstExistingDeviceName(lstExistingDeviceType.SelectedIndex).Items.Count > 0 Then lstExistingDeviceName(lstExistingDeviceType.SelectedIndex).SelectedIndex = 0
 		
-		' Program buttons are enabled only for a scanner on interface 0.
+		' Program buttons are enabled only for a scanner or a scale of type 0 on interface 0.
 		If lstExistingInterface.SelectedIndex = 0 Then
 			If lstExistingDeviceType.SelectedIndex = 0 Then
 				cmdExistingProgram.Enabled = True
 				btnExistingProgram.Enabled = True
 			Else
-				cmdExistingProgram.Enabled = False
-				btnExistingProgram.Enabled = False
+				cmdExistingProgram.Enabled = lstExistingScaleType.SelectedIndex = 0
+				btnExistingProgram.Enabled = lstExistingScaleType.SelectedIndex = 0
 			End If
 		Else
 			cmdExistingProgram.Enabled = False
@@ -607,8 +614,9 @@ Partial Friend Class MainForm
 				Me.imgExistingModelPicture.Image = My.Resources.scale
 				lstExistingScaleWeightUnit(1).SelectedIndex = CurScale.WeightUnit
 				lstExistingScaleDisplay(1).SelectedIndex = CurScale.Display
-				cmdExistingProgram.Enabled = False
-				btnExistingProgram.Enabled = False
+				' Only scale type 0 on interface 0 can be programmed.
+				cmdExistingProgram.Enabled = lstExistingScaleType.SelectedIndex = 0 And lstExistingInterface.SelectedIndex = 0
+				btnExistingProgram.Enabled = lstExistingScaleType.SelectedIndex = 0 And lstExistingInterface.SelectedIndex = 0
 			Case DeviceTypes.DeviceTypeScanner
 				CurScanner = CurDevice
 				lstLogLevel.SelectedIndex = CurScanner.LoggingLevel

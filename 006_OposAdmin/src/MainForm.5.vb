@@ -89,10 +89,9 @@ Partial Friend Class MainForm
     ''' <param name="eventArgs">The class which contains event data</param>
     ''' <remarks></remarks>
     Private Sub lstExistingScaleType_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstExistingScaleType.SelectedIndexChanged
-        ' Unlike the new-profile handler, this disables both program buttons for every scale type
-        ' and never enables them again.
-        cmdExistingProgram.Enabled = False 'The SP and AV scales can't be programmed
-        btnExistingProgram.Enabled = False
+        ' As in the new-profile handler, only scale type 0 can be programmed.
+        cmdExistingProgram.Enabled = lstExistingScaleType.SelectedIndex = 0 'The SP and AV scales can't be programmed
+        btnExistingProgram.Enabled = lstExistingScaleType.SelectedIndex = 0
         lstExistingScaleWeightUnit(1).Enabled = True
         lstExistingScaleDisplay(1).Enabled = True
     End Sub

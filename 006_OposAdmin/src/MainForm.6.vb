@@ -345,7 +345,7 @@ LoadScannerDevices_Error:
             Dim name As String
             KeyName = Key.GetSubKey(I - 1)
 
-            reg.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & "\" & KeyName
+            reg.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & KeyName
             name = reg.GetValue("")
             If name = "Nordaria.Opos.Scale" Then
                 CurDevice = New CScale2

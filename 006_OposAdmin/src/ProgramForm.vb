@@ -242,14 +242,17 @@ ErrorHandler:
                 byteTemp(24) = &H22
         End Select
 
-        '  Apply properties that are the same across all devices
-        If MainForm.ChkCtrlCharMenuItem.Checked = True Then
-            byteTemp(277) = &H80 ' Set to send control characters
-        Else
-            byteTemp(277) = &H0 ' Set to not send control characters
-        End If
+        '  Apply properties that are the same across all devices with the 1542-byte map; the
+        '  102-byte map of the old omni and single-line scanners ends before them
+        If UBound(byteTemp) >= 277 Then
+            If MainForm.ChkCtrlCharMenuItem.Checked = True Then
+                byteTemp(277) = &H80 ' Set to send control characters
+            Else
+                byteTemp(277) = &H0 ' Set to not send control characters
+            End If
 
-        byteTemp(180) = &H20 ' Disable Graphic Check
+            byteTemp(180) = &H20 ' Disable Graphic Check
+        End If
 
         ' Take the array of bytes and then push it back into the string
         Settings = ""

@@ -9,9 +9,9 @@ Friend Class RetrieveStatisticsForm
 	''' line and three-space indentation.
 	''' </summary>
 	Private Sub RetrieveStatistics()
-		Dim pos As Short
+		Dim pos As Integer
 		Dim result As Boolean
-		Dim TextLen As Short
+		Dim TextLen As Integer
 		Dim Found As Boolean
 		Dim instr_Renamed As String
 		

@@ -39,8 +39,8 @@ Public Class TmGradientButton
     Private bGrayscale As Boolean
 
     ''' <summary>
-    ''' Colours captured by the last MouseEnter while enabled. MouseLeave and the disabled branches
-    ''' restore from them; before any enter they hold Color.Empty.
+    ''' Colours captured by the last MouseEnter while enabled, or on disabling outside a hover.
+    ''' MouseLeave and the disabled branches restore from them; before either they hold Color.Empty.
     ''' </summary>
     Private OriginalForeColor As Color
     Private OriginalBorderColor As Color
@@ -322,6 +322,11 @@ Public Class TmGradientButton
                 If value Then
                     RenderPosImage()
                 Else
+                    ' Outside a hover the current colours are the ones RenderNegImage restores.
+                    If Not bHighlighted Then
+                        OriginalForeColor = TextForeColor
+                        OriginalBorderColor = BoarderColor
+                    End If
                     RenderNegImage()
                 End If
                 Me.Invalidate()
@@ -655,9 +660,9 @@ Public Class TmGradientButton
     Private Sub Controls_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles uxGradPanel.MouseUp
         If Me.Enabled Then
             ' Click is raised here from the panel's MouseUp, so a disabled button never raises
-            ' Click through the panel.
+            ' Click through the panel; only a left-button release over the panel clicks.
             Me.OnMouseUp(e)
-            Me.OnClick(e)
+            If e.Button = MouseButtons.Left AndAlso uxGradPanel.ClientRectangle.Contains(e.Location) Then Me.OnClick(e)
         End If
     End Sub
 
@@ -673,7 +678,9 @@ Public Class TmGradientButton
 
 
     Public Overloads Sub Render()
-        Render(Me.CreateGraphics)
+        Dim Gfx As Graphics = Me.CreateGraphics
+        Render(Gfx)
+        Gfx.Dispose()
     End Sub
 
     ''' <summary>
@@ -685,9 +692,8 @@ Public Class TmGradientButton
             bUpdating = True
             Me.RenderBackground()
             If Me.Image IsNot Nothing Then Me.RenderImage()
-            ' Text is drawn only when shown and non-empty. TextString must not be Nothing here, or
-            ' Equals throws.
-            If Me.TextShow AndAlso Not Me.TextString.Equals(String.Empty) Then Me.RenderText()
+            ' Text is drawn only when shown and neither Nothing nor empty.
+            If Me.TextShow AndAlso Not String.IsNullOrEmpty(Me.TextString) Then Me.RenderText()
             bUpdating = False
         End If
     End Sub

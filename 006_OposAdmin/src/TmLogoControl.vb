@@ -123,8 +123,8 @@ Public Class TmLogoControl
         uxLogoLink.MouseUp
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Me.OnMouseUp(e)
-            ' A left-button release on the label also raises the control's Click.
-            Me.OnClick(e)
+            ' A left-button release over the label also raises the control's Click.
+            If uxLogoLink.ClientRectangle.Contains(e.Location) Then Me.OnClick(e)
         End If
     End Sub
 

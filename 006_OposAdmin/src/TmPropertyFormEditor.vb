@@ -13,6 +13,9 @@ Public Class TmPropertyFormEditor
         myControl = New TmPropertyGridForm()
         myControl.Size = New Drawing.Size(300, 300)
         myControl.Text = PropertyName & " Editor"
+        ' The grid changes the object it shows, so it shows a copy where one can be made, and a
+        ' cancel leaves the old value as it was.
+        If TypeOf CurrentValue Is ICloneable Then CurrentValue = CType(CurrentValue, ICloneable).Clone()
         myControl.PropertyGrid.SelectedObject = CurrentValue
         Return myControl
     End Function

@@ -241,6 +241,11 @@ Public Class DetailedTestTests
 
             f.lblDetailedResultCode.Text = ""
             OnDialog(Of OposAdmin.DirectIOForm)(Sub(d)
+                                                    ' A number past the Integer range is reported and not sent.
+                                                    d.txtEventNumber.Text = "99999999999"
+                                                    Answering(DialogResult.OK, Sub() Click(d.btnSend))
+                                                    Assert.Contains(Answered, Function(a) a.StartsWith("Direct IO: Event Number and pData must be whole numbers"))
+                                                    Assert.Equal("", f.lblDetailedResultCode.Text)
                                                     d.txtEventNumber.Text = "5"
                                                     d.txtData.Text = "7"
                                                     d.txtString.Text = "abc"

@@ -126,9 +126,10 @@ Public Class ProfileTests
     Public Sub ModifyShowsSavesAndDeletesProfiles()
         FreshRegistry()
         WriteProfile(ScannerKey & "front", "", "Nordaria.Opos.Scanner", "Model", "Stratos 20xx/21xx/23xx", "Serial Port", "3",
-                     "Scanner Version", "0", "ScaleType", "1", "WeightUnit", "1", "Display", "1", "Allow Control Characters", "1")
-        WriteProfile(ScannerKey & "old", "", "Nordaria.OPOS.Scanner.Serial", "ModelNumber", "MS3480", "SerialPort", "COM2")
-        WriteProfile(ScaleKey & "deli", "", "Nordaria.Opos.Scale", "WeightUnit", "1")
+                     "Scanner Version", "0", "ScaleType", "1", "WeightUnit", "1", "Display", "1", "Allow Control Characters", "1",
+                     "Log Level", "2", "VendorEnforcement", "1", "MX009Handling", "1")
+        WriteProfile(ScannerKey & "old", "", "Nordaria.OPOS.Scanner.Serial", "ModelNumber", "MS3480", "SerialPort", "COM2", "MX009Handling", "1")
+        WriteProfile(ScaleKey & "deli", "", "Nordaria.Opos.Scale", "WeightUnit", "1", "Serial Port", "2")
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
             f.uxTabControl.SelectedIndex = 1
@@ -136,6 +137,10 @@ Public Class ProfileTests
             Pump(100)
             Assert.True(f.lstExistingScaleWeightUnit(1).Visible)
             Assert.Equal(1, f.lstExistingScaleWeightUnit(1).SelectedIndex)
+            Assert.True(f.btnExistingProgram.Enabled) ' a single-cable scale can be programmed
+            f.lstExistingScaleType.SelectedIndex = 1
+            f.lstExistingScaleType.SelectedIndex = 0
+            Assert.True(f.btnExistingProgram.Enabled)
             f.lstExistingDeviceType.SelectedIndex = 0
 
             Dim list As ComboBox = f.lstExistingDeviceName(0)
@@ -148,6 +153,9 @@ Public Class ProfileTests
             Assert.Equal(1, f.lstExistingScaleWeightUnit(0).SelectedIndex)
             Assert.Equal(1, f.lstExistingScaleDisplay(0).SelectedIndex)
             Assert.True(f.ChkCtrlCharMenuItem.Checked)
+            ' Saving keeps the values that the tab does not show.
+            Answering(DialogResult.OK, Sub() Click(f.btnExistingSave))
+            Assert.Equal({"2", "1", "1"}, {"Log Level", "VendorEnforcement", "MX009Handling"}.Select(Function(n) ReadValue(ScannerKey & "front", n)))
 
             list.SelectedIndex = Array.IndexOf(Names(list), "old")
             Pump(100)
@@ -157,6 +165,7 @@ Public Class ProfileTests
             Answering(DialogResult.OK, Sub() Click(f.btnExistingSave))
             Assert.Equal("COM5", ReadValue(ScannerKey & "old", "SerialPort"))
             Assert.Equal("MS3480", ReadValue(ScannerKey & "old", "ModelNumber"))
+            Assert.Equal("1", ReadValue(ScannerKey & "old", "MX009Handling"))
 
             For Each other As ComboBox In {f.lstSimpleDeviceName(0), f.lstDetailedDeviceName(0), f.lstInfoDeviceName(0)}
                 other.SelectedIndex = Array.IndexOf(Names(other), "old")
@@ -193,8 +202,11 @@ Public Class ProfileTests
     Public Sub ProfileInUseIsNotDeleted()
         FreshRegistry()
         WriteProfile(ScannerKey & "front", "", "Nordaria.Opos.Scanner", "Model", "Focus/1690", "Serial Port", "1", "Scanner Version", "1")
+        WriteProfile(ScannerKey & "back", "", "Nordaria.Opos.Scanner", "Model", "Focus/1690")
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
+            f.lstSimpleDeviceName(0).SelectedItem = "front"
+            f.lstExistingDeviceName(0).SelectedItem = "front"
             Answering(DialogResult.OK, Sub() Click(f.btnStartSimpleScanner))
             Assert.True(f.btnStopSimpleScanner.Enabled)
             Answering(DialogResult.Yes, Sub() Click(f.btnExistingDelete))
@@ -202,6 +214,13 @@ Public Class ProfileTests
             Assert.NotNull(Registry.LocalMachine.OpenSubKey(ScannerKey & "front"))
             AssertListed(f, 0, "front", True)
             Click(f.btnStopSimpleScanner)
+
+            ' Choosing another name on the Detailed tab closes the opened profile and releases it.
+            f.lstDetailedDeviceName(0).SelectedItem = "front"
+            Click(f.btnDetailedOpen)
+            f.lstDetailedDeviceName(0).SelectedItem = "back"
+            Answering(DialogResult.Yes, Sub() Click(f.btnExistingDelete))
+            Assert.Null(Registry.LocalMachine.OpenSubKey(ScannerKey & "front"))
         Finally
             CloseMain(f)
         End Try

@@ -1,15 +1,15 @@
 Public Class ProgramTests
     ''' <summary>The configuration map the scanner on the port returns: hex byte pairs, then the 6-character software number.</summary>
-    Private Shared Function Map() As Byte()
-        Return Enumerable.Range(0, 1542).Select(Function(i) CByte((i * 7 + 3) Mod 256)).ToArray()
+    Private Shared Function Map(Optional ByVal size As Integer = 1542) As Byte()
+        Return Enumerable.Range(0, size).Select(Function(i) CByte((i * 7 + 3) Mod 256)).ToArray()
     End Function
 
     Private Shared Function Hex(ByVal bytes() As Byte, ByVal sep As String) As String
         Return String.Join(sep, bytes.Select(Function(b) b.ToString("X2")))
     End Function
 
-    Private Shared Sub Scanner(ByVal port As Integer, ByVal software As String)
-        IO.File.WriteAllText(DeviceFile("COM" & port & ".cfg"), Hex(Map(), " ") & software)
+    Private Shared Sub Scanner(ByVal port As Integer, ByVal software As String, Optional ByVal size As Integer = 1542)
+        IO.File.WriteAllText(DeviceFile("COM" & port & ".cfg"), Hex(Map(size), " ") & software)
     End Sub
 
     ''' <summary>Fills in a serial scanner on COM3 on the New Profile tab.</summary>
@@ -103,13 +103,15 @@ Public Class ProgramTests
     <Fact>
     Public Sub PowerCycleTypeShowsTheNoticeAndMustExitTypeWaits()
         FreshRegistry()
-        Scanner(3, "400312")
+        Scanner(3, "400312", 102) ' an old omni scanner's 102-byte map
         WriteProfile(ScannerKey & "back", "", "Nordaria.Opos.Scanner", "Model", "Focus/1690", "Serial Port", "3", "Scanner Version", "1")
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
             NewScanner(f, "6720")
             Answering(DialogResult.OK, Sub() Click(f.btnNewProgram))
             Assert.Contains(Answered, Function(a) a.StartsWith("OPOS Information: You must recycle power"))
+            Assert.True(Dialog().fraSuccess.Visible)
+            Assert.Matches("^!@#3,APM[0-9A-F]{204}$", Dialog().MetroX.ScannerConfig)
             CloseDialog()
 
             ' Focus/1690 must exit programming mode: ProgramDevice waits 5 s and sends without a prefix.
@@ -154,6 +156,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub PrefixesFollowConfigurationTypeAndSoftwareNumber()
         FreshRegistry()
+        WriteProfile(ScannerKey & "old", "", "Nordaria.OPOS.Scanner.Serial", "ModelNumber", "MS7180", "SerialPort", "COM3")
         Dim f As OposAdmin.MainForm = OpenMain()
         Try
             For Each c As String() In {({"Quantum/3480", "400312", "!@#3,APM"}), ({"Stratos/2400", " 40150", ""}),
@@ -166,6 +169,14 @@ Public Class ProgramTests
                 If c(2) IsNot Nothing Then Assert.Equal(c(2), sent.Substring(0, sent.Length - 3084))
                 CloseDialog()
             Next
+
+            ' A profile stored with an old model code is programmed as its model.
+            Scanner(3, "400312")
+            f.uxTabControl.SelectedIndex = 1
+            f.lstExistingDeviceName(0).SelectedItem = "old"
+            Click(f.btnExistingProgram)
+            Assert.StartsWith("!@#3,APM", Dialog().MetroX.ScannerConfig)
+            CloseDialog()
         Finally
             Done(f)
         End Try

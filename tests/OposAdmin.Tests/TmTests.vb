@@ -7,6 +7,8 @@ Imports OposAdmin
 Public Class TmTests
     Private Const WM_LBUTTONDOWN As Integer = &H201
     Private Const WM_LBUTTONUP As Integer = &H202
+    Private Const WM_RBUTTONDOWN As Integer = &H204
+    Private Const WM_RBUTTONUP As Integer = &H205
 
     <Fact>
     Public Sub GradientButtonPressInvertsTheStopsAndReleaseRestoresThemAndClicks()
@@ -20,12 +22,20 @@ Public Class TmTests
             f.Controls.Add(b)
             f.Show()
             Pump(100)
+            b.TextShow = True ' with no text set: nothing to draw
+            b.Render()
             Send(b.uxGradPanel, WM_LBUTTONDOWN)
             Assert.Equal({Color.LightGray, Color.DarkGray, Color.White}, StopsOf(b.uxGradPanel))
             Assert.True(b.uxGradPanel.Grayscale)
             Send(b.uxGradPanel, WM_LBUTTONUP)
             Assert.Equal({Color.White, Color.DarkGray, Color.LightGray}, StopsOf(b.uxGradPanel))
             Assert.False(b.uxGradPanel.Grayscale)
+            Assert.Equal(1, clicks)
+            ' A right-button release, or a left one off the button, raises no Click.
+            Send(b.uxGradPanel, WM_RBUTTONDOWN)
+            Send(b.uxGradPanel, WM_RBUTTONUP)
+            Send(b.uxGradPanel, WM_LBUTTONDOWN)
+            Send(b.uxGradPanel, WM_LBUTTONUP, b.Width + 20)
             Assert.Equal(1, clicks)
             ' A symmetric gradient moves its middle colour to the edges instead.
             b.GradientBottomColor = Color.White
@@ -62,6 +72,7 @@ Public Class TmTests
             b.GradientTopColor = Color.White
             b.GradientMiddleColor = Color.DarkGray
             b.GradientBottomColor = Color.LightGray
+            b.TextForeColor = Color.Navy
             Dim clicks As Integer = 0
             AddHandler b.Click, Sub() clicks += 1
             f.Controls.Add(b)
@@ -69,6 +80,7 @@ Public Class TmTests
             Pump(100)
             b.Enabled = False
             Assert.False(b.uxGradPanel.Enabled)
+            Assert.Equal(Color.Navy.ToArgb(), b.uxGradPanel.TextForeColor.ToArgb())
             Assert.True(b.uxGradPanel.Grayscale)
             Assert.Equal(50, b.uxGradPanel.ImageAlpha)
             ' A disabled panel passes no input on; the clicks reach the button itself.
@@ -120,7 +132,7 @@ Public Class TmTests
     End Sub
 
     <Fact>
-    Public Sub ToolTipTextEditorKeepsTheNewTextOnOkAndTheOldOnCancel()
+    Public Sub PropertyEditorsKeepTheNewValueOnOkAndTheOldOnCancel()
         FreshRegistry()
         Using b As New TmGradientButton
             b.ToolTipText = "old"
@@ -141,16 +153,43 @@ Public Class TmTests
             pd.SetValue(b, value)
             Assert.Equal("new", b.ToolTipText)
         End Using
+
+        ' The grid form edits an object value; a cancel leaves it as it was.
+        Dim h As New Holder
+        Dim formEditor As New TmPropertyFormEditor
+        Dim hctx As New EditorContext With {.Instance = h, .PropertyDescriptor = TypeDescriptor.GetProperties(h)("Value")}
+        For Each cancel As Boolean In {True, False}
+            Dim edited As Object = Nothing
+            OnDialog(Of TmPropertyGridForm)(Sub(gf)
+                                                CType(gf.PropertyGrid.SelectedObject, Setting).Number = 5
+                                                If cancel Then gf._bntCancel.PerformClick() Else gf._bntOK.PerformClick()
+                                            End Sub, Sub() edited = formEditor.EditValue(hctx, hctx, h.Value))
+            Assert.Equal(If(cancel, 1, 5), CType(edited, Setting).Number)
+            Assert.Equal(1, h.Value.Number)
+        Next
     End Sub
+
+    Public Class Setting
+        Implements ICloneable
+        Public Property Number As Integer
+
+        Public Function Clone() As Object Implements ICloneable.Clone
+            Return MemberwiseClone()
+        End Function
+    End Class
+
+    Public Class Holder
+        Public Property Value As New Setting With {.Number = 1}
+    End Class
 
     Private Shared Function StopsOf(ByVal p As TmGradientPanel) As Color()
         Return Enumerable.Range(0, p.Colors.Count).Select(Function(i) p.Colors(i).Color).ToArray()
     End Function
 
-    ''' <summary>Passes a mouse-button message at the control's middle through its window procedure, as a click does.</summary>
-    Private Shared Sub Send(ByVal c As Control, ByVal msg As Integer)
-        Dim xy As Integer = (c.Height \ 2) << 16 Or (c.Width \ 2)
-        Dim m As Message = Message.Create(c.Handle, msg, New IntPtr(If(msg = WM_LBUTTONDOWN, 1, 0)), New IntPtr(xy))
+    ''' <summary>Passes a mouse-button message at the control's middle (or at x on that line) through its window procedure, as a click does.</summary>
+    Private Shared Sub Send(ByVal c As Control, ByVal msg As Integer, Optional ByVal x As Integer = -1)
+        Dim xy As Integer = (c.Height \ 2) << 16 Or If(x < 0, c.Width \ 2, x)
+        Dim m As Message = Message.Create(c.Handle, msg, New IntPtr(If(msg = WM_LBUTTONDOWN, 1, If(msg = WM_RBUTTONDOWN, 2, 0))), New IntPtr(xy))
         GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {m})
         Pump(20)
     End Sub
