@@ -71,17 +71,19 @@ Friend Module Ui
 
     ''' <summary>
     ''' Runs an action that shows a modal dialog of type T; when the dialog shows, act is run on it
-    ''' and the dialog is closed if act left it open. An exception in act is thrown afterwards.
+    ''' and the dialog is closed if act left it open, then disposed once action returns (Mono's
+    ''' finalizer of an undisposed owned dialog lays out its disposed owner and ends the run).
+    ''' An exception in act is thrown afterwards.
     ''' </summary>
     Public Sub OnDialog(Of T As Form)(ByVal act As Action(Of T), ByVal action As Action)
         Dim failure As Exception = Nothing
-        Dim seen As Boolean = False
+        Dim seen As Form = Nothing
         Dim tm As New Timer With {.Interval = 50}
         AddHandler tm.Tick, Sub()
                                 For Each f As Form In Application.OpenForms
                                     If TypeOf f Is T AndAlso f.Visible Then
                                         tm.Stop()
-                                        seen = True
+                                        seen = f
                                         Try
                                             act(DirectCast(f, T))
                                         Catch ex As Exception
@@ -98,9 +100,10 @@ Friend Module Ui
         Finally
             tm.Stop()
             tm.Dispose()
+            If seen IsNot Nothing Then seen.Dispose()
         End Try
         If failure IsNot Nothing Then Throw New Exception("in dialog", failure)
-        Assert.True(seen, GetType(T).Name & " did not open")
+        Assert.True(seen IsNot Nothing, GetType(T).Name & " did not open")
     End Sub
 
     ''' <summary>Finds the open window of the given type.</summary>
