@@ -1,5 +1,5 @@
 // Stands in for the scanner-programming ActiveX control (MetroXClass) and the scanner on a serial
-// port that it programs (a device: plain stand-in), not to be had here. COM<n>.cfg in the folder
+// port that it programs, not to be had here. COM<n>.cfg in the folder
 // $OPOS_STANDIN_DIR (default: the program's folder) is the configuration memory of the scanner on
 // port n (ComPort): GetSettings returns the file's text in ScannerConfig (hex byte pairs, then the
 // 6-character software number); no file: no scanner on that port, and GetSettings and SendSettings

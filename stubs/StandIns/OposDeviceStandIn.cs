@@ -1,4 +1,4 @@
-// Stands in for an OPOS device with its control and service object (a device: plain stand-in), not
+// Stands in for an OPOS device with its control and service object, not
 // to be had here: what the scanner and scale stand-ins share. Open looks the profile up under
 // HKLM\SOFTWARE\OLEForRetail\ServiceOPOS\<category>\<name>; input comes from files named after the
 // profile in the folder $OPOS_STANDIN_DIR (default: the program's folder), read every 100 ms while

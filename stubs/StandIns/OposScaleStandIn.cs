@@ -1,4 +1,4 @@
-// Stands in for the OPOS scale control object and the scale behind it (a device: plain stand-in),
+// Stands in for the OPOS scale control object and the scale behind it,
 // not to be had here. NAME.weight holds the weight on scale profile NAME in thousandths of its
 // unit; no file, or no number in it, is no weight, so a read waits and times out. The unit follows
 // the profile's WeightUnit value (0 English: pounds, 1 Metric: kilograms).

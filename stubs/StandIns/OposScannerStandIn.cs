@@ -1,5 +1,5 @@
-// Stands in for the OPOS scanner control object and the scanner behind it (a device: plain
-// stand-in), not to be had here. Each line appended to NAME.scan while profile NAME is enabled is
+// Stands in for the OPOS scanner control object and the scanner behind it,
+// not to be had here. Each line appended to NAME.scan while profile NAME is enabled is
 // one label read; lines written while it is disabled are not read.
 using System.IO;
 using System.Linq;
