@@ -31,32 +31,28 @@ namespace OposScale_1_9_Lib
         /// The COM source calls every event method on every advised sink, so a sink made for
         /// another event must ignore the call. The null check does that.
         /// </summary>
-        public void DataEvent(int a)
+        public void DataEvent(int Status)
         {
-            if (m_DataEventDelegate != null) { m_DataEventDelegate(a);return; }
-            return;
+            if (m_DataEventDelegate != null) { m_DataEventDelegate(Status); }
         }
 
-        public void DirectIOEvent(int a, ref int b, ref string c)
+        public void DirectIOEvent(int EventNumber, ref int pData, ref string pString)
         {
-            // The handler may change b and c. Because they are ref, whatever it leaves there goes
-            // back to the COM source when the call returns.
-            if (m_DirectIOEventDelegate != null) { m_DirectIOEventDelegate(a, ref b, ref c);return; }
-            return;
+            // The handler may change pData and pString. Because they are ref, whatever it leaves
+            // there goes back to the COM source when the call returns.
+            if (m_DirectIOEventDelegate != null) { m_DirectIOEventDelegate(EventNumber, ref pData, ref pString); }
         }
 
-        public void ErrorEvent(int a, int b, int c, ref int d)
+        public void ErrorEvent(int ResultCode, int ResultCodeExtended, int ErrorLocus, ref int pErrorResponse)
         {
-            // The handler may set d, and that value is what the COM source receives as the error
-            // response.
-            if (m_ErrorEventDelegate != null) { m_ErrorEventDelegate(a, b, c, ref d);return; }
-            return;
+            // The handler may set pErrorResponse, and that value is what the COM source receives
+            // as the error response.
+            if (m_ErrorEventDelegate != null) { m_ErrorEventDelegate(ResultCode, ResultCodeExtended, ErrorLocus, ref pErrorResponse); }
         }
 
-        public void StatusUpdateEvent(int a)
+        public void StatusUpdateEvent(int Data)
         {
-            if (m_StatusUpdateEventDelegate != null) { m_StatusUpdateEventDelegate(a);return; }
-            return;
+            if (m_StatusUpdateEventDelegate != null) { m_StatusUpdateEventDelegate(Data); }
         }
 
         /// <summary>
