@@ -95,10 +95,10 @@ namespace OposScale_1_9_Lib
             global::System.Runtime.InteropServices.ComTypes.IConnectionPoint pConnectionPoint = null;
             // The identifier of the outgoing interface whose connection point is requested from
             // the container.
-            global::System.Guid tmp = new global::System.Guid(new byte[]{ 115, 1, 185, 204, 30, 184, 210, 17, 171, 116, 0, 64, 5, 76, 55, 25 });
+            global::System.Guid eventInterfaceId = new global::System.Guid(new byte[]{ 115, 1, 185, 204, 30, 184, 210, 17, 171, 116, 0, 64, 5, 76, 55, 25 });
             // FindConnectionPoint surfaces a failing HRESULT as an exception. That leaves
             // m_ConnectionPoint null, so the failed add throws and the next add retries Init.
-            m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out pConnectionPoint);
+            m_ConnectionPointContainer.FindConnectionPoint(ref eventInterfaceId, out pConnectionPoint);
             m_ConnectionPoint = (global::System.Runtime.InteropServices.ComTypes.IConnectionPoint)pConnectionPoint;
             // A fresh list replaces any earlier one, because the connection point and the list are
             // always reset together.
@@ -149,16 +149,16 @@ namespace OposScale_1_9_Lib
                         // left, so the connection point can be released.
                         int length = m_aEventSinkHelpers.Count;
                         for ( int i = 0; ( i < length ); i = ( i + 1 ) ) {
-                            _IOPOSScaleEvents_SinkHelper tmp = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
+                            _IOPOSScaleEvents_SinkHelper sink = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
                             // Only the first matching sink is removed, so one remove undoes
                             // exactly one add of the same delegate. A delegate that was never
                             // added matches nothing and leaves everything unchanged.
-                            if (((tmp.m_DataEventDelegate != null) && ((((global::System.Delegate)tmp.m_DataEventDelegate).Equals(value) == true)))) {
+                            if (((sink.m_DataEventDelegate != null) && ((((global::System.Delegate)sink.m_DataEventDelegate).Equals(value) == true)))) {
                                 m_aEventSinkHelpers.RemoveAt(i);
                                 // The list entry is removed first and the cookie is then given
                                 // back to the source. After Unadvise, no more calls reach this
                                 // sink.
-                                m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
+                                m_ConnectionPoint.Unadvise(sink.m_dwCookie);
                                 // Other sinks, possibly for other events, still use the connection
                                 // point, so it must stay alive.
                                 if (length > 1) {
@@ -215,10 +215,10 @@ namespace OposScale_1_9_Lib
                     {
                         int length = m_aEventSinkHelpers.Count;
                         for ( int i = 0; ( i < length ); i = ( i + 1 ) ) {
-                            _IOPOSScaleEvents_SinkHelper tmp = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
-                            if (((tmp.m_DirectIOEventDelegate != null) && ((((global::System.Delegate)tmp.m_DirectIOEventDelegate).Equals(value) == true)))) {
+                            _IOPOSScaleEvents_SinkHelper sink = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
+                            if (((sink.m_DirectIOEventDelegate != null) && ((((global::System.Delegate)sink.m_DirectIOEventDelegate).Equals(value) == true)))) {
                                 m_aEventSinkHelpers.RemoveAt(i);
-                                m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
+                                m_ConnectionPoint.Unadvise(sink.m_dwCookie);
                                 if (length > 1) {
                                     break;
                                 }
@@ -268,10 +268,10 @@ namespace OposScale_1_9_Lib
                     {
                         int length = m_aEventSinkHelpers.Count;
                         for ( int i = 0; ( i < length ); i = ( i + 1 ) ) {
-                            _IOPOSScaleEvents_SinkHelper tmp = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
-                            if (((tmp.m_ErrorEventDelegate != null) && ((((global::System.Delegate)tmp.m_ErrorEventDelegate).Equals(value) == true)))) {
+                            _IOPOSScaleEvents_SinkHelper sink = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
+                            if (((sink.m_ErrorEventDelegate != null) && ((((global::System.Delegate)sink.m_ErrorEventDelegate).Equals(value) == true)))) {
                                 m_aEventSinkHelpers.RemoveAt(i);
-                                m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
+                                m_ConnectionPoint.Unadvise(sink.m_dwCookie);
                                 if (length > 1) {
                                     break;
                                 }
@@ -321,10 +321,10 @@ namespace OposScale_1_9_Lib
                     {
                         int length = m_aEventSinkHelpers.Count;
                         for ( int i = 0; ( i < length ); i = ( i + 1 ) ) {
-                            _IOPOSScaleEvents_SinkHelper tmp = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
-                            if (((tmp.m_StatusUpdateEventDelegate != null) && ((((global::System.Delegate)tmp.m_StatusUpdateEventDelegate).Equals(value) == true)))) {
+                            _IOPOSScaleEvents_SinkHelper sink = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
+                            if (((sink.m_StatusUpdateEventDelegate != null) && ((((global::System.Delegate)sink.m_StatusUpdateEventDelegate).Equals(value) == true)))) {
                                 m_aEventSinkHelpers.RemoveAt(i);
-                                m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
+                                m_ConnectionPoint.Unadvise(sink.m_dwCookie);
                                 if (length > 1) {
                                     break;
                                 }
