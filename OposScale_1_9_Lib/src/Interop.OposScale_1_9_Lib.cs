@@ -99,7 +99,7 @@ namespace OposScale_1_9_Lib
             // FindConnectionPoint surfaces a failing HRESULT as an exception. That leaves
             // m_ConnectionPoint null, so the failed add throws and the next add retries Init.
             m_ConnectionPointContainer.FindConnectionPoint(ref eventInterfaceId, out pConnectionPoint);
-            m_ConnectionPoint = (global::System.Runtime.InteropServices.ComTypes.IConnectionPoint)pConnectionPoint;
+            m_ConnectionPoint = pConnectionPoint;
             // A fresh list replaces any earlier one, because the connection point and the list are
             // always reset together.
             m_aEventSinkHelpers = new global::System.Collections.ArrayList();
@@ -148,12 +148,12 @@ namespace OposScale_1_9_Lib
                         // Count before removal. The value 1 means the sink found is the only one
                         // left, so the connection point can be released.
                         int length = m_aEventSinkHelpers.Count;
-                        for ( int i = 0; ( i < length ); i = ( i + 1 ) ) {
+                        for (int i = 0; i < length; i++) {
                             _IOPOSScaleEvents_SinkHelper sink = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
                             // Only the first matching sink is removed, so one remove undoes
                             // exactly one add of the same delegate. A delegate that was never
                             // added matches nothing and leaves everything unchanged.
-                            if (((sink.m_DataEventDelegate != null) && ((((global::System.Delegate)sink.m_DataEventDelegate).Equals(value) == true)))) {
+                            if (sink.m_DataEventDelegate != null && sink.m_DataEventDelegate.Equals(value)) {
                                 m_aEventSinkHelpers.RemoveAt(i);
                                 // The list entry is removed first and the cookie is then given
                                 // back to the source. After Unadvise, no more calls reach this
@@ -214,9 +214,9 @@ namespace OposScale_1_9_Lib
                     if (m_aEventSinkHelpers != null)
                     {
                         int length = m_aEventSinkHelpers.Count;
-                        for ( int i = 0; ( i < length ); i = ( i + 1 ) ) {
+                        for (int i = 0; i < length; i++) {
                             _IOPOSScaleEvents_SinkHelper sink = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
-                            if (((sink.m_DirectIOEventDelegate != null) && ((((global::System.Delegate)sink.m_DirectIOEventDelegate).Equals(value) == true)))) {
+                            if (sink.m_DirectIOEventDelegate != null && sink.m_DirectIOEventDelegate.Equals(value)) {
                                 m_aEventSinkHelpers.RemoveAt(i);
                                 m_ConnectionPoint.Unadvise(sink.m_dwCookie);
                                 if (length > 1) {
@@ -267,9 +267,9 @@ namespace OposScale_1_9_Lib
                     if (m_aEventSinkHelpers != null)
                     {
                         int length = m_aEventSinkHelpers.Count;
-                        for ( int i = 0; ( i < length ); i = ( i + 1 ) ) {
+                        for (int i = 0; i < length; i++) {
                             _IOPOSScaleEvents_SinkHelper sink = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
-                            if (((sink.m_ErrorEventDelegate != null) && ((((global::System.Delegate)sink.m_ErrorEventDelegate).Equals(value) == true)))) {
+                            if (sink.m_ErrorEventDelegate != null && sink.m_ErrorEventDelegate.Equals(value)) {
                                 m_aEventSinkHelpers.RemoveAt(i);
                                 m_ConnectionPoint.Unadvise(sink.m_dwCookie);
                                 if (length > 1) {
@@ -320,9 +320,9 @@ namespace OposScale_1_9_Lib
                     if (m_aEventSinkHelpers != null)
                     {
                         int length = m_aEventSinkHelpers.Count;
-                        for ( int i = 0; ( i < length ); i = ( i + 1 ) ) {
+                        for (int i = 0; i < length; i++) {
                             _IOPOSScaleEvents_SinkHelper sink = (_IOPOSScaleEvents_SinkHelper)m_aEventSinkHelpers[i];
-                            if (((sink.m_StatusUpdateEventDelegate != null) && ((((global::System.Delegate)sink.m_StatusUpdateEventDelegate).Equals(value) == true)))) {
+                            if (sink.m_StatusUpdateEventDelegate != null && sink.m_StatusUpdateEventDelegate.Equals(value)) {
                                 m_aEventSinkHelpers.RemoveAt(i);
                                 m_ConnectionPoint.Unadvise(sink.m_dwCookie);
                                 if (length > 1) {
