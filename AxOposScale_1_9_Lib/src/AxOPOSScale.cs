@@ -276,36 +276,31 @@ namespace AxOposScale_1_9_Lib
         public virtual int ClaimDevice(int timeout)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("ClaimDevice", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.ClaimDevice(timeout);
-            return retVal;
+            return ocx.ClaimDevice(timeout);
         }
 
         public virtual int ClearInput()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("ClearInput", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.ClearInput();
-            return retVal;
+            return ocx.ClearInput();
         }
 
         public virtual int Close()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Close", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.Close();
-            return retVal;
+            return ocx.Close();
         }
 
         public virtual int DirectIO(int command, ref int pData, ref string pString)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectIO", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.DirectIO(command, ref pData, ref pString);
-            return retVal;
+            return ocx.DirectIO(command, ref pData, ref pString);
         }
 
         public virtual int Open(string deviceName)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Open", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.Open(deviceName);
-            return retVal;
+            return ocx.Open(deviceName);
         }
 
         /// <summary>
@@ -315,29 +310,25 @@ namespace AxOposScale_1_9_Lib
         public virtual int ReadWeight(ref int pWeightData, int timeout)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("ReadWeight", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.ReadWeight(out pWeightData, timeout);
-            return retVal;
+            return ocx.ReadWeight(out pWeightData, timeout);
         }
 
         public virtual int ReleaseDevice()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("ReleaseDevice", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.ReleaseDevice();
-            return retVal;
+            return ocx.ReleaseDevice();
         }
 
         public virtual int RetrieveStatistics(ref string pStatisticsBuffer)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("RetrieveStatistics", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.RetrieveStatistics(ref pStatisticsBuffer);
-            return retVal;
+            return ocx.RetrieveStatistics(ref pStatisticsBuffer);
         }
 
         public virtual int ZeroScale()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("ZeroScale", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.ZeroScale();
-            return retVal;
+            return ocx.ZeroScale();
         }
         #endregion
         #region Event Hookup Functions
