@@ -5,11 +5,10 @@ namespace MetroX2
     
     /// <summary>
     /// Identity is the IID in the Guid attribute. Casting a COM object to this type queries for
-    /// that IID and throws InvalidCastException when the object does not answer it. TypeLibType 16
-    /// is TypeLibTypeFlags.FHidden.
+    /// that IID and throws InvalidCastException when the object does not answer it.
     /// </summary>
     [ComImport()]
-    [System.Runtime.InteropServices.TypeLibType(((short)(16)))]
+    [System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.Guid("ADE7E088-3387-4024-9566-76E40C0614D8")]
     public interface MetroX___v5
     {

@@ -9,7 +9,7 @@ namespace MetroX2
     /// cast to one it does not answer throws InvalidCastException.
     /// </summary>
     [ComImport()]
-    [System.Runtime.InteropServices.TypeLibType(((short)(16)))]
+    [System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.Guid("6234F6D0-4950-4EAE-B840-D5773BE3E5F3")]
     public interface MetroX___v6
     {

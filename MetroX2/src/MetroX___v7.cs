@@ -6,10 +6,9 @@ namespace MetroX2
     /// <summary>
     /// The members, their order and their DispIds repeat MetroX___v5 and MetroX___v6. The Guid
     /// alone sets this interface apart, and QueryInterface for it decides whether a cast succeeds.
-    /// TypeLibType 16 is TypeLibTypeFlags.FHidden.
     /// </summary>
     [ComImport()]
-    [System.Runtime.InteropServices.TypeLibType(((short)(16)))]
+    [System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.Guid("62A61C13-E131-40B6-9C6D-6299EF47B27D")]
     public interface MetroX___v7
     {
