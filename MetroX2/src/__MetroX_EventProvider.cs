@@ -16,7 +16,6 @@ namespace MetroX2
 		/// </summary>
 		private void Init()
 		{
-			IConnectionPoint m__ConnectionPoint = null;
 			Guid iID = new Guid(new byte[]
 			{
 				143,
@@ -36,8 +35,7 @@ namespace MetroX2
 				8,
 				198
 			});
-			this.m_ConnectionPointContainer.FindConnectionPoint(ref iID, out m__ConnectionPoint);
-			this.m_ConnectionPoint = (IConnectionPoint)m__ConnectionPoint;
+			this.m_ConnectionPointContainer.FindConnectionPoint(ref iID, out this.m_ConnectionPoint);
 			this.m_aEventSinkHelpers = new ArrayList();
 		}
 		/// <summary>
