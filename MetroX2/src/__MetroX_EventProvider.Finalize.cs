@@ -18,9 +18,9 @@ namespace MetroX2
 			{
 				if (this.m_ConnectionPoint != null)
 				{
-					foreach (__MetroX_SinkHelper _MetroX_SinkHelper in this.m_aEventSinkHelpers)
+					foreach (__MetroX_SinkHelper sinkHelper in this.m_aEventSinkHelpers)
 					{
-						this.m_ConnectionPoint.Unadvise(_MetroX_SinkHelper.m_dwCookie);
+						this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 					}
 					Marshal.ReleaseComObject(this.m_ConnectionPoint);
 					this.m_ConnectionPoint = null;

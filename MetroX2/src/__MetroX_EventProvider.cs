@@ -50,12 +50,12 @@ namespace MetroX2
 				{
 					this.Init();
 				}
-				__MetroX_SinkHelper _MetroX_SinkHelper = new __MetroX_SinkHelper();
+				__MetroX_SinkHelper sinkHelper = new __MetroX_SinkHelper();
 				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(_MetroX_SinkHelper, out dwCookie);
-				_MetroX_SinkHelper.m_dwCookie = dwCookie;
-				_MetroX_SinkHelper.m_errTossDelegate = handler;
-				this.m_aEventSinkHelpers.Add(_MetroX_SinkHelper);
+				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
+				sinkHelper.m_dwCookie = dwCookie;
+				sinkHelper.m_errTossDelegate = handler;
+				this.m_aEventSinkHelpers.Add(sinkHelper);
 			}
 			finally
 			{
@@ -74,16 +74,16 @@ namespace MetroX2
 				if (this.m_aEventSinkHelpers != null)
 				{
 					int count = this.m_aEventSinkHelpers.Count;
-					int num = 0;
+					int i = 0;
 					if (0 < count)
 					{
 						do
 						{
-							__MetroX_SinkHelper _MetroX_SinkHelper = (__MetroX_SinkHelper)this.m_aEventSinkHelpers[num];
-							if (_MetroX_SinkHelper.m_errTossDelegate != null && _MetroX_SinkHelper.m_errTossDelegate.Equals(handler))
+							__MetroX_SinkHelper sinkHelper = (__MetroX_SinkHelper)this.m_aEventSinkHelpers[i];
+							if (sinkHelper.m_errTossDelegate != null && sinkHelper.m_errTossDelegate.Equals(handler))
 							{
-								this.m_aEventSinkHelpers.RemoveAt(num);
-								this.m_ConnectionPoint.Unadvise(_MetroX_SinkHelper.m_dwCookie);
+								this.m_aEventSinkHelpers.RemoveAt(i);
+								this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 								if (count <= 1)
 								{
 									Marshal.ReleaseComObject(this.m_ConnectionPoint);
@@ -92,9 +92,9 @@ namespace MetroX2
 								}
 								break;
 							}
-							num++;
+							i++;
 						}
-						while (num < count);
+						while (i < count);
 					}
 				}
 			}
