@@ -128,8 +128,7 @@ namespace AxMetroX2
         public virtual bool GetSettings()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("GetSettings", AxHost.ActiveXInvokeKind.MethodInvoke);
-            bool retVal = ocx.GetSettings();
-            return retVal;
+            return ocx.GetSettings();
         }
 
         public virtual void ResetUI()
@@ -144,8 +143,7 @@ namespace AxMetroX2
         public virtual bool SendSettings()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("SendSettings", AxHost.ActiveXInvokeKind.MethodInvoke);
-            bool retVal = ocx.SendSettings();
-            return retVal;
+            return ocx.SendSettings();
         }
         #endregion
         #region Event Hookup Functions
