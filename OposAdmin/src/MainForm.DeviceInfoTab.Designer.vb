@@ -7,7 +7,7 @@ Imports Oposlib
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
-	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart5()
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeDeviceInfoTab()
         Dim Resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         'NOTE: The following procedure is required by the Windows Form Designer
         'It can be modified using the Windows Form Designer.

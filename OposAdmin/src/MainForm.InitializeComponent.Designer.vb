@@ -817,11 +817,11 @@ Partial Class MainForm
 		Me.HelpProvider.SetHelpString(Me._lstExistingScaleWeightUnit_1, "Select the measure of weight " & ChrW(13) & ChrW(10) & "the scale will report.")
 		Me.lstExistingScaleWeightUnit.SetIndex(Me._lstExistingScaleWeightUnit_1, CType(1, Short))
 		Me._lstExistingScaleWeightUnit_1.Items.AddRange(New Object() {"English", "Metric"})
-		InitializeComponentPart2()
-		InitializeComponentPart3()
-		InitializeComponentPart4()
-		InitializeComponentPart5()
-		InitializeComponentPart6()
+		InitializeTestControls()
+		InitializeProfileTabs()
+		InitializeTestTabs()
+		InitializeDeviceInfoTab()
+		InitializeMenuAndForm()
 	End Sub
 #End Region
 End Class

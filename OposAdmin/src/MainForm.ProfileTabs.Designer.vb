@@ -3,7 +3,7 @@ Option Explicit On
 Partial Class MainForm
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
-	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeProfileTabs()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.lblDetailedMaxWeight.Size = New System.Drawing.Size(352, 24)
         Me.lblDetailedMaxWeight.TabIndex = 105

@@ -4,7 +4,7 @@ Partial Class MainForm
 	'NOTE: the following procedure is required by the Windows Form Designer
 	'It can be modified using the Windows Form Designer.  
 	'Do not modify it using the code editor.
-	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeTestControls()
 		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
 		Me._lstExistingScaleWeightUnit_1.Location = New System.Drawing.Point(140, 36)
 		Me._lstExistingScaleWeightUnit_1.Name = "_lstExistingScaleWeightUnit_1"

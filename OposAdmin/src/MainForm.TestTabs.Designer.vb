@@ -1,7 +1,7 @@
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart4()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeTestTabs()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.btnExistingDelete.TextShow = True
         Me.btnExistingDelete.TextString = "Delete "
