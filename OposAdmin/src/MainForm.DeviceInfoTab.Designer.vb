@@ -1,8 +1,5 @@
 Imports System.Runtime.InteropServices
 Imports Microsoft.VisualBasic.Compatibility
-Imports OposScanner_CCO
-Imports OposScale_CCO
-Imports Oposlib
 
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
