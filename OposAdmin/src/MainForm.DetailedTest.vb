@@ -42,7 +42,7 @@ Partial Friend Class MainForm
 			' change.
 			tmrDetailedPollScanner.Enabled = True
 			' InUse is set only when the open succeeded.
-			If DetailScan.OpenResult = 0 Then
+			If DetailScan.OpenResult = OPOS_SUCCESS Then
 				ScanObj.InUse = True
 				bDeviceInUse = True
 				m_DetailedDevice = ScanObj
@@ -57,7 +57,7 @@ Partial Friend Class MainForm
 			' MaximumWeight is in thousandths. For example, 15000 shows as "15.000".
 			Me.lblDetailedMaxWeight.Text = Format(DetailScale.MaximumWeight / 1000, "0.000")
 			Me.chkDetailedAsyncScale.CheckState = System.Windows.Forms.CheckState.Unchecked
-			If DetailScale.OpenResult = 0 Then
+			If DetailScale.OpenResult = OPOS_SUCCESS Then
 				ScanObj.InUse = True
 				bDeviceInUse = True
 				m_DetailedDevice = ScanObj
@@ -120,7 +120,7 @@ Partial Friend Class MainForm
 			
 			colScaleSetup = New CommonPOSCode.CRegistry
 			colScaleSetup.AutoCreate = False
-			colScaleSetup.root = &H80000002
+			colScaleSetup.root = CommonPOSCode.HKEY_LOCAL_MACHINE
 			colScaleSetup.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & strScaleName
 			' Only the default value of the service key is compared. A single fixed service name
 			' turns on the zero weight notice.
@@ -270,9 +270,9 @@ Partial Friend Class MainForm
 			lblDetailedResultCode.Text = MakeResultCodeCaption(tempScaleWeight)
 			' 112 is taken as the timeout result, matching the text shown below.
 			If Not tempScaleWeight = 112 Then
-				' Unit 4 is shown in pounds with two decimals; every other unit is labelled kg. A
+				' Pounds are shown with two decimals; every other unit is labelled kg. A
 				' weight of 12345 shows as "12.35 lb" or "12.345 kg".
-				If DetailScale.WeightUnit = 4 Then
+				If DetailScale.WeightUnit = OposScale.SCAL_WU_POUND Then
 					lblDetailedWeightData.Text = Format(tempWeight / 1000, "0.00") & " lb"
 				Else
 					lblDetailedWeightData.Text = Format(tempWeight / 1000, "0.000") & " kg"
@@ -492,7 +492,7 @@ Partial Friend Class MainForm
 	End Sub
 	
 	Private Sub DetailScale_DataEvent(ByVal eventSender As System.Object, ByVal eventArgs As AxOposScale_1_9_Lib._IOPOSScaleEvents_DataEventEvent) Handles DetailScale.DataEvent
-		If DetailScale.WeightUnit = 4 Then
+		If DetailScale.WeightUnit = OposScale.SCAL_WU_POUND Then
 			' The weight arrives in the status argument, in thousandths, and is formatted as in
 			' DetailedScaleWeight.
 			lblDetailedWeightData.Text = Format(eventArgs.status / 1000, "0.00") & " lb"
@@ -502,7 +502,7 @@ Partial Friend Class MainForm
 	End Sub
 	
 	Private Sub DetailScale_StatusUpdateEvent(ByVal sender As System.Object, ByVal eventArgs As AxOposScale_1_9_Lib._IOPOSScaleEvents_StatusUpdateEventEvent) Handles DetailScale.StatusUpdateEvent
-		If DetailScale.WeightUnit = 4 Then
+		If DetailScale.WeightUnit = OposScale.SCAL_WU_POUND Then
 			lblDetailedWeightData.Text = Format(eventArgs.data / 1000, "0.00") & " lb"
 		Else
 			lblDetailedWeightData.Text = Format(eventArgs.data / 1000, "0.000") & " kg"

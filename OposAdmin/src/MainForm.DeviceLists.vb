@@ -30,7 +30,7 @@ Partial Friend Class MainForm
             Select Case DeviceIndex
                 Case 0
                     InfoScan.Open(VB6.GetItemString(lstInfoDeviceName(DeviceIndex), lstInfoDeviceName(DeviceIndex).SelectedIndex))
-                    If (InfoScan.OpenResult = 0) Then
+                    If (InfoScan.OpenResult = OPOS_SUCCESS) Then
                         lblInfoDeviceName.Text = InfoScan.DeviceName
                         lblInfoDeviceDescription.Text = InfoScan.DeviceDescription
                         ' The version number is turned into text and filled from the right, three
@@ -47,7 +47,7 @@ Partial Friend Class MainForm
                     lblInfoCODescription.Text = InfoScan.ControlObjectDescription
                 Case 1
                     InfoScale.Open(VB6.GetItemString(lstInfoDeviceName(DeviceIndex), lstInfoDeviceName(DeviceIndex).SelectedIndex))
-                    If (InfoScale.OpenResult = 0) Then
+                    If (InfoScale.OpenResult = OPOS_SUCCESS) Then
                         lblInfoDeviceName.Text = InfoScale.DeviceName
                         lblInfoDeviceDescription.Text = InfoScale.DeviceDescription
                         lblInfoSOVersion.Text = VB6.Format(CStr(InfoScale.ServiceObjectVersion), "&&&.&&&.&&&")

@@ -54,7 +54,7 @@ Partial Friend Class MainForm
             With oReg
                 ' Window settings go under HKEY_CURRENT_USER, while log verbosity at 207 and 327
                 ' goes under HKEY_LOCAL_MACHINE.
-                .root = &H80000001
+                .root = CommonPOSCode.HKEY_CURRENT_USER
 
                 .key = "Software\Honeywell Scanning and Mobility\MetrOPOS 2"
                 ' Position is stored in twips and converted back to pixels on load, so both sides
@@ -164,7 +164,7 @@ Partial Friend Class MainForm
 
         objCReg = New CommonPOSCode.CRegistry
         With objCReg
-            .root = &H80000001
+            .root = CommonPOSCode.HKEY_CURRENT_USER
             .key = "Software\Honeywell Scanning and Mobility\MetrOPOS 2"
             '
             'retrieve the stored left & top value from registry
@@ -211,7 +211,7 @@ Partial Friend Class MainForm
             End If
             ' The same registry object is reused with a different root and key, so any value read
             ' after this line comes from the service info key.
-            .root = &H80000002
+            .root = CommonPOSCode.HKEY_LOCAL_MACHINE
             .key = "SOFTWARE\OLEForRetail\ServiceInfo\Honeywell Scanning and Mobility"
 
             stRegValue = .GetValue("LogVerbosity")
@@ -345,7 +345,7 @@ Partial Friend Class MainForm
     Private Sub UpdateLogLevel(ByVal NewLevel As Integer)
 
         With New CommonPOSCode.CRegistry
-            .root() = &H80000002
+            .root() = CommonPOSCode.HKEY_LOCAL_MACHINE
             .key() = "SOFTWARE\OLEForRetail\ServiceInfo\Honeywell Scanning and Mobility"
 
             .SetValue("LogVerbosity", NewLevel)
@@ -504,7 +504,7 @@ SimpleScanBegin_Err:
         Dim oReg As New CommonPOSCode.CRegistry
         oReg.AutoCreate = False
         ' Check if Avery
-        oReg.root = &H80000002
+        oReg.root = CommonPOSCode.HKEY_LOCAL_MACHINE
         oReg.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & stDevice
         ' The default value of the scale's key names its service object. For the first match, the
         ' simple test is refused before anything is opened, because that setup does not support
