@@ -155,7 +155,7 @@ Private Sub tmrWizard_Tick(ByVal eventSender As System.Object, ByVal eventArgs A
 	
 	Dim frmWizard As New WizardForm
 	
-	frmWizard.Show((Me))
+	frmWizard.Show(Me)
 	' Disabled after the first tick, so the wizard opens only once.
 	tmrWizard.Enabled = False
 	
@@ -252,7 +252,6 @@ End Sub
         On Error GoTo LoadScannerDevices_Error
 
 
-        Dim colReg As CommonPOSCode.CRegistry
         Dim reg As CommonPOSCode.CRegistry
         Dim sLoadScannerDevicesErrorDesc As String
         Dim Key As CommonPOSCode.CRegistry
@@ -294,7 +293,6 @@ End Sub
         Next I
 
         reg = Nothing
-        colReg = Nothing
 
         Exit Sub
 
@@ -320,7 +318,6 @@ LoadScannerDevices_Error:
         MsgBox(sLoadScannerDevicesErrorDesc & vbNewLine & "Error Number: " & Err.Number & vbNewLine & _
                "Error Description: " & Err.Description, MsgBoxStyle.Critical, "Error Loading [" & KeyName & "]")
         reg = Nothing
-        colReg = Nothing
 
     End Sub
     Private Sub LoadScales()
@@ -397,7 +394,7 @@ LoadScannerDevices_Error:
 
             lstSimpleDeviceName(Dev.DeviceType).Items.Add(Dev.DeviceName)
             lstDetailedDeviceName(Dev.DeviceType).Items.Add(Dev.DeviceName)
-            lstInfoDeviceName(CShort(Dev.DeviceType)).Items.Add(Dev.DeviceName)
+            lstInfoDeviceName(Dev.DeviceType).Items.Add(Dev.DeviceName)
         Next Dev
 
     End Sub

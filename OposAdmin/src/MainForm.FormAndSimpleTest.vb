@@ -492,7 +492,6 @@ SimpleScanBegin_Err:
         Dim blnRejectZeroWeight As Boolean
         Dim blnIsAvery As Boolean
         Dim blnIsMetrOPOS As Boolean
-        Dim cDevice As _CDevice
         Dim stDevice As String
 
         blnRejectZeroWeight = False

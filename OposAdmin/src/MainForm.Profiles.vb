@@ -375,13 +375,10 @@ Partial Friend Class MainForm
     ''' <param name="eventArgs">The class which contains event data</param>
     ''' <remarks></remarks>
     Private Sub lstNewInterface_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstNewInterface.SelectedIndexChanged
-        Dim nIndex As Integer
-
         If lstNewInterface.SelectedIndex = 0 Then
-            'the nIndex is always zero (when port not in list, does not know what to restore from, and is always better than a blank)
+            'the index is always zero (when port not in list, does not know what to restore from, and is always better than a blank)
             If lstNewComPort.Enabled = False Then
-                nIndex = 0
-                lstNewComPort.SelectedIndex = nIndex
+                lstNewComPort.SelectedIndex = 0
                 lstNewComPort.Enabled = True
                 btnNewProgram.Enabled = True
                 cmdNewProgram.Enabled = True
@@ -537,15 +534,15 @@ Partial Friend Class MainForm
     ''' <remarks></remarks>
     Private Sub lstNewScale_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstNewScale.SelectedIndexChanged
         If lstNewScale.SelectedIndex > 0 Then
-            Label(CInt(52)).Visible = True
-            Label(CInt(55)).Visible = True
+            Label(52).Visible = True
+            Label(55).Visible = True
             lstNewScaleWeightUnit(0).Enabled = True
             lstNewScaleWeightUnit(0).Visible = True
             lstNewScaleDisplay(0).Enabled = True
             lstNewScaleDisplay(0).Visible = True
         Else
-            Label(CInt(52)).Visible = False
-            Label(CInt(55)).Visible = False
+            Label(52).Visible = False
+            Label(55).Visible = False
             lstNewScaleWeightUnit(0).Enabled = False
             lstNewScaleWeightUnit(0).Visible = False
             ' The hidden lists are set back to index 0 so that no earlier weight or display choice
@@ -744,17 +741,14 @@ AddError2:
         Dim gDevice As _CDevice
         Dim nInterfaceType As Short
         Dim DeviceType As String
-        Dim gDeviceS As _CDevice
         If lstNewDeviceType.SelectedIndex = 0 Then
             DeviceType = "Scanner" & txtNewDeviceName.Text
         Else
             DeviceType = "Scale" & txtNewDeviceName.Text
-            Dim NewScaleType As Short = CShort(lstNewScaleType.SelectedIndex)
         End If
 
         nInterfaceType = lstNewInterface.SelectedIndex
         gDevice = GetNewDeviceSettings()
-        gDeviceS = gDevice
 
         SaveDevice(CShort(lstNewDeviceType.SelectedIndex), DeviceType, gDevice)
 
@@ -780,7 +774,7 @@ AddError2:
                     cmdExistingProgram.Enabled = False
                     btnNewProgram.Enabled = False
                     btnExistingProgram.Enabled = False
-                    ProgramSTForm1.ProgramDevice(gDeviceS)
+                    ProgramSTForm1.ProgramDevice(gDevice)
                 End If
             Else 'POS USB or IBM USB
                 If nInterfaceType = IBMOEMUSB Then
