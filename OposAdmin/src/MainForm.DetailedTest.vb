@@ -10,7 +10,7 @@ Partial Friend Class MainForm
 	Private m_DetailedDevice As _CDevice
 	
 	Private Sub DetailedOpen()
-		Dim ScanObj As _CDevice
+		Dim DevObj As _CDevice
 		
 		' This flag is set before the open attempt, whatever the result, and is cleared only at
 		' the end of DetailedClose.
@@ -21,7 +21,7 @@ Partial Friend Class MainForm
 		If lstDetailedDeviceType.SelectedIndex = 0 Then
 			' Device keys are the type prefix plus the list text. The type list index decides the
 			' prefix: 0 is a scanner, anything else is a scale.
-			ScanObj = colDevices.Item("Scanner" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
+			DevObj = colDevices.Item("Scanner" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
 			
 			DetailScan.Open(lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
 			lblDetailedResultCode.Text = MakeOpenResultCaption(DetailScan.OpenResult)
@@ -43,12 +43,12 @@ Partial Friend Class MainForm
 			tmrDetailedPollScanner.Enabled = True
 			' InUse is set only when the open succeeded.
 			If DetailScan.OpenResult = OPOS_SUCCESS Then
-				ScanObj.InUse = True
+				DevObj.InUse = True
 				bDeviceInUse = True
-				m_DetailedDevice = ScanObj
+				m_DetailedDevice = DevObj
 			End If
 		Else
-			ScanObj = colDevices.Item("Scale" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
+			DevObj = colDevices.Item("Scale" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
 			m_blnDetailScaleActive = True
 			DetailScale.Open(lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
 			lblDetailedResultCode.Text = MakeOpenResultCaption(DetailScale.OpenResult)
@@ -58,9 +58,9 @@ Partial Friend Class MainForm
 			Me.lblDetailedMaxWeight.Text = Format(DetailScale.MaximumWeight / 1000, "0.000")
 			Me.chkDetailedAsyncScale.CheckState = System.Windows.Forms.CheckState.Unchecked
 			If DetailScale.OpenResult = OPOS_SUCCESS Then
-				ScanObj.InUse = True
+				DevObj.InUse = True
 				bDeviceInUse = True
-				m_DetailedDevice = ScanObj
+				m_DetailedDevice = DevObj
 			End If
 		End If
 		' The reset reaches the device through the AutoDisable handler, for whichever type is
@@ -103,7 +103,7 @@ Partial Friend Class MainForm
 	End Sub
 	
 	Private Sub DetailedEnable()
-		Dim ZWRChecked As Boolean
+		Dim blnIsMetrOPOS As Boolean
 		
 		Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 		If lstDetailedDeviceType.SelectedIndex = 0 Then
@@ -114,27 +114,27 @@ Partial Friend Class MainForm
 			lblDetailedResultCode.Text = MakeResultCodeCaption(DetailScale.ResultCode)
 			
 			Dim strScaleName As String
-			Dim colScaleSetup As CommonPOSCode.CRegistry
+			Dim oReg As CommonPOSCode.CRegistry
 			' Check if the selected scale uses the serial scale service object.
 			strScaleName = lstDetailedDeviceName.Item(1).Text
 			
-			colScaleSetup = New CommonPOSCode.CRegistry
-			colScaleSetup.AutoCreate = False
-			colScaleSetup.root = CommonPOSCode.HKEY_LOCAL_MACHINE
-			colScaleSetup.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & strScaleName
+			oReg = New CommonPOSCode.CRegistry
+			oReg.AutoCreate = False
+			oReg.root = CommonPOSCode.HKEY_LOCAL_MACHINE
+			oReg.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & strScaleName
 			' Only the default value of the service key is compared. A single fixed service name
 			' turns on the zero weight notice.
-			If colScaleSetup.GetValue("") = "Nordaria.Opos.Scale" Then
-				ZWRChecked = True
+			If oReg.GetValue("") = "Nordaria.Opos.Scale" Then
+				blnIsMetrOPOS = True
 			Else
-				ZWRChecked = False
+				blnIsMetrOPOS = False
 			End If
 			
-			colScaleSetup = Nothing
+			oReg = Nothing
 			
-			' And does not short-circuit, so ReadZeroWeightRejectSetting runs even when ZWRChecked
+			' And does not short-circuit, so ReadZeroWeightRejectSetting runs even when blnIsMetrOPOS
 			' is False.
-			If ZWRChecked = True And ReadZeroWeightRejectSetting() = 1 Then
+			If blnIsMetrOPOS = True And ReadZeroWeightRejectSetting() = 1 Then
 				lblDetailZeroWeightNotice.Visible = True
 			Else
 				lblDetailZeroWeightNotice.Visible = False
@@ -195,12 +195,12 @@ Partial Friend Class MainForm
 	End Sub
 	
 	Private Sub DetailedClose()
-		Dim ScanObj As _CDevice
+		Dim DevObj As _CDevice
 		
 		Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 		
 		If lstDetailedDeviceType.SelectedIndex = 0 Then
-			ScanObj = colDevices.Item("Scanner" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
+			DevObj = colDevices.Item("Scanner" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
 			DetailScan.Close()
 			lblDetailedResultCode.Text = MakeResultCodeCaption(DetailScan.ResultCode)
 			lblDetailedState.Text = MakeStateCaption(DetailScan.CtlState)
@@ -211,7 +211,7 @@ Partial Friend Class MainForm
 			lblDetailedScanDataType.Text = ""
 			tmrDetailedPollScanner.Enabled = False
 		Else
-			ScanObj = colDevices.Item("Scale" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
+			DevObj = colDevices.Item("Scale" & lstDetailedDeviceName(lstDetailedDeviceType.SelectedIndex).Text)
 			m_blnDetailScaleActive = False
 			DetailScale.Close()
 			lblDetailedResultCode.Text = MakeResultCodeCaption(DetailScale.ResultCode)
@@ -220,7 +220,7 @@ Partial Friend Class MainForm
 			lblDetailedWeightData.Text = ""
 		End If
 		' InUse is cleared whatever result Close reported.
-		ScanObj.InUse = False
+		DevObj.InUse = False
 		bDeviceInUse = False
 		Me.Cursor = System.Windows.Forms.Cursors.Arrow
 		m_blnDetailScanActive = False ' End the scan
@@ -255,8 +255,8 @@ Partial Friend Class MainForm
 	End Sub
 	
 	Private Sub DetailedScaleWeight()
-		Dim tempWeight As Integer
-		Dim tempScaleWeight As Short
+		Dim Weight As Integer
+		Dim ReadResult As Short
 		
 		' The button stays disabled until the first tick of tmrDetailScale, which blocks repeat
 		' reads in between.
@@ -264,18 +264,18 @@ Partial Friend Class MainForm
 		tmrDetailScale.Enabled = True
 		
 		' ReadWeight returns the result code and writes the weight, in thousandths, into
-		' tempWeight.
-		tempScaleWeight = DetailScale.ReadWeight(tempWeight, 1000)
+		' Weight.
+		ReadResult = DetailScale.ReadWeight(Weight, 1000)
 		If DetailScale.AsyncMode = False Then
-			lblDetailedResultCode.Text = MakeResultCodeCaption(tempScaleWeight)
+			lblDetailedResultCode.Text = MakeResultCodeCaption(ReadResult)
 			' 112 is taken as the timeout result, matching the text shown below.
-			If Not tempScaleWeight = 112 Then
+			If Not ReadResult = 112 Then
 				' Pounds are shown with two decimals; every other unit is labelled kg. A
 				' weight of 12345 shows as "12.35 lb" or "12.345 kg".
 				If DetailScale.WeightUnit = OposScale.SCAL_WU_POUND Then
-					lblDetailedWeightData.Text = Format(tempWeight / 1000, "0.00") & " lb"
+					lblDetailedWeightData.Text = Format(Weight / 1000, "0.00") & " lb"
 				Else
-					lblDetailedWeightData.Text = Format(tempWeight / 1000, "0.000") & " kg"
+					lblDetailedWeightData.Text = Format(Weight / 1000, "0.000") & " kg"
 				End If
 			Else
 				lblDetailedWeightData.Text = "Timed Out (1000 milliseconds)"
@@ -283,7 +283,7 @@ Partial Friend Class MainForm
 		Else
 			' In async mode the weight arrives later through DataEvent, so data events are enabled
 			' here.
-			lblDetailedResultCode.Text = MakeResultCodeCaption(tempScaleWeight)
+			lblDetailedResultCode.Text = MakeResultCodeCaption(ReadResult)
 			DetailScale.DataEventEnabled = True
 		End If
 	End Sub
@@ -466,20 +466,20 @@ Partial Friend Class MainForm
 	End Sub
 	
 	Private Sub DetailScan_DataEvent(ByVal eventSender As System.Object, ByVal eventArgs As AxOposScanner_1_9_Lib._IOPOSScannerEvents_DataEventEvent) Handles DetailScan.DataEvent
-		Dim DataHex As String
+		Dim DataAscii As String
 		Dim i As Short
 		
-		DataHex = ""
+		DataAscii = ""
 		lblDetailedScanDataCount.Text = CStr(DetailScan.DataCount)
 		lblDetailedScanDataType.Text = ScanDataTypeNumToString(DetailScan.ScanDataType)
 		lblDetailedScanData.Text = DetailScan.ScanData
 		' Builds the decimal character codes of the label, separated by single spaces. For
 		' example, "AB1" gives "65 66 49". An empty label leaves the text empty.
 		For i = 1 To Len(lblDetailedScanData.Text)
-			DataHex = DataHex & CStr(Asc(Mid(lblDetailedScanData.Text, i, 1)))
-			If i < Len(lblDetailedScanData.Text) Then DataHex = DataHex & " "
+			DataAscii = DataAscii & CStr(Asc(Mid(lblDetailedScanData.Text, i, 1)))
+			If i < Len(lblDetailedScanData.Text) Then DataAscii = DataAscii & " "
 		Next 
-		lblDetailedScanDataASCII.Text = DataHex
+		lblDetailedScanDataASCII.Text = DataAscii
 		lblDetailedScanDataLabel.Text = DetailScan.ScanDataLabel
 		' Each delivered data event turns DataEventEnabled off on the control, so it is only
 		' re-armed here when "always" is checked. Otherwise the box is unchecked to match the

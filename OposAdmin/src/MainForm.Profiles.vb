@@ -106,10 +106,10 @@ Partial Friend Class MainForm
         ' Only interface 0, serial, can be programmed from here. Index 1 is IBM OEM USB and any
         ' higher index is POS USB; both only get the configuration notice.
         If lstExistingInterface.SelectedIndex = 0 Then 'The usb in existing is serial.
-            Dim ProgramSTForm As ProgramForm = New ProgramForm
-            ProgramSTForm.Location = CenterLocation(Me.Bounds, ProgramSTForm.Size)
-            ProgramSTForm.Cursor = Cursors.WaitCursor
-            ProgramSTForm.Show(Me)
+            Dim dlgProgram As ProgramForm = New ProgramForm
+            dlgProgram.Location = CenterLocation(Me.Bounds, dlgProgram.Size)
+            dlgProgram.Cursor = Cursors.WaitCursor
+            dlgProgram.Show(Me)
             If lstExistingDeviceType.SelectedIndex = 0 Then
                 ' colDevices keys are the device type prefix, "Scanner" or "Scale", followed by
                 ' the profile name. The same rule is used in AddDevice, SaveDevice and
@@ -129,7 +129,7 @@ Partial Friend Class MainForm
             btnExistingProgram.Enabled = False
             cmdNewProgram.Enabled = False
             cmdExistingProgram.Enabled = False
-            ProgramSTForm.ProgramDevice(gDevice)
+            dlgProgram.ProgramDevice(gDevice)
         Else 'the usb in existing is not serial.
             If lstExistingInterface.SelectedIndex = 1 Then
                 USBType = "IBM OEM USB"
@@ -167,13 +167,13 @@ Partial Friend Class MainForm
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub ExistingDelete()
-        Dim ExistingDeviceType As String
+        Dim ExistingDeviceKey As String
         Dim ExistingDeviceSelected As String
         Dim nDeviceType As Int16
         Dim gDevice As _CDevice
-        Dim cRegSTest As CommonPOSCode.CRegistry
+        Dim oReg As CommonPOSCode.CRegistry
 
-        ExistingDeviceType = String.Empty
+        ExistingDeviceKey = String.Empty
         ExistingDeviceSelected = String.Empty
         nDeviceType = lstExistingDeviceType.SelectedIndex
         ExistingDeviceSelected = lstExistingDeviceName(nDeviceType).Text
@@ -185,16 +185,16 @@ Partial Friend Class MainForm
 
         Select Case nDeviceType
             Case 0
-                ExistingDeviceType = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\"
+                ExistingDeviceKey = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\"
                 ExistingDeviceSelected = "Scanner" & ExistingDeviceSelected
 
             Case 1
-                ExistingDeviceType = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\"
+                ExistingDeviceKey = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\"
                 ExistingDeviceSelected = "Scale" & ExistingDeviceSelected
         End Select
 
         gDevice = colDevices.Item(ExistingDeviceSelected)
-        cRegSTest = New CommonPOSCode.CRegistry
+        oReg = New CommonPOSCode.CRegistry
 
         ' A device that is in use is never deleted; the user is told to close it first.
         If Not gDevice.InUse Then
@@ -202,11 +202,11 @@ Partial Friend Class MainForm
             If MsgBoxResult = MsgBoxResult.No Then
                 Return
             End If
-            cRegSTest.AutoCreate = False
-            cRegSTest.key = ExistingDeviceType
+            oReg.AutoCreate = False
+            oReg.key = ExistingDeviceKey
             ' The profile is a subkey named after the bare profile name under the type key. For
             ' example, "MyScanner" is removed from "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\".
-            cRegSTest.DeleteKey(lstExistingDeviceName(nDeviceType).Text)
+            oReg.DeleteKey(lstExistingDeviceName(nDeviceType).Text)
             MsgBox("Device profile successfully deleted.", MsgBoxStyle.Information, "OPOS Profile Deleted")
             colDevices.Remove(ExistingDeviceSelected)
             ' colDevices keys carry the "Scanner" or "Scale" prefix, but the combo boxes hold bare
@@ -563,7 +563,7 @@ Partial Friend Class MainForm
     ''' <param name="NewDevice">the _CDevice that contains the settings to be added.</param>
     ''' <remarks></remarks>
     Public Sub AddDevice(ByRef NewDevice As _CDevice)
-        Dim objX As _CDevice
+        Dim ExistingDevice As _CDevice
         Dim sKey As String
         Dim bAdded As Boolean
 
@@ -581,9 +581,9 @@ Partial Friend Class MainForm
         ' A lookup of a missing key raises an error. The handler sets bAdded to False and Resume
         ' Next carries on at the following line, so bAdded stays True only when sKey is already in
         ' colDevices.
-        On Error GoTo AddError2
+        On Error GoTo AddError
 
-        objX = colDevices.Item(sKey)
+        ExistingDevice = colDevices.Item(sKey)
         On Error GoTo 0
 
         If bAdded Then
@@ -623,7 +623,7 @@ Partial Friend Class MainForm
 
         Exit Sub
 
-AddError2:
+AddError:
         bAdded = False
         Resume Next
     End Sub
@@ -668,9 +668,9 @@ AddError2:
         Dim gDevice As _CDevice
         Dim USBType As String
         If lstNewInterface.SelectedIndex = 0 Then
-            Dim ProgramSTForm2 As ProgramForm = New ProgramForm
-            ProgramSTForm2.Location = CenterLocation(Me.Bounds, ProgramSTForm2.Size)
-            ProgramSTForm2.Show(Me)
+            Dim dlgProgram As ProgramForm = New ProgramForm
+            dlgProgram.Location = CenterLocation(Me.Bounds, dlgProgram.Size)
+            dlgProgram.Show(Me)
             gDevice = GetNewDeviceSettings
             ' These states must be saved before the buttons are disabled, because ProgramComplete
             ' copies these values back.
@@ -682,7 +682,7 @@ AddError2:
             btnNewProgram.Enabled = False
             btnExistingProgram.UseWaitCursor = True
             btnExistingProgram.Enabled = False
-            ProgramSTForm2.ProgramDevice(gDevice)
+            dlgProgram.ProgramDevice(gDevice)
         Else
             If lstNewInterface.SelectedIndex = 1 Then
                 USBType = "IBM OEM USB"
@@ -740,17 +740,17 @@ AddError2:
     Private Sub SaveNewProfile()
         Dim gDevice As _CDevice
         Dim nInterfaceType As Short
-        Dim DeviceType As String
+        Dim DeviceKey As String
         If lstNewDeviceType.SelectedIndex = 0 Then
-            DeviceType = "Scanner" & txtNewDeviceName.Text
+            DeviceKey = "Scanner" & txtNewDeviceName.Text
         Else
-            DeviceType = "Scale" & txtNewDeviceName.Text
+            DeviceKey = "Scale" & txtNewDeviceName.Text
         End If
 
         nInterfaceType = lstNewInterface.SelectedIndex
         gDevice = GetNewDeviceSettings()
 
-        SaveDevice(CShort(lstNewDeviceType.SelectedIndex), DeviceType, gDevice)
+        SaveDevice(CShort(lstNewDeviceType.SelectedIndex), DeviceKey, gDevice)
 
         If lstNewDeviceType.SelectedIndex = 0 Then
             Dim USBType As String
@@ -763,9 +763,9 @@ AddError2:
             If nInterfaceType = NoUSB Then 'Serial
                 Dim MsgBoxResult As MsgBoxResult = MsgBox("You must reprogram your scanner before it will work with the Honeywell OPOS driver." & vbNewLine & "Do you wish to reprogram your scanner now?" & vbNewLine & vbNewLine & "You can reprogram your scanner at a later time by clicking the Program button" & vbNewLine & "in the Modify Profile section.", MsgBoxStyle.YesNo, "Program Scanner?")
                 If MsgBoxResult = MsgBoxResult.Yes Then
-                    Dim ProgramSTForm1 As ProgramForm = New ProgramForm
-                    ProgramSTForm1.Location = CenterLocation(Me.Bounds, ProgramSTForm1.Size)
-                    ProgramSTForm1.Show(Me)
+                    Dim dlgProgram As ProgramForm = New ProgramForm
+                    dlgProgram.Location = CenterLocation(Me.Bounds, dlgProgram.Size)
+                    dlgProgram.Show(Me)
                     ' These states are saved before disabling for the same reason: ProgramComplete
                     ' restores from them.
                     m_ProgramStatus.ExistingConfig = btnExistingProgram.Enabled
@@ -774,7 +774,7 @@ AddError2:
                     cmdExistingProgram.Enabled = False
                     btnNewProgram.Enabled = False
                     btnExistingProgram.Enabled = False
-                    ProgramSTForm1.ProgramDevice(gDevice)
+                    dlgProgram.ProgramDevice(gDevice)
                 End If
             Else 'POS USB or IBM USB
                 If nInterfaceType = IBMOEMUSB Then
@@ -824,7 +824,7 @@ AddError2:
     ''' <remarks></remarks>
     Private Sub SaveDevice(ByVal DeviceType As Short, ByVal DeviceName As String, ByRef DeviceSettings As _CDevice)
         Dim bExists As Boolean
-        Dim objX As _CDevice
+        Dim objDevice As _CDevice
         Dim bShowCreated As Boolean
 
         m_NewProfile = DeviceSettings
@@ -835,7 +835,7 @@ AddError2:
         ' key in colDevices.
         On Error GoTo SaveError
 
-        objX = colDevices.Item(DeviceName)
+        objDevice = colDevices.Item(DeviceName)
         On Error GoTo 0
 
         If bExists Then
@@ -864,13 +864,13 @@ AddError2:
                 ' scale index. For example, a selection of 2 is passed as 1.
                 ScaleForm.ScaleParams(txtNewDeviceName.Text, CShort(lstNewComPort.SelectedIndex), CShort(lstNewScale.SelectedIndex - 1), CShort(lstNewInterface.SelectedIndex), CShort(lstNewScaleWeightUnit(0).SelectedIndex), CShort(lstNewScaleDisplay(0).SelectedIndex))
                 ScaleForm.ShowDialog(Me)
-                objX = ScaleForm.ScaleInfo
+                objDevice = ScaleForm.ScaleInfo
                 ' Nothing is saved for the scale when the dialog returns no ScaleInfo.
-                If objX IsNot Nothing Then
+                If objDevice IsNot Nothing Then
                     ' This recursive call stores the scale profile under its own "Scale" key and
                     ' shows its own created or overwrite message. m_NewProfile then refers to the
                     ' scale.
-                    SaveDevice(1, "Scale" & objX.DeviceName, objX)
+                    SaveDevice(1, "Scale" & objDevice.DeviceName, objDevice)
                 End If
                 ScaleForm.Close()
                 ' The created message is left to the recursive scale save, so the scanner path
