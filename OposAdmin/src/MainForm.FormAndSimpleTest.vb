@@ -52,8 +52,8 @@ Partial Friend Class MainForm
         Try
             Dim oReg As New CommonPOSCode.CRegistry
             With oReg
-                ' Window settings go under HKEY_CURRENT_USER, while log verbosity at 207 and 327
-                ' goes under HKEY_LOCAL_MACHINE.
+                ' Window settings go under HKEY_CURRENT_USER, while log verbosity (MainForm_Load,
+                ' UpdateLogLevel) goes under HKEY_LOCAL_MACHINE.
                 .root = CommonPOSCode.HKEY_CURRENT_USER
 
                 .key = "Software\Honeywell Scanning and Mobility\MetrOPOS 2"

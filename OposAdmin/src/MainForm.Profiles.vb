@@ -908,7 +908,7 @@ SaveError:
     End Sub
 #End Region
 
-#Region "EventLog"
+#Region "Company Logo"
     ''' <summary>
     ''' Launches the company web page in iexplore.exe if it exists.
     ''' </summary>
