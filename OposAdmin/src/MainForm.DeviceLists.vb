@@ -179,19 +179,19 @@ End Sub
     End Property
     Public ReadOnly Property AvailableInterfaces() As String
         Get
-            Dim strComPorts As String
+            Dim strInterfaces As String
             Dim Index As Short
 
-            strComPorts = String.Empty
+            strInterfaces = String.Empty
 
             For Index = 0 To lstNewInterface.Items.Count - 1
-                strComPorts &= VB6.GetItemString(lstNewInterface, Index) & vbCr
+                strInterfaces &= VB6.GetItemString(lstNewInterface, Index) & vbCr
             Next Index
             ' Trims the trailing vbCr. An empty interface list gives length -1 here, which Left
             ' rejects.
-            strComPorts = VB.Left(strComPorts, Len(strComPorts) - 1)
+            strInterfaces = VB.Left(strInterfaces, Len(strInterfaces) - 1)
 
-            AvailableInterfaces = strComPorts
+            AvailableInterfaces = strInterfaces
         End Get
     End Property
     Private Sub LoadComPorts()

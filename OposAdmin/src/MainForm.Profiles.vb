@@ -33,7 +33,7 @@ Partial Friend Class MainForm
         Else
             ImageSearchText = GetModelNumber(lstExistingModelNumber.SelectedItem.ToString)
         End If
-        Dim ImageList As String() = Assembly.GetExecutingAssembly.GetManifestResourceNames
+        Dim ResourceNames As String() = Assembly.GetExecutingAssembly.GetManifestResourceNames
         ' String.Contains returns True for an empty search text, so without this exit the loop
         ' below would show the first embedded resource whatever it is.
         If ImageSearchText.Equals(String.Empty) Then
@@ -42,9 +42,9 @@ Partial Friend Class MainForm
         End If
         ' Only the first resource whose name contains the search text is used, so a model number
         ' that is part of another resource name can pick the wrong picture.
-        For x = 0 To ImageList.Length - 1
-            If ImageList(x).Contains(ImageSearchText) Then
-                imgExistingModelPicture.Image = GetResourceImage(ImageList(x))
+        For x = 0 To ResourceNames.Length - 1
+            If ResourceNames(x).Contains(ImageSearchText) Then
+                imgExistingModelPicture.Image = GetResourceImage(ResourceNames(x))
                 foundpicture = True
                 Exit For
             End If
@@ -456,15 +456,15 @@ Partial Friend Class MainForm
         Else
             ImageSearchText = GetModelNumber(lstNewModelNumber.SelectedItem.ToString)
         End If
-        Dim ImageList As String() = Assembly.GetExecutingAssembly.GetManifestResourceNames
+        Dim ResourceNames As String() = Assembly.GetExecutingAssembly.GetManifestResourceNames
         ' An empty search text would match every resource name, so the picture is cleared instead.
         If ImageSearchText.Equals(String.Empty) Then
             imgNewModelPicture.Image = Nothing
             Exit Sub
         End If
-        For x = 0 To ImageList.Length - 1
-            If ImageList(x).Contains(ImageSearchText) Then
-                imgNewModelPicture.Image = GetResourceImage(ImageList(x))
+        For x = 0 To ResourceNames.Length - 1
+            If ResourceNames(x).Contains(ImageSearchText) Then
+                imgNewModelPicture.Image = GetResourceImage(ResourceNames(x))
                 foundpicture = True
                 Exit For
             End If
@@ -942,13 +942,13 @@ SaveError:
     ''' <param name="eventArgs">The class which contains event data</param>
     ''' <remarks></remarks>
     Private Sub lstInfoDeviceType_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstInfoDeviceType.SelectedIndexChanged
-        Dim iFrame As Short
+        Dim Index As Short
 
         ' Every name list is hidden before the one for the selected type is shown, so only one
         ' list is visible at a time.
-        For iFrame = lstInfoDeviceName.LBound To lstInfoDeviceName.UBound
-            lstInfoDeviceName(iFrame).Visible = False
-        Next iFrame
+        For Index = lstInfoDeviceName.LBound To lstInfoDeviceName.UBound
+            lstInfoDeviceName(Index).Visible = False
+        Next Index
 
         lstInfoDeviceName(lstInfoDeviceType.SelectedIndex).Visible = True
 
