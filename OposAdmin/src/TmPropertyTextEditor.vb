@@ -22,7 +22,7 @@ Public Class TmPropertyTextEditor
         ' cancelled.
         If myControl Is Nothing Then Return OldValue
         If myControl.IsCanceled Then Return OldValue
-        Return CType(myControl.txtInput.Text, Object)
+        Return myControl.txtInput.Text
     End Function
 
 End Class
