@@ -480,7 +480,6 @@ Public Class TmGradientPanel
         End If
         If sz.Width <= 0 OrElse sz.Height <= 0 Then Exit Sub
 
-        Dim a As Single = iImageAlpha / 100.0!
         Dim cm As New ColorMatrix
         If bGrayscale Then
             ' Each of red, green and blue becomes the luminance of the pixel.
@@ -491,7 +490,7 @@ Public Class TmGradientPanel
                 New Single() {0, 0, 0, 1, 0}, _
                 New Single() {0, 0, 0, 0, 1}})
         End If
-        cm.Matrix33 = a
+        cm.Matrix33 = iImageAlpha / 100.0!
         Using ia As New ImageAttributes
             ia.SetColorMatrix(cm)
             Gfx.DrawImage(imImage, Place(rcArea, sz, eImagePosition), 0, 0, imImage.Width, imImage.Height, GraphicsUnit.Pixel, ia)
