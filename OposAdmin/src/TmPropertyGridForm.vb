@@ -15,10 +15,10 @@ Public Class TmPropertyGridForm
             _uxPropertyGrid = value
         End Set
     End Property
-    Private Sub TmPropertyForm_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub TmPropertyGridForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     End Sub
 
-    Private Sub TmUxFormProperty_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub TmPropertyGridForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         IsClosed = False
     End Sub
 

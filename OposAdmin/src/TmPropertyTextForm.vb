@@ -4,10 +4,10 @@ Public Class TmPropertyTextForm
     Public IsClosed As Boolean = False
     Public IsCanceled As Boolean = False
 
-    Private Sub TmPropertyForm_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub TmPropertyTextForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     End Sub
 
-    Private Sub TmUxFormProperty_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub TmPropertyTextForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         IsClosed = False
         ' Select the current value so typing replaces it.
         txtInput.SelectAll()
