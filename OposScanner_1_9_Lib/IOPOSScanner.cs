@@ -3,35 +3,35 @@ using System.Runtime.InteropServices;
 namespace OposScanner_1_9_Lib
 {
     /// <summary>
-    /// Dual COM interface of the OPOS scanner control object (TypeLibType 4160: dual and
-    /// dispatchable), with the members the Windows Forms wrapper forwards to. DispIds are the ones
-    /// the wrapper's members carry; the int results of the methods are OPOS result codes.
+    /// Dual and dispatchable COM interface of the OPOS scanner control object, with the members the
+    /// Windows Forms wrapper forwards to. DispIds are the ones the wrapper's members carry; the int
+    /// results of the methods are OPOS result codes.
     /// </summary>
     [ComImport]
     [Guid("CCB93181-B81E-11D2-AB74-0040054C3719")]
-    [TypeLibType(4160)]
+    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IOPOSScanner
     {
         /// <summary>
-        /// Hidden (TypeLibFunc 64): the service object calls these on the control object to have it
+        /// Hidden: the service object calls these on the control object to have it
         /// raise the matching events.
         /// </summary>
-        [DispId(1)] [TypeLibFunc(64)]
+        [DispId(1)] [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         void SOData([In] int Status);
 
-        [DispId(2)] [TypeLibFunc(64)]
+        [DispId(2)] [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         void SODirectIO([In] int EventNumber, [In, Out] ref int pData, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string pString);
 
-        [DispId(3)] [TypeLibFunc(64)]
+        [DispId(3)] [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         void SOError([In] int ResultCode, [In] int ResultCodeExtended, [In] int ErrorLocus, [In, Out] ref int pErrorResponse);
 
-        [DispId(4)] [TypeLibFunc(64)]
+        [DispId(4)] [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         void SOOutputCompleteDummy([In] int OutputID);
 
-        [DispId(5)] [TypeLibFunc(64)]
+        [DispId(5)] [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         void SOStatusUpdate([In] int Data);
 
-        [DispId(9)] [TypeLibFunc(64)]
+        [DispId(9)] [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         int SOProcessID();
 
         [DispId(49)]
@@ -156,7 +156,7 @@ namespace OposScanner_1_9_Lib
     [ComImport]
     [Guid("CCB90183-B81E-11D2-AB74-0040054C3719")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType(4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface _IOPOSScannerEvents
     {
         [DispId(1)]
