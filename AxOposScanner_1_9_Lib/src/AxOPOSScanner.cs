@@ -424,36 +424,31 @@ namespace AxOposScanner_1_9_Lib
         public virtual int SOProcessID()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("SOProcessID", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.SOProcessID();
-            return retVal;
+            return ocx.SOProcessID();
         }
 
         public virtual int CheckHealth(int level)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("CheckHealth", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.CheckHealth(level);
-            return retVal;
+            return ocx.CheckHealth(level);
         }
 
         public virtual int ClaimDevice(int timeout)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("ClaimDevice", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.ClaimDevice(timeout);
-            return retVal;
+            return ocx.ClaimDevice(timeout);
         }
 
         public virtual int ClearInput()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("ClearInput", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.ClearInput();
-            return retVal;
+            return ocx.ClearInput();
         }
 
         public virtual int Close()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Close", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.Close();
-            return retVal;
+            return ocx.Close();
         }
 
         /// <summary>
@@ -463,29 +458,25 @@ namespace AxOposScanner_1_9_Lib
         public virtual int DirectIO(int command, ref int pData, ref string pString)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("DirectIO", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.DirectIO(command, ref pData, ref pString);
-            return retVal;
+            return ocx.DirectIO(command, ref pData, ref pString);
         }
 
         public virtual int Open(string deviceName)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("Open", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.Open(deviceName);
-            return retVal;
+            return ocx.Open(deviceName);
         }
 
         public virtual int ReleaseDevice()
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("ReleaseDevice", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.ReleaseDevice();
-            return retVal;
+            return ocx.ReleaseDevice();
         }
 
         public virtual int ResetStatistics(string statisticsBuffer)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("ResetStatistics", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.ResetStatistics(statisticsBuffer);
-            return retVal;
+            return ocx.ResetStatistics(statisticsBuffer);
         }
 
         /// <summary>
@@ -495,15 +486,13 @@ namespace AxOposScanner_1_9_Lib
         public virtual int RetrieveStatistics(ref string pStatisticsBuffer)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("RetrieveStatistics", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.RetrieveStatistics(ref pStatisticsBuffer);
-            return retVal;
+            return ocx.RetrieveStatistics(ref pStatisticsBuffer);
         }
 
         public virtual int UpdateStatistics(string statisticsBuffer)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("UpdateStatistics", AxHost.ActiveXInvokeKind.MethodInvoke);
-            int retVal = ocx.UpdateStatistics(statisticsBuffer);
-            return retVal;
+            return ocx.UpdateStatistics(statisticsBuffer);
         }
         #endregion
         #region Event Hookup Functions
