@@ -390,7 +390,7 @@ namespace AxOposScanner_1_9_Lib
         public virtual void SOData(int status)
         {
             if (ocx == null) throw new AxHost.InvalidActiveXStateException("SOData", AxHost.ActiveXInvokeKind.MethodInvoke);
-			ocx.SOData(status);
+            ocx.SOData(status);
         }
 
         /// <summary>
