@@ -1,8 +1,6 @@
 using System;
 using System.ComponentModel;
 using System.Runtime.InteropServices;
-using System.Security.Permissions;
-using System.Windows.Forms;
 using OposScanner_1_9_Lib;
 using AxHost = OposStandIns.AxHost;
 
