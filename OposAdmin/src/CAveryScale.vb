@@ -114,7 +114,7 @@ Class CAveryScale
 		
 		
 		obj.AutoCreate = False 'don't attempt to create this key
-		obj.root = -2147483646 '(HKEY_LOCAL_MACHINE)
+		obj.root = CommonPOSCode.HKEY_LOCAL_MACHINE
 		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		
 		' Prefixing "0" turns a missing or empty value into 0, which for the port means no serial
@@ -133,7 +133,7 @@ Class CAveryScale
 		
 		Dim obj As New CommonPOSCode.CRegistry
 		
-		obj.root = -2147483646 '(HKEY_LOCAL_MACHINE)
+		obj.root = CommonPOSCode.HKEY_LOCAL_MACHINE
 		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		
 		' In update mode the whole key is removed first, so values no longer written do not

@@ -113,7 +113,7 @@ Class CScale2
 		
 		
 		obj.AutoCreate = False 'don't attempt to create this key
-		obj.root = -2147483646 '(HKEY_LOCAL_MACHINE)
+		obj.root = HKEY_LOCAL_MACHINE
 		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		
 		' Prefixing "0" turns a missing or empty value into 0 and leaves digits intact, e.g. "3"
@@ -132,7 +132,7 @@ Class CScale2
 		
 		Dim obj As New CommonPOSCode.CRegistry
 		
-		obj.root = -2147483646 '(HKEY_LOCAL_MACHINE)
+		obj.root = HKEY_LOCAL_MACHINE
 		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		
 		' And/Or evaluate both sides, so the counts are read even when blnUpdate is False. In

@@ -215,7 +215,7 @@ Class CScanner1
 		Dim str As String
 		
 		obj.AutoCreate = False 'don't attempt to create this key
-		obj.root = -2147483646 '(HKEY_LOCAL_MACHINE)
+		obj.root = HKEY_LOCAL_MACHINE
 		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
 		
 		' The three error labels fall through in order. A failure at one read skips every later
@@ -365,7 +365,7 @@ ErrorLoadingScann3:
 		Dim obj As New CommonPOSCode.CRegistry
 		Dim tpe As String
 		
-		obj.root = -2147483646 '(HKEY_LOCAL_MACHINE)
+		obj.root = HKEY_LOCAL_MACHINE
 		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
 		
 		' In update mode the key is deleted first, so any value this method does not write is gone

@@ -257,8 +257,7 @@ Friend Class CScanner2
 		Dim objRegistry As CommonPOSCode.CRegistry
 		objRegistry = New CommonPOSCode.CRegistry
 		objRegistry.AutoCreate = False
-		' &H80000002 is the Win32 handle for HKEY_LOCAL_MACHINE.
-		objRegistry.root = &H80000002
+		objRegistry.root = CommonPOSCode.HKEY_LOCAL_MACHINE
 		objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
 		m_strModel = objRegistry.GetValue(ModelNumberKey)
 		' The registry stores "Stratos/2020", while the rest of the tool uses the family name.
@@ -291,7 +290,7 @@ Friend Class CScanner2
 	Private Function _CDevice_SaveDevice(ByVal blnUpdate As Boolean) As Boolean Implements _CDevice.SaveDevice
 		Dim objRegistry As CommonPOSCode.CRegistry
 		objRegistry = New CommonPOSCode.CRegistry
-		objRegistry.root = &H80000002
+		objRegistry.root = CommonPOSCode.HKEY_LOCAL_MACHINE
 		objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
 		If blnUpdate And (objRegistry.ValueCount > 0 Or objRegistry.SubKeyCount > 0) Then
 			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\"

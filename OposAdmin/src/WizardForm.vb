@@ -41,7 +41,7 @@ Friend Class WizardForm
         lstInterface.SelectedIndex = 0
 
         ' MainForm_Load shows the wizard when this value is 0 or missing.
-        objCReg.root = &H80000001
+        objCReg.root = CommonPOSCode.HKEY_CURRENT_USER
         objCReg.key = OposTools.OposRegistry.RegPathOposAdmin
         chkStartup.Checked = (CInt("0" & objCReg.GetValue(OposTools.OposRegistry.RegKeyWizardStartup)) = 0)
         objCReg = Nothing
@@ -51,7 +51,7 @@ Friend Class WizardForm
         Dim objCReg As New CommonPOSCode.CRegistry
 
         ' 0 shows the wizard at the next start, 1 does not.
-        objCReg.root = &H80000001
+        objCReg.root = CommonPOSCode.HKEY_CURRENT_USER
         objCReg.key = OposTools.OposRegistry.RegPathOposAdmin
         If chkStartup.Checked Then
             objCReg.SetValue(OposTools.OposRegistry.RegKeyWizardStartup, "0")
