@@ -110,56 +110,56 @@ Class CAveryScale
 	Private Function _CDevice_LoadDevice() As Boolean Implements _CDevice.LoadDevice
 		
 		
-		Dim obj As New CommonPOSCode.CRegistry
+		Dim objRegistry As New CommonPOSCode.CRegistry
 		
 		
-		obj.AutoCreate = False 'don't attempt to create this key
-		obj.root = CommonPOSCode.HKEY_LOCAL_MACHINE
-		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
+		objRegistry.AutoCreate = False 'don't attempt to create this key
+		objRegistry.root = CommonPOSCode.HKEY_LOCAL_MACHINE
+		objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		
 		' Prefixing "0" turns a missing or empty value into 0, which for the port means no serial
 		' port.
-		m_intSerialPort = CShort("0" & obj.GetValue(SerialPortKey))
+		m_intSerialPort = CShort("0" & objRegistry.GetValue(SerialPortKey))
 		
-		m_intDisplay = CShort("0" & obj.GetValue(DisplayKey))
+		m_intDisplay = CShort("0" & objRegistry.GetValue(DisplayKey))
 		
-		m_intWeightUnit = CShort("0" & obj.GetValue(WeightUnitKey))
-		obj = Nothing
+		m_intWeightUnit = CShort("0" & objRegistry.GetValue(WeightUnitKey))
+		objRegistry = Nothing
 		
 	End Function
 	
 	Private Function _CDevice_SaveDevice(ByVal blnUpdate As Boolean) As Boolean Implements _CDevice.SaveDevice
 		
 		
-		Dim obj As New CommonPOSCode.CRegistry
+		Dim objRegistry As New CommonPOSCode.CRegistry
 		
-		obj.root = CommonPOSCode.HKEY_LOCAL_MACHINE
-		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
+		objRegistry.root = CommonPOSCode.HKEY_LOCAL_MACHINE
+		objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		
 		' In update mode the whole key is removed first, so values no longer written do not
 		' survive. This also clears the values of a single-cable profile of the same name.
-		If (blnUpdate) And ((obj.ValueCount > 0) Or (obj.SubKeyCount > 0)) Then
+		If (blnUpdate) And ((objRegistry.ValueCount > 0) Or (objRegistry.SubKeyCount > 0)) Then
 			'kill it if update data mode:
-			obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\"
-			obj.DeleteKey((m_strName))
-			obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
+			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\"
+			objRegistry.DeleteKey((m_strName))
+			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		End If
 		
 		' The default value names the service object; LoadScales and the simple test tell this
 		' class apart by it.
-		obj.SetValue("", "OPOS.A702.SCALE.SO")
-		obj.SetValue("Description", "Dual-Cable Scale Device Instance, created " & Today)
+		objRegistry.SetValue("", "OPOS.A702.SCALE.SO")
+		objRegistry.SetValue("Description", "Dual-Cable Scale Device Instance, created " & Today)
 		
-		obj.SetValue(DisplayKey, CStr(m_intDisplay))
+		objRegistry.SetValue(DisplayKey, CStr(m_intDisplay))
 		
-		obj.SetValue(WeightUnitKey, CStr(m_intWeightUnit))
+		objRegistry.SetValue(WeightUnitKey, CStr(m_intWeightUnit))
 		
 		' Port 0 means no serial port, and the Serial Port value is then omitted.
 		If m_intSerialPort > 0 Then
-			obj.SetValue(SerialPortKey, CStr(m_intSerialPort))
+			objRegistry.SetValue(SerialPortKey, CStr(m_intSerialPort))
 		End If
 		
-		obj = Nothing
+		objRegistry = Nothing
 		
 	End Function
 End Class

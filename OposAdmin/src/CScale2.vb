@@ -109,64 +109,64 @@ Class CScale2
 	Private Function _CDevice_LoadDevice() As Boolean Implements _CDevice.LoadDevice
 		
 		
-		Dim obj As New CommonPOSCode.CRegistry
+		Dim objRegistry As New CommonPOSCode.CRegistry
 		
 		
-		obj.AutoCreate = False 'don't attempt to create this key
-		obj.root = HKEY_LOCAL_MACHINE
-		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
+		objRegistry.AutoCreate = False 'don't attempt to create this key
+		objRegistry.root = HKEY_LOCAL_MACHINE
+		objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		
 		' Prefixing "0" turns a missing or empty value into 0 and leaves digits intact, e.g. "3"
 		' becomes "03" = 3. Non-numeric text raises an error, and this method does not catch it.
-		m_intSerialPort = CShort("0" & obj.GetValue(SerialPortKey))
+		m_intSerialPort = CShort("0" & objRegistry.GetValue(SerialPortKey))
 		
-		m_intDisplay = CShort("0" & obj.GetValue(DisplayKey))
+		m_intDisplay = CShort("0" & objRegistry.GetValue(DisplayKey))
 		
-		m_intWeightUnit = CShort("0" & obj.GetValue(WeightUnitKey))
-		obj = Nothing
+		m_intWeightUnit = CShort("0" & objRegistry.GetValue(WeightUnitKey))
+		objRegistry = Nothing
 		
 	End Function
 	
 	Private Function _CDevice_SaveDevice(ByVal blnUpdate As Boolean) As Boolean Implements _CDevice.SaveDevice
 		
 		
-		Dim obj As New CommonPOSCode.CRegistry
+		Dim objRegistry As New CommonPOSCode.CRegistry
 		
-		obj.root = HKEY_LOCAL_MACHINE
-		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
+		objRegistry.root = HKEY_LOCAL_MACHINE
+		objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		
 		' And/Or evaluate both sides, so the counts are read even when blnUpdate is False. In
 		' update mode the whole key is removed first. Values no longer written, such as Serial
 		' Port when the port is 0, then do not survive.
-		If (blnUpdate) And ((obj.ValueCount > 0) Or (obj.SubKeyCount > 0)) Then
+		If (blnUpdate) And ((objRegistry.ValueCount > 0) Or (objRegistry.SubKeyCount > 0)) Then
 			'kill it if update data mode:
-			obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\"
+			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\"
 			' DeleteKey works on a subkey of the current key, hence the switch to the parent path
 			' and back to the device path before writing.
-			obj.DeleteKey((m_strName))
-			obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
+			objRegistry.DeleteKey((m_strName))
+			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		End If
 		
-		obj.SetValue("", "Nordaria.Opos.Scale")
-		obj.SetValue("Description", "Honeywell Scanning and Mobility Device Instance, created " & Today)
+		objRegistry.SetValue("", "Nordaria.Opos.Scale")
+		objRegistry.SetValue("Description", "Honeywell Scanning and Mobility Device Instance, created " & Today)
 		
-		obj.SetValue(DisplayKey, CStr(m_intDisplay))
+		objRegistry.SetValue(DisplayKey, CStr(m_intDisplay))
 		
-		obj.SetValue(WeightUnitKey, CStr(m_intWeightUnit))
+		objRegistry.SetValue(WeightUnitKey, CStr(m_intWeightUnit))
 		
-		obj.SetValue("Service", "MetroSO.dll")
-		obj.SetValue("Version", "1.0.1.35")
+		objRegistry.SetValue("Service", "MetroSO.dll")
+		objRegistry.SetValue("Version", "1.0.1.35")
 		
 		' Port 0 means no serial port: the Serial Port value is omitted and Scale Version is 2
 		' instead of 0.
 		If m_intSerialPort > 0 Then
-			obj.SetValue(SerialPortKey, CStr(m_intSerialPort))
-			obj.SetValue(ScaleTypeKey, CStr(0))
+			objRegistry.SetValue(SerialPortKey, CStr(m_intSerialPort))
+			objRegistry.SetValue(ScaleTypeKey, CStr(0))
 		Else
-			obj.SetValue(ScaleTypeKey, CStr(2))
+			objRegistry.SetValue(ScaleTypeKey, CStr(2))
 		End If
 		
-		obj = Nothing
+		objRegistry = Nothing
 		
 	End Function
 End Class

@@ -211,18 +211,18 @@ Class CScanner1
 	Private Function _CDevice_LoadDevice() As Boolean Implements _CDevice.LoadDevice
 		
 		
-		Dim obj As New CommonPOSCode.CRegistry
+		Dim objRegistry As New CommonPOSCode.CRegistry
 		Dim str As String
 		
-		obj.AutoCreate = False 'don't attempt to create this key
-		obj.root = HKEY_LOCAL_MACHINE
-		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
+		objRegistry.AutoCreate = False 'don't attempt to create this key
+		objRegistry.root = HKEY_LOCAL_MACHINE
+		objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
 		
 		' The three error labels fall through in order. A failure at one read skips every later
 		' read, so each label also sets defaults for the fields after it. A model read failure
 		' sets the default model, log level 0 and port 1.
 		On Error GoTo ErrorLoadingScann
-		m_strModel = StripComment(obj.GetValue(ModelNumberKey))
+		m_strModel = StripComment(objRegistry.GetValue(ModelNumberKey))
 		
 		' Codes not listed keep their raw text, since there is no Case Else. Several codes share
 		' one display name, and save writes back only one code per name. Loading then saving can
@@ -320,25 +320,25 @@ Class CScanner1
 		
 		
 		On Error GoTo ErrorLoadingScann2
-		str = StripComment(obj.GetValue(LogVerbosityKey))
+		str = StripComment(objRegistry.GetValue(LogVerbosityKey))
 		' An empty value keeps the current level rather than resetting it.
 		If str <> "" Then m_intLogLevel = CShort(str)
 		' A missing value reads as 0.
-		m_VendorEnforcement = CShort("0" & obj.GetValue(VendorEnforcementKey))
-		m_MX009Handling = CShort("0" & obj.GetValue(MX009HandlingKey))
-		m_intSScaleType = CShort("0" & obj.GetValue(SScaleTypeKey))
-		m_intSWeightUnit = CShort("0" & obj.GetValue(SWeightUnitKey))
-		m_intSDisplay = CShort("0" & obj.GetValue(SDisplayKey))
-		m_intCtrlChar = CShort("0" & obj.GetValue(AllowCtrlCharsKey))
+		m_VendorEnforcement = CShort("0" & objRegistry.GetValue(VendorEnforcementKey))
+		m_MX009Handling = CShort("0" & objRegistry.GetValue(MX009HandlingKey))
+		m_intSScaleType = CShort("0" & objRegistry.GetValue(SScaleTypeKey))
+		m_intSWeightUnit = CShort("0" & objRegistry.GetValue(SWeightUnitKey))
+		m_intSDisplay = CShort("0" & objRegistry.GetValue(SDisplayKey))
+		m_intCtrlChar = CShort("0" & objRegistry.GetValue(AllowCtrlCharsKey))
 		
 		On Error GoTo ErrorLoadingScann3
-		str = StripComment(obj.GetValue(SerialPortKey))
+		str = StripComment(objRegistry.GetValue(SerialPortKey))
 		' Drops the first three characters, the "COM" prefix that save writes, e.g. "COM12" gives
 		' 12. A value shorter than three characters or with non-numeric text raises an error, and
 		' the port falls back to 1.
 		m_intSerialPort = CShort(Right(str, Len(str) - 3))
 		
-		obj = Nothing
+		objRegistry = Nothing
 		Exit Function
 		
 		
@@ -355,44 +355,44 @@ ErrorLoadingScann3:
 		
 		m_intSerialPort = 1
 		
-		obj = Nothing
+		objRegistry = Nothing
 		
 	End Function
 	
 	Private Function _CDevice_SaveDevice(ByVal blnUpdate As Boolean) As Boolean Implements _CDevice.SaveDevice
 		
 		
-		Dim obj As New CommonPOSCode.CRegistry
+		Dim objRegistry As New CommonPOSCode.CRegistry
 		Dim tpe As String
 		
-		obj.root = HKEY_LOCAL_MACHINE
-		obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
+		objRegistry.root = HKEY_LOCAL_MACHINE
+		objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
 		
 		' In update mode the key is deleted first, so any value this method does not write is gone
 		' after save. DeleteKey needs the parent path, then the device path is restored.
-		If (blnUpdate) And ((obj.ValueCount > 0) Or (obj.SubKeyCount > 0)) Then
+		If (blnUpdate) And ((objRegistry.ValueCount > 0) Or (objRegistry.SubKeyCount > 0)) Then
 			'kill it if update data mode:
-			obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\"
-			obj.DeleteKey((m_strName))
-			obj.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
+			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\"
+			objRegistry.DeleteKey((m_strName))
+			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
 		End If
 		
-		obj.SetValue("", "Nordaria.OPOS.Scanner.Serial")
-		obj.SetValue("Description", "Honeywell Scanning and Mobility Device Instance, created " & Today)
+		objRegistry.SetValue("", "Nordaria.OPOS.Scanner.Serial")
+		objRegistry.SetValue("Description", "Honeywell Scanning and Mobility Device Instance, created " & Today)
 		
-		obj.SetValue(LogVerbosityKey, CStr(m_intLogLevel))
+		objRegistry.SetValue(LogVerbosityKey, CStr(m_intLogLevel))
 		
 		' Stored as "COM" plus the number. Load strips exactly three characters, so both formats
 		' must change together.
-		obj.SetValue(SerialPortKey, "COM" & CStr(m_intSerialPort))
-		obj.SetValue(VendorEnforcementKey, CStr(m_VendorEnforcement))
-		obj.SetValue(MX009HandlingKey, CStr(m_MX009Handling))
-		obj.SetValue(SScaleTypeKey, CStr(m_intSScaleType))
-		obj.SetValue(SWeightUnitKey, CStr(m_intSWeightUnit))
-		obj.SetValue(SDisplayKey, CStr(m_intSDisplay))
-		obj.SetValue(AllowCtrlCharsKey, CStr(m_intCtrlChar))
+		objRegistry.SetValue(SerialPortKey, "COM" & CStr(m_intSerialPort))
+		objRegistry.SetValue(VendorEnforcementKey, CStr(m_VendorEnforcement))
+		objRegistry.SetValue(MX009HandlingKey, CStr(m_MX009Handling))
+		objRegistry.SetValue(SScaleTypeKey, CStr(m_intSScaleType))
+		objRegistry.SetValue(SWeightUnitKey, CStr(m_intSWeightUnit))
+		objRegistry.SetValue(SDisplayKey, CStr(m_intSDisplay))
+		objRegistry.SetValue(AllowCtrlCharsKey, CStr(m_intCtrlChar))
 		
-		obj.SetValue("Service", "MTLGScan.dll")
+		objRegistry.SetValue("Service", "MTLGScan.dll")
 		
 		
 		' A model name not listed below is saved as an empty ModelNumber, and so is an old code
@@ -472,8 +472,8 @@ ErrorLoadingScann3:
 		End Select
 		
 		
-		obj.SetValue(ModelNumberKey, tpe)
-		obj = Nothing
+		objRegistry.SetValue(ModelNumberKey, tpe)
+		objRegistry = Nothing
 		
 	End Function
 	
