@@ -141,7 +141,7 @@ Class CAveryScale
 		If (blnUpdate) And ((objRegistry.ValueCount > 0) Or (objRegistry.SubKeyCount > 0)) Then
 			'kill it if update data mode:
 			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\"
-			objRegistry.DeleteKey((m_strName))
+			objRegistry.DeleteKey(m_strName)
 			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		End If
 		

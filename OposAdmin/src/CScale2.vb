@@ -143,7 +143,7 @@ Class CScale2
 			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\"
 			' DeleteKey works on a subkey of the current key, hence the switch to the parent path
 			' and back to the device path before writing.
-			objRegistry.DeleteKey((m_strName))
+			objRegistry.DeleteKey(m_strName)
 			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scale\" & m_strName
 		End If
 		

@@ -373,7 +373,7 @@ ErrorLoadingScann3:
 		If (blnUpdate) And ((objRegistry.ValueCount > 0) Or (objRegistry.SubKeyCount > 0)) Then
 			'kill it if update data mode:
 			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\"
-			objRegistry.DeleteKey((m_strName))
+			objRegistry.DeleteKey(m_strName)
 			objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
 		End If
 		
