@@ -221,7 +221,7 @@ Class CScanner1
 		' The three error labels fall through in order. A failure at one read skips every later
 		' read, so each label also sets defaults for the fields after it. A model read failure
 		' sets the default model, log level 0 and port 1.
-		On Error GoTo ErrorLoadingScann
+		On Error GoTo ErrorLoadingModel
 		m_strModel = StripComment(objRegistry.GetValue(ModelNumberKey))
 		
 		' Codes not listed keep their raw text, since there is no Case Else. Several codes share
@@ -319,7 +319,7 @@ Class CScanner1
 		End Select
 		
 		
-		On Error GoTo ErrorLoadingScann2
+		On Error GoTo ErrorLoadingSettings
 		str = StripComment(objRegistry.GetValue(LogVerbosityKey))
 		' An empty value keeps the current level rather than resetting it.
 		If str <> "" Then m_intLogLevel = CShort(str)
@@ -331,7 +331,7 @@ Class CScanner1
 		m_intSDisplay = CShort("0" & objRegistry.GetValue(SDisplayKey))
 		m_intCtrlChar = CShort("0" & objRegistry.GetValue(AllowCtrlCharsKey))
 		
-		On Error GoTo ErrorLoadingScann3
+		On Error GoTo ErrorLoadingSerialPort
 		str = StripComment(objRegistry.GetValue(SerialPortKey))
 		' Drops the first three characters, the "COM" prefix that save writes, e.g. "COM12" gives
 		' 12. A value shorter than three characters or with non-numeric text raises an error, and
@@ -342,16 +342,16 @@ Class CScanner1
 		Exit Function
 		
 		
-ErrorLoadingScann: 
+ErrorLoadingModel: 
 		
 		' Fixed default model used when the model value cannot be read.
 		m_strModel = "Voyager/9540"
 		
-ErrorLoadingScann2: 
+ErrorLoadingSettings: 
 		
 		m_intLogLevel = 0
 		
-ErrorLoadingScann3: 
+ErrorLoadingSerialPort: 
 		
 		m_intSerialPort = 1
 		
