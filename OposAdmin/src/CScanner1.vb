@@ -212,7 +212,7 @@ Class CScanner1
 		
 		
 		Dim objRegistry As New CommonPOSCode.CRegistry
-		Dim str As String
+		Dim strValue As String
 		
 		objRegistry.AutoCreate = False 'don't attempt to create this key
 		objRegistry.root = HKEY_LOCAL_MACHINE
@@ -320,9 +320,9 @@ Class CScanner1
 		
 		
 		On Error GoTo ErrorLoadingSettings
-		str = StripComment(objRegistry.GetValue(LogVerbosityKey))
+		strValue = StripComment(objRegistry.GetValue(LogVerbosityKey))
 		' An empty value keeps the current level rather than resetting it.
-		If str <> "" Then m_intLogLevel = CShort(str)
+		If strValue <> "" Then m_intLogLevel = CShort(strValue)
 		' A missing value reads as 0.
 		m_VendorEnforcement = CShort("0" & objRegistry.GetValue(VendorEnforcementKey))
 		m_MX009Handling = CShort("0" & objRegistry.GetValue(MX009HandlingKey))
@@ -332,11 +332,11 @@ Class CScanner1
 		m_intCtrlChar = CShort("0" & objRegistry.GetValue(AllowCtrlCharsKey))
 		
 		On Error GoTo ErrorLoadingSerialPort
-		str = StripComment(objRegistry.GetValue(SerialPortKey))
+		strValue = StripComment(objRegistry.GetValue(SerialPortKey))
 		' Drops the first three characters, the "COM" prefix that save writes, e.g. "COM12" gives
 		' 12. A value shorter than three characters or with non-numeric text raises an error, and
 		' the port falls back to 1.
-		m_intSerialPort = CShort(Right(str, Len(str) - 3))
+		m_intSerialPort = CShort(Right(strValue, Len(strValue) - 3))
 		
 		objRegistry = Nothing
 		Exit Function
@@ -363,7 +363,7 @@ ErrorLoadingSerialPort:
 		
 		
 		Dim objRegistry As New CommonPOSCode.CRegistry
-		Dim tpe As String
+		Dim strModelNumber As String
 		
 		objRegistry.root = HKEY_LOCAL_MACHINE
 		objRegistry.key = "SOFTWARE\OLEForRetail\ServiceOPOS\Scanner\" & m_strName
@@ -397,82 +397,82 @@ ErrorLoadingSerialPort:
 		
 		' A model name not listed below is saved as an empty ModelNumber, and so is an old code
 		' left unconverted on load.
-		tpe = String.Empty
+		strModelNumber = String.Empty
 		
 		'old to new conversion
 		Select Case m_strModel
 			Case "Stratos 20xx/21xx/23xx"
-				tpe = "MS2020"
+				strModelNumber = "MS2020"
 				
 			Case "Quantum/3480"
-				tpe = "MS3480"
+				strModelNumber = "MS3480"
 				
 			Case "Eclipse/5145"
-				tpe = "MS5145"
+				strModelNumber = "MS5145"
 				
 			Case "Cubit/6520"
-				tpe = "MS6520"
+				strModelNumber = "MS6520"
 				
 			Case "6720"
-				tpe = "MS6720"
+				strModelNumber = "MS6720"
 				
 			Case "6750"
-				tpe = "MS6750"
+				strModelNumber = "MS6750"
 				
 			Case "Orbit/7120"
-				tpe = "MS7120"
+				strModelNumber = "MS7120"
 				
 			Case "OrbitCG/7180"
-				tpe = "MS7180"
+				strModelNumber = "MS7180"
 				
 			Case "Argus/7220"
-				tpe = "MS7220"
+				strModelNumber = "MS7220"
 				
 			Case "InVista/7320"
-				tpe = "MS7320"
+				strModelNumber = "MS7320"
 				
 			Case "Horizon/7620"
-				tpe = "MS7620"
+				strModelNumber = "MS7620"
 				
 			Case "Voyager/9520"
-				tpe = "MS9520"
+				strModelNumber = "MS9520"
 				
 			Case "Voyager/9524"
-				tpe = "MS9524"
+				strModelNumber = "MS9524"
 				
 			Case "Voyager/9535"
-				tpe = "MS9535"
+				strModelNumber = "MS9535"
 				
 			Case "Voyager/9540"
-				tpe = "MS9540"
+				strModelNumber = "MS9540"
 				
 			Case "Voyager/9544"
-				tpe = "MS9544"
+				strModelNumber = "MS9544"
 				
 			Case "700i Series"
-				tpe = "MS700"
+				strModelNumber = "MS700"
 				
 			Case "860"
-				tpe = "MS860"
+				strModelNumber = "MS860"
 				
 			Case "900 Series"
-				tpe = "MS951"
+				strModelNumber = "MS951"
 				
 			Case "Scan Glove(4220/4320)"
-				tpe = "IS4220"
+				strModelNumber = "IS4220"
 				
 			Case "Tech 7/8/10"
-				tpe = "Tech-7"
+				strModelNumber = "Tech-7"
 				
 			Case "Industrial 220"
-				tpe = "IS220"
+				strModelNumber = "IS220"
 				
 			Case "MS4980 Vuquest"
-				tpe = "MS4980"
+				strModelNumber = "MS4980"
 		End Select
 		
 		
-		objRegistry.SetValue(ModelNumberKey, tpe)
+		objRegistry.SetValue(ModelNumberKey, strModelNumber)
 		objRegistry = Nothing
 		
 	End Function
