@@ -205,7 +205,7 @@ Friend Class CScanner2
 	
 	Private Property _CGenericScanner_CtrlChar() As Short Implements _CGenericScanner.CtrlChar
 		Get
-			_CGenericScanner_CtrlChar = CShort(m_intCtrlChar)
+			_CGenericScanner_CtrlChar = m_intCtrlChar
 		End Get
 		Set(ByVal Value As Short)
 			m_intCtrlChar = Value
