@@ -324,11 +324,11 @@ Friend Class CScanner2
 		objRegistry = Nothing
 	End Function
 	
-	Private Sub Class_Initialize_Renamed()
+	Private Sub Class_Initialize()
 		m_ConfigType = modConstants.ConfigTypes.ConfigNew512
 	End Sub
 	Public Sub New()
 		MyBase.New()
-		Class_Initialize_Renamed()
+		Class_Initialize()
 	End Sub
 End Class
