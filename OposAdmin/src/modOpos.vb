@@ -8,10 +8,8 @@ Module modOpos
 	''' </summary>
 	Public Function ScanDataTypeNumToString(ByVal DataType As Integer) As String
 		Dim strBuild As String
-		Dim lngTemp As Integer
 		strBuild = string.Empty
-		lngTemp = DataType
-		Select Case lngTemp
+		Select Case DataType
 			Case 101
 				strBuild = "UPC-A"
 			Case 102
