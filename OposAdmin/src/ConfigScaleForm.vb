@@ -8,16 +8,16 @@ Friend Class ConfigScaleForm
 
     Public ScaleInfo As _CGenericScale
 
-    Public Sub ScaleParams(ByVal Name_Renamed As String, ByVal Port As Short, ByVal ScaleType As Short, ByVal Interface_Renamed As Short, ByVal WeightUnit As Short, ByVal Display As Short)
-        txtScaleName.Text = Name_Renamed
+    Public Sub ScaleParams(ByVal ScaleName As String, ByVal Port As Short, ByVal ScaleType As Short, ByVal ScaleInterface As Short, ByVal WeightUnit As Short, ByVal Display As Short)
+        txtScaleName.Text = ScaleName
         txtScaleName.SelectionStart = 0
-        txtScaleName.SelectionLength = Len(Name_Renamed)
+        txtScaleName.SelectionLength = Len(ScaleName)
 
         lstScaleType.SelectedIndex = ScaleType
         If ScaleType = 0 Then
             ' Set the interface before the port, because changing the interface resets the port
             ' selection.
-            lstInterface.SelectedIndex = Interface_Renamed
+            lstInterface.SelectedIndex = ScaleInterface
             lstSerialPort.SelectedIndex = Port
         Else
             lstInterface.SelectedIndex = 0
