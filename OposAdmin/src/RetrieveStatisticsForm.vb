@@ -13,7 +13,7 @@ Friend Class RetrieveStatisticsForm
 		Dim result As Boolean
 		Dim TextLen As Integer
 		Dim Found As Boolean
-		Dim instr_Renamed As String
+		Dim tagText As String
 		
 		Dim curr As String
 		Dim statbuff As String
@@ -40,23 +40,23 @@ Friend Class RetrieveStatisticsForm
 		
 		lentabs = 0
 		curr = ""
-		instr_Renamed = ""
+		tagText = ""
 		Do 
 			result = False
 			Found = False
 			
 			curr = Mid(XML, pos, 1)
-			instr_Renamed = instr_Renamed & curr
+			tagText = tagText & curr
 			
 			' Keeps only text from the latest "<", so element text can never match a tag test.
-			If InStr(instr_Renamed, "<", CompareMethod.Binary) = 0 Then
+			If InStr(tagText, "<", CompareMethod.Binary) = 0 Then
 				Found = False
-				instr_Renamed = ""
+				tagText = ""
 			End If
 			
-			If Len(instr_Renamed) > 1 Then
+			If Len(tagText) > 1 Then
 				
-				If Strings.Right(instr_Renamed, 1) = ">" Then
+				If Strings.Right(tagText, 1) = ">" Then
 					Found = True
 				End If
 			End If
@@ -64,22 +64,22 @@ Friend Class RetrieveStatisticsForm
 			If Found Then
 				' Order matters: the final branch matches any tag with "/", so specific tags must
 				' be tested first.
-				If InStr(instr_Renamed, "xml", CompareMethod.Binary) > 0 Then
+				If InStr(tagText, "xml", CompareMethod.Binary) > 0 Then
 					result = True
-					If InStr(instr_Renamed, "UPOSStat", CompareMethod.Binary) > 0 Then
+					If InStr(tagText, "UPOSStat", CompareMethod.Binary) > 0 Then
 						lentabs = lentabs + 3
 					End If
-				ElseIf InStr(instr_Renamed, "<Event>", CompareMethod.Binary) > 0 Then 
+				ElseIf InStr(tagText, "<Event>", CompareMethod.Binary) > 0 Then 
 					result = True
 					lentabs = lentabs + 3
-				ElseIf InStr(instr_Renamed, "</Event>", CompareMethod.Binary) > 0 Then 
+				ElseIf InStr(tagText, "</Event>", CompareMethod.Binary) > 0 Then 
 					result = True
 					
-				ElseIf InStr(instr_Renamed, "<Parameter>", CompareMethod.Binary) > 0 Then 
+				ElseIf InStr(tagText, "<Parameter>", CompareMethod.Binary) > 0 Then 
 					result = True
 					lentabs = lentabs + 3
 					
-				ElseIf InStr(instr_Renamed, "</Parameter>", CompareMethod.Binary) > 0 Then 
+				ElseIf InStr(tagText, "</Parameter>", CompareMethod.Binary) > 0 Then 
 					result = True
 					' Dedents only when the next tag is a closing one, so the parent's closing tag
 					' lines up.
@@ -87,33 +87,33 @@ Friend Class RetrieveStatisticsForm
 						lentabs = lentabs - 3
 					End If
 					
-				ElseIf InStr(instr_Renamed, "<ManufacturerSpecific>", CompareMethod.Binary) > 0 Then 
+				ElseIf InStr(tagText, "<ManufacturerSpecific>", CompareMethod.Binary) > 0 Then 
 					result = True
 					If Mid(XML, pos + 1, 2) <> "</" Then
 						lentabs = lentabs + 3
 					End If
 					
-				ElseIf InStr(instr_Renamed, "</ManufacturerSpecific>", CompareMethod.Binary) > 0 Then 
+				ElseIf InStr(tagText, "</ManufacturerSpecific>", CompareMethod.Binary) > 0 Then 
 					result = True
 					lentabs = lentabs - 3
-				ElseIf InStr(instr_Renamed, "<Equipment>", CompareMethod.Binary) > 0 Then 
+				ElseIf InStr(tagText, "<Equipment>", CompareMethod.Binary) > 0 Then 
 					result = True
 					lentabs = lentabs + 3
 					
-				ElseIf InStr(instr_Renamed, "</Equipment>", CompareMethod.Binary) > 0 Then 
+				ElseIf InStr(tagText, "</Equipment>", CompareMethod.Binary) > 0 Then 
 					result = True
 					lentabs = lentabs - 3
 					
-				ElseIf InStr(instr_Renamed, "</Value>", CompareMethod.Binary) > 0 Then 
+				ElseIf InStr(tagText, "</Value>", CompareMethod.Binary) > 0 Then 
 					result = True
 					If Mid(XML, pos + 1, 2) = "</" Then
 						lentabs = lentabs - 3
 					End If
 					
-				ElseIf InStr(instr_Renamed, "</InstallationDate", CompareMethod.Binary) > 0 Then 
+				ElseIf InStr(tagText, "</InstallationDate", CompareMethod.Binary) > 0 Then 
 					result = True
 					lentabs = lentabs - 3
-				ElseIf (InStr(instr_Renamed, "/", CompareMethod.Binary) > 0) And (InStr(instr_Renamed, ">", CompareMethod.Binary) > 0) Then 
+				ElseIf (InStr(tagText, "/", CompareMethod.Binary) > 0) And (InStr(tagText, ">", CompareMethod.Binary) > 0) Then 
 					result = True
 					If Mid(XML, pos + 1, 2) = "</" Then
 						lentabs = lentabs - 3
@@ -142,7 +142,7 @@ Friend Class RetrieveStatisticsForm
 			
 			If Found Then
 				Found = False
-				instr_Renamed = ""
+				tagText = ""
 			End If
 		Loop Until pos >= TextLen + 1
 		
