@@ -62,12 +62,10 @@ Friend Class DirectIOForm
 	End Sub
 	
 	Private Sub txtData_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles txtData.Validating
-		Dim Cancel As Boolean = eventArgs.Cancel
 		' Refilling an emptied box with 0 keeps CInt from getting an empty string.
 		If txtData.Text = "" Then
 			txtData.Text = "0"
 		End If
-		eventArgs.Cancel = Cancel
 	End Sub
 	
 	Private Sub txtEventNumber_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEventNumber.Enter
@@ -88,10 +86,8 @@ Friend Class DirectIOForm
 	End Sub
 	
 	Private Sub txtEventNumber_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles txtEventNumber.Validating
-		Dim Cancel As Boolean = eventArgs.Cancel
 		If txtEventNumber.Text = "" Then
 			txtEventNumber.Text = "0"
 		End If
-		eventArgs.Cancel = Cancel
 	End Sub
 End Class
