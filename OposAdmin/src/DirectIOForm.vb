@@ -51,7 +51,7 @@ Friend Class DirectIOForm
 		' Codes 48 to 57 are the digits 0 to 9 and 8 is backspace; every other key is dropped, so
 		' a minus sign cannot be typed.
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		' Restict input to numbers, backspace and
+		' Restrict input to numbers and backspace
 		If ((KeyAscii > 57) Or (KeyAscii < 48)) And (KeyAscii <> 8) Then
 			KeyAscii = 0
 		End If
@@ -75,7 +75,7 @@ Friend Class DirectIOForm
 	
 	Private Sub txtEventNumber_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtEventNumber.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		' Restict input to numbers, backspace and
+		' Restrict input to numbers and backspace
 		If ((KeyAscii > 57) Or (KeyAscii < 48)) And (KeyAscii <> 8) Then
 			KeyAscii = 0
 		End If
