@@ -43,18 +43,18 @@ Friend Class GlobalConfigForm
 
 
 	Private Sub LoadRegistryDisableOnClose()
-		Dim rmmEnabled As String = String.Empty
+		Dim disableOnClose As String = String.Empty
 
         If (OposRegistry.ExistRegistry("SOFTWARE\OLEForRetail\ServiceInfo\Honeywell Scanning and Mobility", "DisableOnClose", True)) Then
-            rmmEnabled = OposRegistry.GetRegistryValue("SOFTWARE\OLEForRetail\ServiceInfo\Honeywell Scanning and Mobility", "DisableOnClose", True)
+            disableOnClose = OposRegistry.GetRegistryValue("SOFTWARE\OLEForRetail\ServiceInfo\Honeywell Scanning and Mobility", "DisableOnClose", True)
         Else
             ' A missing DisableOnClose is created as "1", the default of disabling the device. Any
             ' stored value other than "1" selects Leave Device Enabled.
             OposRegistry.SetRegistryValue("SOFTWARE\OLEForRetail\ServiceInfo\Honeywell Scanning and Mobility", "DisableOnClose", "1")
-            rmmEnabled = "1"
+            disableOnClose = "1"
         End If
 
-        If rmmEnabled.Equals("1") Then
+        If disableOnClose.Equals("1") Then
             optDisableOnClose.Checked = True
             optEnableOnClose.Checked = False
         Else
