@@ -303,7 +303,7 @@ Friend Class GlobalConfigForm
     Private Sub optDisableMX009Handling_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optDisableMX009Handling.CheckedChanged
         If eventSender.Checked Then
             Dim RegistryClass As CommonPOSCode.CRegistry
-            Dim VendorEnforcement As Short
+            Dim MX009Handling As Short
 
             'Instantiate Registry Class
             RegistryClass = New CommonPOSCode.CRegistry
@@ -312,15 +312,15 @@ Friend Class GlobalConfigForm
             'Set Key
             RegistryClass.key = "SOFTWARE\OLEForRetail\ServiceInfo\Honeywell Scanning and Mobility"
 
-            'Determine which button was clicked and set VendorEnforcement appropriatly
+            'Determine which button was clicked and set MX009Handling appropriatly
             If optDisableMX009Handling.Checked = True Then
-                VendorEnforcement = 0
+                MX009Handling = 0
             Else
-                VendorEnforcement = 1
+                MX009Handling = 1
             End If
 
             'Write new registry setting
-            RegistryClass.SetValue("MX009Handling", VendorEnforcement)
+            RegistryClass.SetValue("MX009Handling", MX009Handling)
 
             'Free Registry Object
             RegistryClass = Nothing
@@ -331,7 +331,7 @@ Friend Class GlobalConfigForm
     Private Sub optEnableMX009Handling_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optEnableMX009Handling.CheckedChanged
         If eventSender.Checked Then
             Dim RegistryClass As CommonPOSCode.CRegistry
-            Dim VendorEnforcement As Short
+            Dim MX009Handling As Short
 
             'Instantiate Registry Class
             RegistryClass = New CommonPOSCode.CRegistry
@@ -340,16 +340,16 @@ Friend Class GlobalConfigForm
             'Set Key
             RegistryClass.key = "SOFTWARE\OLEForRetail\ServiceInfo\Honeywell Scanning and Mobility"
 
-            'Determine which button was clicked and set VendorEnforcement appropriatly
+            'Determine which button was clicked and set MX009Handling appropriatly
             If optEnableMX009Handling.Checked = True Then
-                VendorEnforcement = 1
+                MX009Handling = 1
             Else
-                VendorEnforcement = 0
+                MX009Handling = 0
 
             End If
 
             'Write new registry setting
-            RegistryClass.SetValue("MX009Handling", VendorEnforcement)
+            RegistryClass.SetValue("MX009Handling", MX009Handling)
 
             'Free Registry Object
             RegistryClass = Nothing
