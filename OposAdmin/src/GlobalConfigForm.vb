@@ -143,7 +143,7 @@ Friend Class GlobalConfigForm
         Dim RegistryClass As CommonPOSCode.CRegistry
         Dim Name As String
         Dim Location As Short
-        Dim VendorEnforcement As Short
+        Dim SettingValue As Short
 
         m_UpdatingForm = True
 
@@ -170,16 +170,16 @@ Friend Class GlobalConfigForm
         If Not bEnforcementInitalized Then
             ' A missing VendorEnforcement defaults to 1 (Honeywell devices only). MX009Handling
             ' and ZeroWeightReject default to 0.
-            VendorEnforcement = 1
+            SettingValue = 1
         Else
             ' The leading "0" lets an empty stored value parse as 0 instead of failing in CShort:
             ' "" becomes "0" and gives 0, while "1" becomes "01" and gives 1. A non-numeric value
             ' still makes CShort throw. Any nonzero result selects the Honeywell-only option.
-            VendorEnforcement = CShort("0" & RegistryClass.GetValue("VendorEnforcement"))
+            SettingValue = CShort("0" & RegistryClass.GetValue("VendorEnforcement"))
         End If
 
         'Set form options according to the registry setting
-        If VendorEnforcement = 0 Then
+        If SettingValue = 0 Then
             ' These three groups' handlers do not check m_UpdatingForm, so setting Checked here
             ' already writes the shown value once. The write-back below stores the same number.
             optAllowAll.Checked = True
@@ -190,7 +190,7 @@ Friend Class GlobalConfigForm
         End If
 
         ' make sure value is written if user never touches the form
-        RegistryClass.SetValue("VendorEnforcement", VendorEnforcement)
+        RegistryClass.SetValue("VendorEnforcement", SettingValue)
 
         'Farming thru all the registries and search for 'MX009Handling'
         Dim bMX009HandlingInitalized As Boolean = False
@@ -206,15 +206,15 @@ Friend Class GlobalConfigForm
 
 
         If Not bMX009HandlingInitalized Then
-            ' VendorEnforcement is reused here to hold the MX009Handling value, and below the
+            ' SettingValue is reused here to hold the MX009Handling value, and below the
             ' ZeroWeightReject value.
-            VendorEnforcement = 0
+            SettingValue = 0
         Else
-            VendorEnforcement = CShort("0" & RegistryClass.GetValue("MX009Handling"))
+            SettingValue = CShort("0" & RegistryClass.GetValue("MX009Handling"))
         End If
 
         'Set form options according to the registry setting
-        If VendorEnforcement = 0 Then
+        If SettingValue = 0 Then
             optDisableMX009Handling.Checked = True
             optEnableMX009Handling.Checked = False
         Else
@@ -223,7 +223,7 @@ Friend Class GlobalConfigForm
         End If
 
         ' make sure value is written if user never touches the form
-        RegistryClass.SetValue("MX009Handling", VendorEnforcement)
+        RegistryClass.SetValue("MX009Handling", SettingValue)
 
         'Farming thru all the registries and search for 'ZeroWeightReject'
         Dim bZeroWeightRejectInitalized As Boolean = False
@@ -239,12 +239,12 @@ Friend Class GlobalConfigForm
 
 
         If Not bZeroWeightRejectInitalized Then
-            VendorEnforcement = 0
+            SettingValue = 0
         Else
-            VendorEnforcement = CShort("0" & RegistryClass.GetValue("ZeroWeightReject"))
+            SettingValue = CShort("0" & RegistryClass.GetValue("ZeroWeightReject"))
         End If
 
-        If VendorEnforcement = 0 Then
+        If SettingValue = 0 Then
             optZeroWeightYes.Checked = True
             optZeroWeightNo.Checked = False
         Else
@@ -253,7 +253,7 @@ Friend Class GlobalConfigForm
         End If
 
         'make sure value is written if user never touches form
-        RegistryClass.SetValue("ZeroWeightReject", VendorEnforcement)
+        RegistryClass.SetValue("ZeroWeightReject", SettingValue)
 
 
         ' These load while m_UpdatingForm is still True, so checking their buttons writes nothing
