@@ -39,18 +39,18 @@ Friend Class ProgramForm
 
             UpdateSettings(GenericDevice, strSettings)
 
-            Dim strString2 As String
+            Dim strExitPrefix As String
             If GenericDevice.ConfigurationType = ConfigTypes.ConfigOld512 Or GenericDevice.ConfigurationType = ConfigTypes.ConfigOldOmni Then
-                strString2 = "!@#3," ' If we are configuring the older steppers, we must exit first
+                strExitPrefix = "!@#3," ' If we are configuring the older steppers, we must exit first
             Else
-                strString2 = ""
+                strExitPrefix = ""
             End If
 
             ' ConfigOld512MustExit falls to the Else branch. There the UI is reset, DoEvents lets
             ' it repaint, and then Sleep blocks the UI thread for 5 seconds before the settings
             ' are set without "APM".
             If Not (GenericDevice.ConfigurationType = ConfigTypes.ConfigOld512MustExit) And GenericDevice.ConfigurationType < 32 Then
-                MetroX.ScannerConfig = strString2 & "APM" & strSettings
+                MetroX.ScannerConfig = strExitPrefix & "APM" & strSettings
             ElseIf GenericDevice.ConfigurationType >= 32 Then
                 ' With Option Strict Off this converts the string taken from the settings tail.
                 ' Text that is not numeric throws, which jumps to ErrorHandler and reports
@@ -59,15 +59,15 @@ Friend Class ProgramForm
                 ' Software numbers 40000 to 40191 get the settings without the "APM" prefix. All
                 ' others in this range of types get the prefix.
                 If intSoftwareNumber >= 40000 And intSoftwareNumber <= 40191 Then
-                    MetroX.ScannerConfig = strString2 & strSettings
+                    MetroX.ScannerConfig = strExitPrefix & strSettings
                 Else
-                    MetroX.ScannerConfig = strString2 & "APM" & strSettings
+                    MetroX.ScannerConfig = strExitPrefix & "APM" & strSettings
                 End If
             Else
                 MetroX.ResetUI()
                 System.Windows.Forms.Application.DoEvents()
                 Sleep(5000)
-                MetroX.ScannerConfig = strString2 & strSettings
+                MetroX.ScannerConfig = strExitPrefix & strSettings
             End If
 
             MetroX.ResetUI()
