@@ -49,9 +49,9 @@ Friend Class ProgramForm
             ' ConfigOld512MustExit falls to the Else branch. There the UI is reset, DoEvents lets
             ' it repaint, and then Sleep blocks the UI thread for 5 seconds before the settings
             ' are set without "APM".
-            If Not (GenericDevice.ConfigurationType = ConfigTypes.ConfigOld512MustExit) And GenericDevice.ConfigurationType < 32 Then
+            If Not (GenericDevice.ConfigurationType = ConfigTypes.ConfigOld512MustExit) And GenericDevice.ConfigurationType < ConfigTypes.Config2400 Then
                 MetroX.ScannerConfig = strExitPrefix & "APM" & strSettings
-            ElseIf GenericDevice.ConfigurationType >= 32 Then
+            ElseIf GenericDevice.ConfigurationType >= ConfigTypes.Config2400 Then
                 ' With Option Strict Off this converts the string taken from the settings tail.
                 ' Text that is not numeric throws, which jumps to ErrorHandler and reports
                 ' failure.
@@ -90,10 +90,10 @@ ErrorHandler:
         Dim GenericScale As _CGenericScale
         Dim GenericScanner As _CGenericScanner
 
-        ' Case Is >= 16 is tested first, so any type of 16 or more takes it even if it also
-        ' appears in a later Case.
+        ' Case Is >= ConfigStratos is tested first, so any type of 16 or more takes it even if
+        ' it also appears in a later Case.
         Select Case GenericDevice.ConfigurationType
-            Case Is >= 16
+            Case Is >= ConfigTypes.ConfigStratos
                 MetroX.SetupString = "SSET"
                 MetroX.MapSize = 1542
             Case ConfigTypes.ConfigNew512, ConfigTypes.ConfigOld512, ConfigTypes.ConfigOld512MustExit
@@ -148,7 +148,7 @@ ErrorHandler:
         Next
 
         Select Case GenericDevice.ConfigurationType
-            Case Is >= 16
+            Case Is >= ConfigTypes.ConfigStratos
                 '  Need to force these settings if the program isn't exactly the same
                 byteTemp(75) = &H82 ' Disable Media Check Sensor
                 byteTemp(155) = &H50 ' Set for RS232 host type
