@@ -170,13 +170,13 @@ ErrorHandler:
                     ' Bits of ConfigurationType act as flags. For example, 22 (16 + 4 + 2) sets
                     ' the 16 bit of byte 409, clears its 4 bit, sets bit 0 of byte 410, and makes
                     ' byte 414 &H15.
-                    If (GenericDevice.ConfigurationType And &H4) > 0 Then
+                    If (GenericDevice.ConfigurationType And ConfigTypes.ConfigOldSingleLine) > 0 Then
                         byteTemp(409) = byteTemp(409) Or 16 ' Set flag for A scan line
                     Else
                         ' 239 is &HEF, which clears only the 16 bit.
                         byteTemp(409) = byteTemp(409) And 239
                     End If
-                    If (GenericDevice.ConfigurationType And &H8) > 0 Then
+                    If (GenericDevice.ConfigurationType And ConfigTypes.Config2400_Scale_Display_Is_Pop) > 0 Then
                         byteTemp(409) = byteTemp(409) Or 4 ' Always grabs coupon on every label.
                     Else
                         ' 251 is &HFB, which clears only the 4 bit.
@@ -185,12 +185,12 @@ ErrorHandler:
                     ' This runs after both flag steps, so bits 0 and 1 of byte 409 always end up
                     ' clear.
                     byteTemp(409) = byteTemp(409) And &HFC ' turn off last two bits, just in case
-                    If (GenericDevice.ConfigurationType And &H4) > 0 Then
+                    If (GenericDevice.ConfigurationType And ConfigTypes.ConfigOldSingleLine) > 0 Then
                         byteTemp(410) = byteTemp(410) Or 1 ' Derived from the third bit - always place the delete char before labels.
                     Else
                         byteTemp(410) = byteTemp(410) And 254
                     End If
-                    If (GenericDevice.ConfigurationType And &H2) > 0 Then
+                    If (GenericDevice.ConfigurationType And ConfigTypes.ConfigOldOmni) > 0 Then
                         byteTemp(414) = &H15 ' Beeps on pick list only.
                     Else
                         byteTemp(414) = &H95 ' Beep on everything.
