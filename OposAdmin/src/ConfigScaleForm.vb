@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Windows.Forms
-
 Friend Class ConfigScaleForm
     Inherits System.Windows.Forms.Form
 

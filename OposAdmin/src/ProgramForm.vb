@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports System
 Imports System.Runtime.InteropServices
 Imports VB = Microsoft.VisualBasic
 Friend Class ProgramForm

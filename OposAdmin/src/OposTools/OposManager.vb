@@ -1,8 +1,3 @@
-Imports System
-Imports System.Drawing
-Imports System.Reflection
-Imports System.Windows.Forms
-
 Namespace OposTools
 
 ''' <summary>

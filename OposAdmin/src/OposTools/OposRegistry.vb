@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports Microsoft.VisualBasic
-
-
 Namespace OposTools
 
 Public Class OposRegistry
