@@ -75,7 +75,7 @@ Public Class OposRegistry
 
         ' The index runs from 0 through ValueCount inclusive.
         For i As Integer = 0 To mReg.ValueCount
-            If RegName.Equals(Trim(mReg.GetName(CType(i, Short)))) Then
+            If RegName.Equals(Trim(mReg.GetName(i))) Then
                 ExistRegistry = True
                 Exit Function
             End If
