@@ -62,7 +62,7 @@ Friend Class DirectIOForm
 	End Sub
 	
 	Private Sub txtData_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles txtData.Validating
-		' Refilling an emptied box with 0 keeps CInt from getting an empty string.
+		' Refilling an emptied box with 0 keeps Send from refusing it as no whole number.
 		If txtData.Text = "" Then
 			txtData.Text = "0"
 		End If
